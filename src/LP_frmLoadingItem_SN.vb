@@ -248,7 +248,7 @@ Public Class LP_frmLoadingItem_SN
             ' again after mapping.
             If oDT.Rows.Count = 0 Then
                 _MsgAlert.ShowMessage("ไม่พบ Barcode สินค้านี้ในฐานข้อมูล กรุณาทำการ Mapping Barcode สินค้า")
-                Dim frm As New LP_frmSkuMapping
+                Dim frm As New LP_frmSKU_Main
                 frm.objBusiness_User = _objBusiness_User
                 frm.ShowDialog()
                 txtBarcode.Text = ""

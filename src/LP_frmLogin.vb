@@ -180,7 +180,7 @@ Partial Public Class LP_frmLogin
 
                 objBusiness_Layer.Audit(_objBusiness_User, 1, "", "", "")       ' Audit
 
-                Dim frm As New frmMenu
+                Dim frm As New LP_frmMenu
 
                 frm.objBusiness_User = Me._objBusiness_User
                 frm.Text = Me.Text

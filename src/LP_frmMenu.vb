@@ -92,7 +92,7 @@ Public Class LP_frmMenu
             ' screen.
             UsePicking = objBusiness_Layer.GetConfigPickingTest(_objBusiness_User, "USE_MOBILE_PICKING_TEST")
             If UsePicking = 0 Then
-                Dim newfrmPicking As New frmPickingItem
+                Dim newfrmPicking As New frmPickingMain
                 newfrmPicking.objBusiness_User = _objBusiness_User
                 newfrmPicking.ShowDialog()
             Else

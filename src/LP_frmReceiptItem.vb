@@ -645,7 +645,7 @@ Public Class LP_frmReceiptItem
 
     Private Sub btnEditSKU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditSKU.Click
         Try
-            Dim _frm As New LP_frmSKU_Main_bk
+            Dim _frm As New LP_frmSKU_Main
             _frm.objBusiness_User = _objBusiness_User
             _frm.ShowDialog()
 
@@ -705,7 +705,7 @@ Public Class LP_frmReceiptItem
 
     Private Sub btnMapping_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMapping.Click
         Try
-            Dim _frm As New LP_frmSkuMapping
+            Dim _frm As New LP_frmSKU_Main
             _frm.objBusiness_User = _objBusiness_User
             _frm.ShowDialog()
 

@@ -1,4 +1,4 @@
-Imports WMS_Mobile_Ixlanor.Mdl_Function
+Imports WMS_Mobile_Ixlanor.ModFunction
 Public Class LP_frmReceiptMode
     Enum Mode
         Online

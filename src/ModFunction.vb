@@ -8,6 +8,11 @@ Module ModFunction
         End If
     End Function
 
+    ' KeyDown ของ AccessKey: True เมื่อกด Enter
+    Public Function AccessKeyEnt(ByVal Key As System.Windows.Forms.KeyEventArgs) As Boolean
+        Return Key.KeyCode = Keys.Enter
+    End Function
+
 #Region "Check Number"
     Public Function IsNumber(ByVal KeyChar As Char) As Boolean
         Select Case KeyChar

@@ -32,7 +32,7 @@ Partial Public Class frmMenu
     Private Sub btnReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReceive.Click
 
         Try
-            Dim objReceipt As New frmReceive_SelectType
+            Dim objReceipt As New LP_frmReceiptMode
             objReceipt.objBusiness_User = _objBusiness_User
             ' ShowDialog blocks until the child screen closes, so the counts reloaded next reflect
             ' work done there. The child is handed this form's session.
