@@ -29,7 +29,7 @@ Namespace WebReference
             ' CodeBase is a file URI, and GetDirectoryName turns its slashes into backslashes.
             ' Replacing "file:\" leaves a plain folder path; for example "file:\Program Files\App"
             ' becomes "\Program Files\App". A path without that prefix passes through unchanged.
-            Dim curdir As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase).Replace("file:\", "")
+            Dim curdir As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase).Replace("file:\", "").Replace("file:", "")
 
 
             ' The name is matched exactly, and the file must sit beside the executable, not in the
