@@ -58,6 +58,12 @@ CREATE TABLE tb_OrderItem (OrderItem_Index INTEGER PRIMARY KEY AUTOINCREMENT, Or
 -- Status: 1 waits for picking, 2 picked, 3 loaded; HandOver_Status: 0 waits for the goods check once picked, 1 checked
 CREATE TABLE tb_Withdraw (Withdraw_Index TEXT PRIMARY KEY, Withdraw_No TEXT NOT NULL, Status INTEGER NOT NULL DEFAULT 1,
   HandOver_Status INTEGER NOT NULL DEFAULT 0);
+CREATE TABLE tb_WithdrawItem (WithdrawItem_Index INTEGER PRIMARY KEY AUTOINCREMENT, Withdraw_Index TEXT NOT NULL,
+  Sku_Index TEXT NOT NULL, ItemStatus_Index TEXT NOT NULL, Location_Index TEXT NOT NULL DEFAULT '', Qty REAL NOT NULL DEFAULT 0);
+CREATE TABLE tb_SalesOrder (SalesOrder_Index TEXT PRIMARY KEY, SalesOrder_No TEXT NOT NULL, Customer_Index TEXT NOT NULL DEFAULT '',
+  Status INTEGER NOT NULL DEFAULT 1);
+CREATE TABLE tb_SalesOrderItem (SalesOrderItem_Index INTEGER PRIMARY KEY AUTOINCREMENT, SalesOrder_Index TEXT NOT NULL,
+  Sku_Index TEXT NOT NULL, Qty REAL NOT NULL DEFAULT 0);
 -- Status: 1 open, 2 confirmed
 CREATE TABLE tb_Adjust (Adjust_Index TEXT PRIMARY KEY, Adjust_No TEXT NOT NULL, Status INTEGER NOT NULL DEFAULT 1);
 CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrder_No TEXT NOT NULL, Status INTEGER NOT NULL DEFAULT 1);
