@@ -16,9 +16,11 @@ Public MustInherit Class WmsTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+        ' Disposed here, on their own thread: Mono's finalizer of a shown form can crash the run.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Driver.Seen).ToArray()
             f.Dispose()
         Next
+        Driver.Seen.Clear()
         Server.Kill()
         Server.WaitForExit()
     End Sub
@@ -101,6 +103,7 @@ End Class
 
 Friend Class Driver
     Private Shared ReadOnly Active As New Stack(Of Driver)
+    Friend Shared ReadOnly Seen As New HashSet(Of Form)
     Private ReadOnly Handlers As Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
     Private ReadOnly Errors As New List(Of String)
@@ -133,6 +136,7 @@ Friend Class Driver
         If Active.Peek() IsNot Me Then Exit Sub
         Handled.RemoveWhere(Function(f) Not f.Visible OrElse f.IsDisposed)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            Seen.Add(f)
             If Not f.Visible OrElse Handled.Contains(f) Then Continue For
             Handled.Add(f)
             If Handlers.Count = 0 OrElse (DateTime.Now - Started).TotalSeconds > 60 Then
