@@ -203,6 +203,7 @@ Public Class LP_frmReceiptMain
             Cursor.Current = Cursors.WaitCursor
             Dim _ReceiptItem As New LP_frmReceiptItem
             _ReceiptItem.objBusiness_User = _objBusiness_User
+            _ReceiptItem.IsUseRef_PO = _PO_Index <> ""
 
 
             ' The header is inserted only once per form. Later clicks reuse the stored order

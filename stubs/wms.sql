@@ -73,6 +73,37 @@ CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrd
 -- ==== end sku ====
 
 -- ==== receipt ====
+-- Receipts are tb_Order (header) and tb_OrderItem (one line a SKU, status and lot); Total_Qty is in base units.
+ALTER TABLE tb_Order ADD COLUMN DocumentType_Index TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_Order ADD COLUMN Customer_Index TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_Order ADD COLUMN Order_Date TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_Order ADD COLUMN Ref_No1 TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_Order ADD COLUMN PO_No TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_Order ADD COLUMN Comment TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_OrderItem ADD COLUMN PLot TEXT NOT NULL DEFAULT '';
+CREATE TABLE ms_Supplier (Supplier_Index TEXT PRIMARY KEY, Supplier_Name TEXT NOT NULL);
+-- DocumentType_Index: the PO's type (process 10); Doc_Ref: the receipt type (process 1) its receipts take.
+CREATE TABLE tb_PurchaseOrder (PurchaseOrder_Index TEXT PRIMARY KEY, PurchaseOrder_No TEXT NOT NULL, PO_No_LP TEXT NOT NULL DEFAULT '',
+  DocumentType_Index TEXT NOT NULL, Doc_Ref TEXT NOT NULL, Supplier_Index TEXT NOT NULL DEFAULT '', Remark TEXT NOT NULL DEFAULT '');
+CREATE TABLE tb_PurchaseOrderItem (PurchaseOrderItem_Index TEXT PRIMARY KEY, PurchaseOrder_Index TEXT NOT NULL, Sku_Index TEXT NOT NULL,
+  Total_Qty REAL NOT NULL, Total_Received_Qty REAL NOT NULL DEFAULT 0, Ref_No1 TEXT NOT NULL DEFAULT '', Ref_No2 TEXT NOT NULL DEFAULT '',
+  WareHouse_Code TEXT NOT NULL DEFAULT '');
+-- The item statuses a receipt type allows, and its default.
+CREATE TABLE ms_DocumentType_ItemStatus (DocumentType_Index TEXT NOT NULL, ItemStatus_Index TEXT NOT NULL, IsDefault BOOLEAN NOT NULL DEFAULT 0);
+CREATE TABLE ms_QCReason (QCReason_Index TEXT PRIMARY KEY, Description TEXT NOT NULL);
+
+INSERT INTO ms_DocumentType VALUES ('RC00000001', 10, 'ใบสั่งซื้อ'), ('0010000000056', 10, 'ใบสั่งซื้อ (เลขที่ LP)'),
+  ('RC00000002', 1, 'รับสินค้าตาม PO'), ('0010000000067', 1, 'รับฝากสินค้า');
+INSERT INTO ms_DocumentType_ItemStatus VALUES ('RC00000002', '0010000000001', 1), ('RC00000002', '0010000000002', 0),
+  ('0010000000067', '0010000000001', 1), ('0010000000067', '0010000000002', 0);
+INSERT INTO ms_Config VALUES ('DEFAULT_CUSTOMER', '0010000000001');
+INSERT INTO ms_QCReason VALUES ('RC00000001', 'สินค้าชำรุด'), ('RC00000002', 'จำนวนไม่ครบ');
+INSERT INTO ms_Supplier VALUES ('RC00000001', 'บริษัท ซัพพลาย ไทย จำกัด');
+INSERT INTO tb_PurchaseOrder VALUES ('RC00000001', 'PO2601-0001', 'LP-77001', 'RC00000001', 'RC00000002', 'RC00000001', 'ส่งก่อนเที่ยง'),
+  ('RC00000002', 'PO2601-0002', 'LP-77002', '0010000000056', 'RC00000002', 'RC00000001', '');
+INSERT INTO tb_PurchaseOrderItem VALUES ('RC00000001', 'RC00000001', '0010000000001', 10, 0, 'P-1001', 'ตู้เย็น', 'WH1'),
+  ('RC00000002', 'RC00000001', '0010000000002', 5, 2, 'P-1002', 'เครื่องซักผ้า', 'WH1'),
+  ('RC00000003', 'RC00000002', '0010000000003', 20, 0, 'P-2001', 'พัดลม', 'WH2');
 
 -- ==== end receipt ====
 
