@@ -57,4 +57,55 @@ Public Class ReceiptTests
         Assert.Equal(20.0, Rows(s.grdSearchPO_NO).Rows(0)("Sum_Qty"))
         Assert.Equal(before, Putaway())
     End Sub
+
+    <Fact>
+    Public Sub DepositReceivingFromMenuListsLinesAndRaisesPutaway()
+        Dim before As Integer = Putaway()
+        Dim menu As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
+        Drive(Sub() Click(menu, "btnReceive"),
+              [On](Of LP_frmReceiptMode)(Sub(m)
+                  Drive(Sub() Click(m, "btnNonPO"),
+                        [On](Of LP_frmReceiptMain)(Sub(r)
+                            Assert.Equal("0010000000067", r.cboDoc_Type.SelectedValue)
+                            r.txtRemark.Text = "ฝากชั่วคราว"
+                            Drive(Sub() Click(r, "btnReceipt"),
+                                  [On](Of LP_frmReceiptItem)(Sub(i)
+                                      Assert.StartsWith("GR", r.txtOrder_No.Text)
+                                      i.cboItemStatus.SelectedValue = "0010000000002"
+                                      i.txtPLot.Text = "LOT-D1"
+                                      Enter(i.txtBarcode, "8850000000011")
+                                      Enter(i.txtQty, "5")
+                                      Enter(i.txtBarcode, "8850000000028")
+                                      Enter(i.txtQty, "3")
+                                      Assert.Equal("จน.รวม : 8", i.lblTotal_Qty.Text)
+                                      Assert.Equal("AB-1002", Rows(i.grdReceipt_Item).Rows(0)("SKU_ID"))
+                                      Drive(Sub() Click(i, "btnDelete"), Question("ต้องการลบข้อมูลรายการนี้", True))
+                                      Assert.Equal("จน.รวม : 5", i.lblTotal_Qty.Text)
+                                      Drive(Sub() Click(i, "btnSave"), Message("ตามเลขที่เอกสาร " & r.txtOrder_No.Text))
+                                  End Sub))
+                            Dim lines As DataTable = Rows(r.dgReceiptMain)
+                            Assert.Equal(1, lines.Rows.Count)
+                            Assert.Equal({"AB-1001", "สินค้าเสีย", "LOT-D1"}, {lines.Rows(0)("Sku_Id"), lines.Rows(0)("ItemStatus_Description"), lines.Rows(0)("PLot")})
+                            Assert.Equal("จน. สินค้ารวม : 5", r.lblTotal.Text)
+                            Click(r, "btnMenu")
+                        End Sub))
+                  m.Close()
+              End Sub))
+        Assert.Equal(before + 1, Putaway())
+    End Sub
+
+    <Fact>
+    Public Sub DepositScanOfUnknownOrRepeatedBarcode()
+        Dim r As LP_frmReceiptMain = Open(New LP_frmReceiptMain With {.objBusiness_User = Login(), .PO_Ref_DocumentType_Index = "0010000000067"})
+        Drive(Sub() Click(r, "btnReceipt"),
+              [On](Of LP_frmReceiptItem)(Sub(i)
+                  Drive(Sub() Enter(i.txtBarcode, "7770001"), Message("ไม่พบข้อมูล Barcode สินค้านี้"), [On](Of LP_frmSKU_Main)(Sub(f) f.Close()))
+                  Call New WebReference.Business_Layer().InsertBarcodeMapping(Login(), "0010000000003", "7770001")
+                  Enter(i.txtBarcode, "7770001")
+                  Assert.Equal("CD-2001", i.txtSKU_ID.Text)
+                  Enter(i.txtQty, "2")
+                  Drive(Sub() Enter(i.txtBarcode, "8850000000035"), Message("ไม่สามารถรับสินค้า ซ้ำกัน"))
+                  i.Close()
+              End Sub))
+    End Sub
 End Class
