@@ -345,7 +345,7 @@ Public Class frmAdjustDetail
                             ' txtItemStatus.Tag holds the ItemStatus_Index set by
                             ' LoadItemStatus_Adjust. Rows(0) throws when no line matches, and the
                             ' handler's Catch shows that exception.
-                            dsCurrent = objbiz.GetAdjustItemLocation_SKU_ItemStatus(_objBusiness_User, Me._Adjust_Index, txtLocation.Text, txtBarcode.Text, txtItemStatus.Tag)
+                            dsCurrent = objbiz.GetAdjustItemLocation_SKU_ItemStatus(_objBusiness_User, Me._Adjust_Index, txtLocation.Text, _StrSku_Index, txtItemStatus.Tag)
                             dtAdjustLocation = dsCurrent.Tables(0)
                             _AdjustItemLocation_Index = dtAdjustLocation.Rows(0)("AdjustItemLocation_Index")
 
@@ -375,7 +375,7 @@ Public Class frmAdjustDetail
                             intCode = 1
                         End If
 
-                        If objbiz.insert_Adjust_Quantity(_objBusiness_User, _AdjustItemLocation_Index, Me._Adjust_Index, txtAdjust_Qty.Text, txtLocation.Text, txtBarcode.Text, intCode) = True Then
+                        If objbiz.insert_Adjust_Quantity(_objBusiness_User, _AdjustItemLocation_Index, Me._Adjust_Index, txtAdjust_Qty.Text, txtLocation.Text, _StrSku_Index, intCode) = True Then
                             _MsgAlert.ShowMessage("บันทึกข้อมูลเรียบร้อย")
                             chkClearLocation = True
                             ClearText()

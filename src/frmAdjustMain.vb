@@ -132,6 +132,8 @@ Public Class frmAdjustMain
     Private Sub btnSerail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSerail.Click
         Try
             Dim dlg As New frmAdjustDetail
+            dlg.Adjust_Index = CStr(cboAdjust_No.SelectedValue)
+            dlg.objBusiness_User = _objBusiness_User
             dlg.ShowDialog()
             ' Reload so the STATE column reflects counts made in the dialog.
             Call LoadAdjust_Data(CStr(cboAdjust_No.SelectedValue))

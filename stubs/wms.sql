@@ -85,7 +85,27 @@ CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrd
 -- ==== end relocation, transfer orders ====
 
 -- ==== stock count ====
+ALTER TABLE tb_Adjust ADD COLUMN DocumentType TEXT NOT NULL DEFAULT '';
+ALTER TABLE ms_SKU ADD COLUMN Package_Id TEXT NOT NULL DEFAULT 'ชิ้น';
+CREATE TABLE IF NOT EXISTS ms_Barcode_Sharp (Barcode_Index INTEGER PRIMARY KEY AUTOINCREMENT, Description TEXT NOT NULL,
+  Start_Model INTEGER NOT NULL, End_Model INTEGER NOT NULL, Start_Serial_No INTEGER NOT NULL, End_Serial_No INTEGER NOT NULL);
+-- A count line: document x location x SKU x item status; Sku_Index NULL is a location with nothing in the system.
+-- Status: 1 not counted, 2 counted, 3 not found.
+CREATE TABLE tb_AdjustItemLocation (AdjustItemLocation_Index INTEGER PRIMARY KEY AUTOINCREMENT, Adjust_Index TEXT NOT NULL,
+  Location_Index TEXT NOT NULL, Sku_Index TEXT, ItemStatus_Index TEXT, Qty_Bal REAL NOT NULL DEFAULT 0,
+  Count_1st_Total_Qty REAL NOT NULL DEFAULT 0, Status INTEGER NOT NULL DEFAULT 1);
 
+-- AB1001S0000123 splits into model AB-1001 and serial S0000123; 8850000009998 is on the cartons of CD-2001 and CD-2002.
+INSERT INTO ms_Barcode_Sharp (Description, Start_Model, End_Model, Start_Serial_No, End_Serial_No) VALUES ('AB-1001', 1, 6, 7, 14);
+INSERT INTO ms_BarcodeMapping (Sku_Index, Barcode) VALUES ('0010000000003', '8850000009998'), ('0010000000004', '8850000009998');
+INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, Qty_Bal, Weight_Bal) VALUES
+  ('0010000000005', '0010000000003', '0010000000001', '0010000000002', 'L2602', 5, 30);
+INSERT INTO tb_Adjust (Adjust_Index, Adjust_No, DocumentType) VALUES ('AD00000001', 'ADJ-2601-001', 'ตรวจนับประจำเดือน'),
+  ('AD00000002', 'ADJ-2601-002', 'ตรวจนับประจำปี');
+INSERT INTO tb_AdjustItemLocation (Adjust_Index, Location_Index, Sku_Index, ItemStatus_Index, Qty_Bal) VALUES
+  ('AD00000001', '0010000000001', '0010000000001', '0010000000001', 8), ('AD00000001', '0010000000002', '0010000000002', '0010000000001', 10),
+  ('AD00000001', '0010000000005', '0010000000003', '0010000000001', 5), ('AD00000001', '0010000000005', '0010000000004', '0010000000001', 50),
+  ('AD00000001', '0010000000004', NULL, NULL, 0), ('AD00000002', '0010000000003', '0010000000003', '0010000000001', 30);
 -- ==== end stock count ====
 
 -- ==== picking, goods check ====

@@ -1,0 +1,124 @@
+' Stock count (menu "ตรวจนับสินค้า"): frmAdjustMain and frmAdjustDetail with the seed documents
+' ADJ-2601-001 (A-01-01 AB-1001, A-01-02 AB-1002, A-02-02 empty, B-01-01 CD-2001 and CD-2002) and ADJ-2601-002.
+Public Class AdjustTests
+    Inherits WmsTest
+
+    ' The grid's rows as "location sku state", in order.
+    Private Shared Function Rows(ByVal grid As DataGrid) As String
+        Return String.Join("; ", CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Location_Alias") &
+            If(r.Table.Columns.Contains("Sku_Id") AndAlso r("Sku_Id") <> "", " " & r("Sku_Id"), "") & " " & r("STATE")))
+    End Function
+
+    ' The stand-in's stock of an SKU at a location, read from its database file.
+    Private Shared Function Stock(ByVal location As String, ByVal sku As String) As Double
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "wms-test-" & New Uri(New WebReference.Business_Layer().Url).Port & ".db")
+        Using conn As IDbConnection = Activator.CreateInstance(Type.GetType("Mono.Data.Sqlite.SqliteConnection, Mono.Data.Sqlite, Version=4.0.0.0, Culture=neutral, PublicKeyToken=0738eb9f132ed756"), "Data Source=" & file)
+            conn.Open()
+            Dim cmd As IDbCommand = conn.CreateCommand()
+            cmd.CommandText = "SELECT TOTAL(Qty_Bal) FROM tb_LocationBalance b JOIN ms_Location l ON l.Location_Index = b.Location_Index " &
+                              "JOIN ms_SKU s ON s.Sku_Index = b.Sku_Index WHERE l.Location_Alias = ? AND s.Sku_Id = ?"
+            For Each v As String In {location, sku}
+                Dim p As IDbDataParameter = cmd.CreateParameter()
+                p.Value = v
+                cmd.Parameters.Add(p)
+            Next
+            Return CDbl(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    ' Location, optional barcode and quantity, saved with Enter.
+    Private Shared Sub Count(ByVal d As frmAdjustDetail, ByVal location As String, ByVal barcode As String, ByVal qty As String)
+        Drive(Sub()
+                  Enter(d.txtLocation, location)
+                  If barcode <> "" Then Enter(d.txtBarcode, barcode)
+                  Enter(d.txtAdjust_Qty, qty)
+              End Sub, Message("บันทึกข้อมูลเรียบร้อย"))
+    End Sub
+
+    ' The counting screen of the first document, opened from frmAdjustMain.
+    Private Shared Sub OnDetail(ByVal act As Action(Of frmAdjustDetail))
+        Dim m As frmAdjustMain = Open(New frmAdjustMain With {.objBusiness_User = Login()})
+        Drive(Sub() Click(m, "btnSerail"), [On](Of frmAdjustDetail)(Sub(d)
+                                                                        act(d)
+                                                                        d.Close()
+                                                                    End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub CountsDocumentAndConfirmMakesCountsTheStock()
+        Dim menu As LP_frmMenu = Open(New LP_frmMenu With {.objBusiness_User = Login()})
+        Assert.Equal("ตรวจนับสินค้า[2]", menu.btnAdjust.Text)
+        Drive(Sub() Click(menu, "btnAdjust"), [On](Of frmAdjustMain)(
+            Sub(m)
+                Assert.Equal("ADJ-2601-001", m.cboAdjust_No.Text)
+                Assert.Equal("ตรวจนับประจำเดือน", m.txtDocumentType.Text)
+                Assert.Equal("A-01-01 ยังไม่นับ; A-01-02 ยังไม่นับ; A-02-02 ยังไม่นับ; B-01-01 ยังไม่นับ", Rows(m.dgAdjust_Detail))
+                Drive(Sub() Click(m, "btnEdit"), Message("มีรายการที่ยังไม่ได้ตรวจนับไม่สามารถยืนยันรายการได้"))
+                Drive(Sub() Click(m, "btnSerail"), [On](Of frmAdjustDetail)(
+                    Sub(d)
+                        Enter(d.txtLocation, "A-01-01")
+                        Enter(d.txtBarcode, "AB1001S0000123")
+                        Assert.Equal({"AB-1001", "AB-1001", "ตู้เย็น 2 ประตู", "GOOD", "ชิ้น"}, {d.txtBarcode.Text, d.txtModel.Text, d.txtSku_Name.Text, d.txtItemStatus.Text, d.txtAdjust_Unit.Text})
+                        Drive(Sub() Enter(d.txtAdjust_Qty, "7"), Message("บันทึกข้อมูลเรียบร้อย"))
+                        Count(d, "A-01-02", "8850000000028", "12")
+                        Count(d, "B-01-01", "", "0")
+                        Count(d, "A-02-02", "", "0")
+                        Assert.Equal("A-01-01 AB-1001 นับแล้ว; A-01-02 AB-1002 นับแล้ว; A-02-02 นับแล้ว; B-01-01 CD-2001 นับแล้ว; B-01-01 CD-2002 นับแล้ว", Rows(d.dgAdjust_Detail))
+                        d.Close()
+                    End Sub))
+                Assert.Equal("A-01-01 นับแล้ว; A-01-02 นับแล้ว; A-02-02 นับแล้ว; B-01-01 นับแล้ว", Rows(m.dgAdjust_Detail))
+                Drive(Sub() Click(m, "btnEdit"), Message("ยืนยันเรียบร้อยแล้ว"))
+                Assert.Equal("ADJ-2601-002", m.cboAdjust_No.Text)
+                Assert.Equal(1, CType(m.cboAdjust_No.DataSource, DataTable).Rows.Count)
+                m.Close()
+            End Sub))
+        Assert.Equal("ตรวจนับสินค้า[1]", menu.btnAdjust.Text)
+        Assert.Equal({7.0, 12, 0, 0}, {Stock("A-01-01", "AB-1001"), Stock("A-01-02", "AB-1002"), Stock("B-01-01", "CD-2001"), Stock("B-01-01", "CD-2002")})
+    End Sub
+
+    <Fact>
+    Public Sub SharedBarcodeCountsTheSkuChosenInThePicker()
+        OnDetail(Sub(d)
+                     Enter(d.txtLocation, "B-01-01")
+                     Drive(Sub() Enter(d.txtBarcode, "8850000009998"), [On](Of LP_frmPickingItem_Select)(
+                         Sub(p)
+                             Assert.Equal({"CD-2001", "CD-2002"}, CType(p.grdWithdrawGroup.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Sku_Id").ToString))
+                             p.grdWithdrawGroup.CurrentRowIndex = 1
+                             Click(p, "btnConfirm")
+                         End Sub))
+                     Assert.Equal("CD-2002", d.txtModel.Text)
+                     Drive(Sub() Enter(d.txtAdjust_Qty, "45"), Message("บันทึกข้อมูลเรียบร้อย"))
+                     Assert.EndsWith("B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 นับแล้ว", Rows(d.dgAdjust_Detail))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddsSkuNotOnDocumentAndMarksLineNotFound()
+        OnDetail(Sub(d)
+                     For Each loc As String In {"A-01-01", "A-02-02"}
+                         Enter(d.txtLocation, loc)
+                         Drive(Sub() Enter(d.txtBarcode, "8850000000059"), Question("ต้องการเพิ่ม Model : 8850000000059", True))
+                         Assert.Equal({"EF-3001", "ไมโครเวฟ", "ชิ้น"}, {d.txtModel.Text, d.txtSku_Name.Text, d.txtAdjust_Unit.Text})
+                         Drive(Sub() Enter(d.txtAdjust_Qty, "3"), Message("บันทึกข้อมูลเรียบร้อย"))
+                     Next
+                     d.TabControl1.SelectedTab = d.TabPage2
+                     Application.DoEvents()
+                     d.dgAdjust_Detail.CurrentRowIndex = 2
+                     Drive(Sub() Click(d, "btnNoList"), Message("ยืนยันไม่พบรายการ"))
+                     Assert.Equal("A-01-01 AB-1001 ยังไม่นับ; A-01-01 EF-3001 นับแล้ว; A-01-02 AB-1002 ไม่พบสินค้า; A-02-02 EF-3001 นับแล้ว; " &
+                                  "B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 ยังไม่นับ", Rows(d.dgAdjust_Detail))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesUnknownLocationBarcodeAndStockOnEmptyCount()
+        OnDetail(Sub(d)
+                     Drive(Sub() Enter(d.txtLocation, "B-02-01"), Message("ไม่มีตำแหน่ง : B-02-01"))
+                     Assert.Equal("", d.txtLocation.Text)
+                     Enter(d.txtLocation, "A-01-01")
+                     Drive(Sub() Enter(d.txtBarcode, "0000000000000"), Message("ไม่พบบาร์โค้ดในระบบ"))
+                     Drive(Sub() Enter(d.txtAdjust_Qty, "5"), Message("เป็น 0 ถ้าตำแหน่งไม่มีสินค้า"))
+                     Assert.Contains("A-01-01 AB-1001 ยังไม่นับ", Rows(d.dgAdjust_Detail))
+                 End Sub)
+    End Sub
+End Class
