@@ -89,6 +89,31 @@ CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrd
 -- ==== end stock count ====
 
 -- ==== picking, goods check ====
+-- A withdraw line is picked when Picked_Qty reaches Qty, checked (goods check) when Checked_Qty does;
+-- SalesOrder_Index names the DO/SO the line serves.
+ALTER TABLE tb_WithdrawItem ADD COLUMN SalesOrder_Index TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_WithdrawItem ADD COLUMN Picked_Qty REAL NOT NULL DEFAULT 0;
+ALTER TABLE tb_WithdrawItem ADD COLUMN Checked_Qty REAL NOT NULL DEFAULT 0;
+ALTER TABLE tb_Withdraw ADD COLUMN Picking_Start TEXT;
+ALTER TABLE tb_SalesOrder ADD COLUMN SubRoute_No TEXT NOT NULL DEFAULT '';
+
+INSERT INTO ms_SKU (Sku_Index, Sku_Id, Str1, Qty_Per_Pallet, Unit_Width, Unit_Length, Unit_Height, Volume, Weight) VALUES
+  ('PK00000001', 'PK-4001', 'กาต้มน้ำไฟฟ้า', 48, 20, 20, 25, 0.01, 2);
+INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, Qty_Bal, Weight_Bal) VALUES
+  ('0010000000004', 'PK00000001', '0010000000001', '0010000000001', 'L2603', 20, 40);
+INSERT INTO tb_SalesOrder (SalesOrder_Index, SalesOrder_No, Customer_Index, SubRoute_No) VALUES
+  ('PK00000001', 'SO-PK-001', '0010000000001', 'R01-1'), ('PK00000002', 'SO-PK-002', '0010000000002', 'R02-1');
+INSERT INTO tb_Withdraw (Withdraw_Index, Withdraw_No, Status, HandOver_Status) VALUES
+  ('PK00000001', 'WD-PK-001', 1, 0), ('PK00000002', 'WD-PK-002', 1, 0), ('PK00000003', 'WD-PK-003', 1, 0),
+  ('PK00000004', 'WD-PK-004', 2, 0);
+INSERT INTO tb_WithdrawItem (Withdraw_Index, Sku_Index, ItemStatus_Index, Location_Index, Qty, SalesOrder_Index, Picked_Qty) VALUES
+  ('PK00000001', '0010000000001', '0010000000001', '0010000000001', 2, 'PK00000001', 0),
+  ('PK00000001', '0010000000003', '0010000000001', '0010000000003', 5, 'PK00000001', 0),
+  ('PK00000002', '0010000000002', '0010000000001', '0010000000002', 3, 'PK00000002', 0),
+  ('PK00000002', '0010000000004', '0010000000001', '0010000000005', 4, 'PK00000002', 0),
+  ('PK00000003', 'PK00000001', '0010000000001', '0010000000004', 6, 'PK00000001', 0),
+  ('PK00000004', '0010000000001', '0010000000001', '0010000000001', 1, 'PK00000002', 1),
+  ('PK00000004', '0010000000004', '0010000000001', '0010000000005', 3, 'PK00000002', 3);
 
 -- ==== end picking, goods check ====
 
