@@ -77,21 +77,27 @@ Public Class PickingTests
         Assert.Equal(25.0, Stock("A-02-01", "CD-2001"))
     End Sub
 
+    ' With USE_MOBILE_PICKING_TEST 0 (the seed), LP_frmMenu's picking button opens frmPickingMain too.
     <Fact>
     Public Sub WrongLocationQuantityOrBarcodeIsRefused()
-        Dim m As frmPickingMain = Open(New frmPickingMain With {.objBusiness_User = Login()})
-        Choose(m, "WD-PK-001")
-        Drive(Sub() Click(m, "btnPick"),
-              [On](Of LP_frmPickingItem_Non_SN)(
-                Sub(p)
-                    Drive(Sub() Enter(p.txtBarcode, "0000000000000"), Message("ไม่พบข้อมูลสินค้านี้"))
-                    Drive(Sub() Enter(p.txtBarcode, "8850000000011"))
-                    Drive(Sub() Enter(p.txtLocation, "A-01-02"), Message("ตำแหน่งไม่ตรงกับระบบ"))
-                    p.txtQty.Text = "1"
-                    Drive(Sub() Enter(p.txtLocation, "A-01-01"), Message("กรุณาระบุจำนวนที่เบิกให้เท่ากับ จำนวนที่คาดว่าจะเบิก"))
-                    p.Close()
+        Dim menu As LP_frmMenu = Open(New LP_frmMenu With {.objBusiness_User = Login()})
+        Drive(Sub() Click(menu, "btnPicking"),
+              [On](Of frmPickingMain)(
+                Sub(m)
+                    Choose(m, "WD-PK-001")
+                    Drive(Sub() Click(m, "btnPick"),
+                          [On](Of LP_frmPickingItem_Non_SN)(
+                            Sub(p)
+                                Drive(Sub() Enter(p.txtBarcode, "0000000000000"), Message("ไม่พบข้อมูลสินค้านี้"))
+                                Drive(Sub() Enter(p.txtBarcode, "8850000000011"))
+                                Drive(Sub() Enter(p.txtLocation, "A-01-02"), Message("ตำแหน่งไม่ตรงกับระบบ"))
+                                p.txtQty.Text = "1"
+                                Drive(Sub() Enter(p.txtLocation, "A-01-01"), Message("กรุณาระบุจำนวนที่เบิกให้เท่ากับ จำนวนที่คาดว่าจะเบิก"))
+                                p.Close()
+                            End Sub))
+                    Assert.Contains("WD-PK-001", Listed(m))
+                    m.Close()
                 End Sub))
-        Assert.Contains("WD-PK-001", Listed(m))
         Assert.Equal(8.0, Stock("A-01-01", "AB-1001"))
     End Sub
 
