@@ -84,13 +84,14 @@ ALTER TABLE tb_Order ADD COLUMN DocumentType_Index TEXT NOT NULL DEFAULT '';
 INSERT INTO tb_Order (Order_Index, Order_No, Ref_No1, Customer_Index) VALUES
   ('PA00000001', 'RC-PA-0001', 'PO-PA-01', '0010000000001'), ('PA00000002', 'RC-PA-0002', 'PO-PA-02', '0010000000002');
 INSERT INTO tb_OrderItem (Order_Index, Sku_Index, ItemStatus_Index, Total_Qty, Putaway_Qty) VALUES
-  ('PA00000001', '0010000000001', '0010000000001', 20, 0), ('PA00000001', '0010000000003', '0010000000001', 40, 30),
+  ('PA00000001', '0010000000001', '0010000000001', 20, 10),
   ('PA00000002', '0010000000002', '0010000000001', 12, 0), ('PA00000002', '0010000000005', '0010000000001', 30, 0);
 -- one carton barcode printed on two SKUs
 INSERT INTO ms_BarcodeMapping (Sku_Index, Barcode) VALUES ('0010000000002', '8859999000001'), ('0010000000005', '8859999000001');
--- a pallet with its tag GUID
+-- a pallet with its tag GUID, and loose stock of the same SKU
 INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, ERP_Location, Barcode_Ixlanor_Guid, Qty_Bal, ReserveQty, Weight_Bal)
-  VALUES ('0010000000006', '0010000000005', '0010000000001', '0010000000001', 'L2603', 'SO-PA-01', 'PA-TAG-0001', 30, 5, 360);
+  VALUES ('0010000000006', '0010000000005', '0010000000001', '0010000000001', 'L2603', 'SO-PA-01', 'PA-TAG-0001', 30, 5, 360),
+         ('0010000000007', '0010000000005', '0010000000002', '0010000000001', 'L2601', '', '', 12, 0, 144);
 
 -- ==== end putaway, stock check ====
 
