@@ -108,10 +108,7 @@ INSERT INTO tb_PurchaseOrderItem VALUES ('RC00000001', 'RC00000001', '0010000000
 -- ==== end receipt ====
 
 -- ==== putaway, stock check ====
--- Receipt header: its reference, owner and document type (the owner is that of the stock put away).
-ALTER TABLE tb_Order ADD COLUMN Ref_No1 TEXT NOT NULL DEFAULT '';
-ALTER TABLE tb_Order ADD COLUMN Customer_Index TEXT NOT NULL DEFAULT '';
-ALTER TABLE tb_Order ADD COLUMN DocumentType_Index TEXT NOT NULL DEFAULT '';
+-- Receipts waiting for putaway (their header columns come with the receipt section; the owner is that of the stock put away).
 INSERT INTO tb_Order (Order_Index, Order_No, Ref_No1, Customer_Index) VALUES
   ('PA00000001', 'RC-PA-0001', 'PO-PA-01', '0010000000001'), ('PA00000002', 'RC-PA-0002', 'PO-PA-02', '0010000000002');
 INSERT INTO tb_OrderItem (Order_Index, Sku_Index, ItemStatus_Index, Total_Qty, Putaway_Qty) VALUES
