@@ -69,7 +69,13 @@ CREATE TABLE tb_Adjust (Adjust_Index TEXT PRIMARY KEY, Adjust_No TEXT NOT NULL, 
 CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrder_No TEXT NOT NULL, Status INTEGER NOT NULL DEFAULT 1);
 
 -- ==== sku ====
-
+ALTER TABLE ms_SKU ADD COLUMN IsControlAsset BOOLEAN NOT NULL DEFAULT 0;
+ALTER TABLE ms_SKU ADD COLUMN IsControlPack BOOLEAN NOT NULL DEFAULT 0;
+INSERT INTO ms_BarcodeMapping (Sku_Index, Barcode) VALUES ('0010000000001', 'SK00000001'), ('0010000000001', 'SK00000002');
+INSERT INTO ms_Location VALUES ('SK00000001', 'SK-01-01', 1000, 100);
+INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, Qty_Bal, ReserveQty, Weight_Bal) VALUES
+  ('SK00000001', '0010000000004', '0010000000001', '0010000000002', 'L2602', 20, 0, 60),
+  ('SK00000001', '0010000000005', '0010000000001', '0010000000001', 'L2601', 10, 4, 120);
 -- ==== end sku ====
 
 -- ==== receipt ====
