@@ -19,7 +19,7 @@ Public Class StockCheckTests
                     Assert.Equal("30", f.txtQty.Text)
                     Enter(f.txtSKU_ID, Tag)
                     Assert.Equal("EF-3001", f.txtSKU_ID.Text)
-                    Assert.Equal({"B-01-02 EF-3001 30", "B-02-01 EF-3001 12"}, Rows(f.grdSku_Data))
+                    Assert.Equal({"B-01-02 EF-3001 30", "B-02-01 EF-3001 12", "SK-01-01 EF-3001 10"}, Rows(f.grdSku_Data))
                     Enter(f.txtLocation, "A-02-01")
                     Assert.Equal({"A-02-01 CD-2001 30"}, Rows(f.grdSKU_In_Location))
                     f.Close()
@@ -32,7 +32,7 @@ Public Class StockCheckTests
     <Fact>
     Public Sub NotFound()
         Dim f As frmCheckStock = Open(New frmCheckStock With {.objBusiness_User = Login()})
-        Drive(Sub() Enter(f.txtLocation, "A-02-02"), Message("ไม่พบข้อมูล"))
+        Drive(Sub() Enter(f.txtLocation, "RCV-01"), Message("ไม่พบข้อมูล"))
         Drive(Sub() Enter(f.txtBarcode, "8850000000059"), Message("บาร์โค้ดสินค้าไม่ถูกต้อง"))
         Drive(Sub() Enter(f.txtBarcode, Tag.Replace("PA-TAG-0001", "PA-TAG-9999")))
         Assert.Null(f.grdSku_Data.DataSource)
