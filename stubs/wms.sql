@@ -81,7 +81,20 @@ CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrd
 -- ==== end putaway, stock check ====
 
 -- ==== relocation, transfer orders ====
+INSERT INTO ms_DocumentType VALUES ('RL00000001', 5, 'ย้ายสินค้าภายในคลัง');
+-- a pallet with an SO, tag RL00000001: 1|1|0|SO-RL01|L2603|R1|R2|0010000000005|0010000000005|20|20|240|01/03/2026|01/03/2028|RL00000001
+INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, ERP_Location, Barcode_Ixlanor_Guid, Qty_Bal, Weight_Bal)
+  VALUES ('0010000000006', '0010000000005', '0010000000001', '0010000000001', 'L2603', 'SO-RL01', 'RL00000001', 20, 240);
 
+-- transfer orders (tb_TransferOrder Status 1 open, 2 confirmed); their lines, Status 1 to move, 2 moved
+CREATE TABLE tb_TransferOrderItem (TransferStatusLocation_Index TEXT PRIMARY KEY, TransferOrder_Index TEXT NOT NULL, Sku_Index TEXT NOT NULL,
+  ItemStatus_Index TEXT NOT NULL, Customer_Index TEXT NOT NULL DEFAULT '', PLot TEXT NOT NULL DEFAULT '', Qty REAL NOT NULL,
+  Location_Index TEXT NOT NULL, New_Location_Index TEXT NOT NULL, Status INTEGER NOT NULL DEFAULT 1);
+INSERT INTO tb_TransferOrder VALUES ('RL00000001', 'TO-RL-0001', 1), ('RL00000002', 'TO-RL-0002', 1);
+INSERT INTO tb_TransferOrderItem (TransferStatusLocation_Index, TransferOrder_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, Qty, Location_Index, New_Location_Index) VALUES
+  ('RL00000001', 'RL00000001', '0010000000001', '0010000000001', '0010000000001', 'L2601', 3, '0010000000001', '0010000000004'),
+  ('RL00000002', 'RL00000001', '0010000000003', '0010000000001', '0010000000002', 'L2602', 10, '0010000000003', '0010000000004'),
+  ('RL00000003', 'RL00000002', '0010000000002', '0010000000001', '0010000000001', 'L2601', 5, '0010000000002', '0010000000006');
 -- ==== end relocation, transfer orders ====
 
 -- ==== stock count ====
