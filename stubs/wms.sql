@@ -133,7 +133,7 @@ INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Cus
 INSERT INTO ms_DocumentType VALUES ('RL00000001', 5, 'ย้ายสินค้าภายในคลัง');
 -- a pallet with an SO, tag RL00000001: 1|1|0|SO-RL01|L2603|R1|R2|0010000000005|0010000000005|20|20|240|01/03/2026|01/03/2028|RL00000001
 INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, ERP_Location, Barcode_Ixlanor_Guid, Qty_Bal, Weight_Bal)
-  VALUES ('0010000000006', '0010000000005', '0010000000001', '0010000000001', 'L2603', 'SO-RL01', 'RL00000001', 20, 240);
+  VALUES ('0010000000002', '0010000000005', '0010000000001', '0010000000001', 'L2603', 'SO-RL01', 'RL00000001', 20, 240);
 
 -- transfer orders (tb_TransferOrder Status 1 open, 2 confirmed); their lines, Status 1 to move, 2 moved
 CREATE TABLE tb_TransferOrderItem (TransferStatusLocation_Index TEXT PRIMARY KEY, TransferOrder_Index TEXT NOT NULL, Sku_Index TEXT NOT NULL,

@@ -1,7 +1,7 @@
 Public Class RelocateTests
     Inherits WmsTest
 
-    ' The seeded pallet of 20 EF-3001 (lot L2603, SO-RL01) in B-01-02.
+    ' The seeded pallet of 20 EF-3001 (lot L2603, SO-RL01) in A-01-02.
     Const Tag As String = "1|1|0|SO-RL01|L2603|R1|R2|0010000000005|0010000000005|20|20|240|01/03/2026|01/03/2028|RL00000001"
 
     ' Scans a location as the old one and a tag, as the user does on frmRelocateItem.
@@ -31,14 +31,14 @@ Public Class RelocateTests
         Dim menu As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
         Drive(Sub() Click(menu, "btnRelocate"),
               [On](Of frmRelocateItem)(Sub(f)
-                                           Scan(f, "B-01-02", Tag)
+                                           Scan(f, "A-01-02", Tag)
                                            Assert.Equal({"EF-3001", "ไมโครเวฟ", "L2603", "สินค้าดี", "20"},
                                                         {f.txtSku_ID.Text, f.txtSKU_Name.Text, f.txtPLot.Text, f.cboOldItemStatus.Text, f.txtOldQty.Text})
-                                           Drive(Sub() Click(f, "btnFindLocation"), Message("ตำแหน่ง : A-02-02 ยังว่างอยู่"))
-                                           MoveTo(f, "5", "A-02-02", Question("ยืนยันการโอน/ย้ายสินค้า", True), Message("บันทึกข้อมูลการโอนย้ายสินค้าเรียบร้อย"))
-                                           Scan(f, "B-01-02", Tag)
+                                           Drive(Sub() Click(f, "btnFindLocation"), Message("ตำแหน่ง : RCV-01 ยังว่างอยู่"))
+                                           MoveTo(f, "5", "RCV-01", Question("ยืนยันการโอน/ย้ายสินค้า", True), Message("บันทึกข้อมูลการโอนย้ายสินค้าเรียบร้อย"))
+                                           Scan(f, "A-01-02", Tag)
                                            Assert.Equal("15", f.txtOldQty.Text)
-                                           Scan(f, "A-02-02", Tag)
+                                           Scan(f, "RCV-01", Tag)
                                            Assert.Equal("5", f.txtOldQty.Text)
                                            Done(f)
                                        End Sub))
@@ -53,13 +53,13 @@ Public Class RelocateTests
         Dim f As frmRelocateItem = Open(New frmRelocateItem With {.objBusiness_User = Login()})
         Drive(Sub() Enter(f.txtOldLocation, "Z-99"), Message("ไม่พบตำแหน่ง : Z-99"))
         Scan(f, "A-01-01", Tag, Message("ไม่พบสินค้าในตำแหน่งนี้"))
-        Scan(f, "B-01-02", Tag.Replace("SO-RL01", "SO-XX"), Message("SO ไม่ตรงกับ Barcode"))
-        Scan(f, "B-01-02", Tag)
+        Scan(f, "A-01-02", Tag.Replace("SO-RL01", "SO-XX"), Message("SO ไม่ตรงกับ Barcode"))
+        Scan(f, "A-01-02", Tag)
         MoveTo(f, "25", "A-02-02", Message("จำนวนสินค้าที่จะย้ายต้องน้อยกว่าจำนวนสินค้าที่มีอยู่"))
         MoveTo(f, "5", "Z-99", Message("ไม่พบตำแหน่ง : Z-99"))
         MoveTo(f, "20", "B-02-01", Message("B-02-01: น้ำหนักเกิน"))
         MoveTo(f, "5", "B-01-01", Message("ตำแหน่งนี้ไม่สามารถจัดเก็บได้"))
-        Scan(f, "B-01-02", Tag)
+        Scan(f, "A-01-02", Tag)
         Assert.Equal("20", f.txtOldQty.Text)
         Done(f)
     End Sub

@@ -19,7 +19,7 @@ Public Class StockCheckTests
                     Assert.Equal("30", f.txtQty.Text)
                     Enter(f.txtSKU_ID, Tag)
                     Assert.Equal("EF-3001", f.txtSKU_ID.Text)
-                    Assert.Equal({"B-01-02 EF-3001 30", "B-02-01 EF-3001 12", "SK-01-01 EF-3001 10"}, Rows(f.grdSku_Data))
+                    Assert.Equal({"A-01-02 EF-3001 20", "B-01-02 EF-3001 30", "B-02-01 EF-3001 12", "SK-01-01 EF-3001 10"}, Rows(f.grdSku_Data))
                     Enter(f.txtLocation, "A-02-01")
                     Assert.Equal({"A-02-01 CD-2001 30"}, Rows(f.grdSKU_In_Location))
                     f.Close()
