@@ -16,8 +16,12 @@ Public MustInherit Class WmsTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Disposed here, on their own thread: Mono's finalizer of a shown form can crash the run.
+        ' Disposed here, on their own thread, with the message screens they keep: Mono's finalizer
+        ' of a shown form can crash the run or hang its end.
         For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Driver.Seen).ToArray()
+            For Each field As FieldInfo In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                If GetType(Form).IsAssignableFrom(field.FieldType) Then DirectCast(field.GetValue(f), Form)?.Dispose()
+            Next
             f.Dispose()
         Next
         Driver.Seen.Clear()

@@ -16,16 +16,6 @@ Public Class RelocateTests
         Drive(Sub() Enter(f.txtNewLocation, location), handlers)
     End Sub
 
-    ' Closes a screen and disposes it with the message screens it keeps, while the display is there
-    ' (left to the finalizer at exit, an owned form can hang Mono's shutdown).
-    Private Shared Sub Done(ByVal f As Form)
-        f.Close()
-        For Each field As Reflection.FieldInfo In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If GetType(Form).IsAssignableFrom(field.FieldType) Then DirectCast(field.GetValue(f), Form).Dispose()
-        Next
-        f.Dispose()
-    End Sub
-
     <Fact>
     Public Sub MovePalletFromMenuLowersOldAndRaisesNewLocation()
         Dim menu As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
@@ -40,11 +30,11 @@ Public Class RelocateTests
                                            Assert.Equal("15", f.txtOldQty.Text)
                                            Scan(f, "RCV-01", Tag)
                                            Assert.Equal("5", f.txtOldQty.Text)
-                                           Done(f)
+                                           f.Close()
                                        End Sub))
         menu.Close()
         Dim lpMenu As LP_frmMenu = Open(New LP_frmMenu With {.objBusiness_User = Login()})
-        Drive(Sub() Click(lpMenu, "btnRelocate"), [On](Of frmRelocateItem)(AddressOf Done))
+        Drive(Sub() Click(lpMenu, "btnRelocate"), [On](Of frmRelocateItem)(Sub(f) f.Close()))
         lpMenu.Close()
     End Sub
 
@@ -61,7 +51,7 @@ Public Class RelocateTests
         MoveTo(f, "5", "B-01-01", Message("ตำแหน่งนี้ไม่สามารถจัดเก็บได้"))
         Scan(f, "A-01-02", Tag)
         Assert.Equal("20", f.txtOldQty.Text)
-        Done(f)
+        f.Close()
     End Sub
 
     Private Shared Function Stock(ByVal skuIndex As String, ByVal location As String) As Double
@@ -85,7 +75,7 @@ Public Class RelocateTests
                                                 Drive(Sub() Click(f, "btnConfirm"), Question("TO-RL-0001", True), Message("ยืนยันเรียบร้อยแล้ว"))
                                                 Assert.Equal("TO-RL-0002", f.cboTransfer.Text)
                                                 Assert.Equal(1, DirectCast(f.cboTransfer.DataSource, DataTable).Rows.Count)
-                                                Done(f)
+                                                f.Close()
                                             End Sub))
         Assert.EndsWith("[1]", menu.btnTransferOrder.Text)
         Assert.Equal({5.0, 3.0, 20.0, 10.0}, {Stock("0010000000001", "A-01-01"), Stock("0010000000001", "A-02-02"), Stock("0010000000003", "A-02-01"), Stock("0010000000003", "A-02-02")})
