@@ -9,23 +9,6 @@ Public Class AdjustTests
             If(r.Table.Columns.Contains("Sku_Id") AndAlso r("Sku_Id") <> "", " " & r("Sku_Id"), "") & " " & r("STATE")))
     End Function
 
-    ' The stand-in's stock of an SKU at a location, read from its database file.
-    Private Shared Function Stock(ByVal location As String, ByVal sku As String) As Double
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "wms-test-" & New Uri(New WebReference.Business_Layer().Url).Port & ".db")
-        Using conn As IDbConnection = Activator.CreateInstance(Type.GetType("Mono.Data.Sqlite.SqliteConnection, Mono.Data.Sqlite, Version=4.0.0.0, Culture=neutral, PublicKeyToken=0738eb9f132ed756"), "Data Source=" & file)
-            conn.Open()
-            Dim cmd As IDbCommand = conn.CreateCommand()
-            cmd.CommandText = "SELECT TOTAL(Qty_Bal) FROM tb_LocationBalance b JOIN ms_Location l ON l.Location_Index = b.Location_Index " &
-                              "JOIN ms_SKU s ON s.Sku_Index = b.Sku_Index WHERE l.Location_Alias = ? AND s.Sku_Id = ?"
-            For Each v As String In {location, sku}
-                Dim p As IDbDataParameter = cmd.CreateParameter()
-                p.Value = v
-                cmd.Parameters.Add(p)
-            Next
-            Return CDbl(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     ' Location, optional barcode and quantity, saved with Enter.
     Private Shared Sub Count(ByVal d As frmAdjustDetail, ByVal location As String, ByVal barcode As String, ByVal qty As String)
         Drive(Sub()

@@ -37,6 +37,12 @@ Public MustInherit Class WmsTest
             .Status_id = row("status_id"), .Department_Index = row("Department_Index"), .Host_Name = "test"}
     End Function
 
+    ' The stock of an SKU at a location, as frmCheckStock's location tab lists it.
+    Protected Shared Function Stock(ByVal location As String, ByVal sku As String) As Double
+        Return New WebReference.Business_Layer().CheckStock_By_Location_SKU(Login(), location).Tables(0).Rows.Cast(Of DataRow) _
+            .Where(Function(r) r("SKU_ID") = sku).Sum(Function(r) CDbl(r("Qty_Bal")))
+    End Function
+
     ' A form shown as its caller shows it, without blocking the test.
     Protected Shared Function Open(Of T As Form)(ByVal f As T) As T
         f.Show()

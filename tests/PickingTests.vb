@@ -7,7 +7,7 @@ Public Class PickingTests
         Return New WebReference.Business_Layer().GetPendingJob_Sharp(Login())
     End Function
 
-    ' The stand-in's database, for what no picking screen shows (stock at a location, the config switch).
+    ' The stand-in's database, for what no screen sets (the picking config switch).
     Friend Shared Function Sql(ByVal text As String) As Object
         Dim port As Integer = New Uri(IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConfigWebService.txt"))(0).Trim()).Port
         Using c As IDbConnection = Activator.CreateInstance(Type.GetType("Mono.Data.Sqlite.SqliteConnection, Mono.Data.Sqlite, Version=4.0.0.0, " &
@@ -17,11 +17,6 @@ Public Class PickingTests
             cmd.CommandText = text
             Return cmd.ExecuteScalar()
         End Using
-    End Function
-
-    Private Shared Function Stock(ByVal location As String, ByVal sku As String) As Double
-        Return CDbl(Sql("SELECT TOTAL(b.Qty_Bal) FROM tb_LocationBalance b JOIN ms_Location l ON l.Location_Index = b.Location_Index " &
-                        "JOIN ms_SKU s ON s.Sku_Index = b.Sku_Index WHERE l.Location_Alias = '" & location & "' AND s.Sku_Id = '" & sku & "'"))
     End Function
 
     Private Shared Function Listed(ByVal m As frmPickingMain) As String()

@@ -54,10 +54,6 @@ Public Class RelocateTests
         f.Close()
     End Sub
 
-    Private Shared Function Stock(ByVal skuIndex As String, ByVal location As String) As Double
-        Return New WebReference.Business_Layer().GetItemStatusBySKU_Location(Login(), skuIndex, location, "", "").Tables(0).Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r("Qty")))
-    End Function
-
     <Fact>
     Public Sub TransferOrderLinesMovedThenOrderConfirmed()
         Dim menu As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
@@ -78,6 +74,6 @@ Public Class RelocateTests
                                                 f.Close()
                                             End Sub))
         Assert.EndsWith("[1]", menu.btnTransferOrder.Text)
-        Assert.Equal({5.0, 3.0, 20.0, 10.0}, {Stock("0010000000001", "A-01-01"), Stock("0010000000001", "A-02-02"), Stock("0010000000003", "A-02-01"), Stock("0010000000003", "A-02-02")})
+        Assert.Equal({5.0, 3.0, 20.0, 10.0}, {Stock("A-01-01", "AB-1001"), Stock("A-02-02", "AB-1001"), Stock("A-02-01", "CD-2001"), Stock("A-02-02", "CD-2001")})
     End Sub
 End Class
