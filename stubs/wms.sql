@@ -93,5 +93,63 @@ CREATE TABLE tb_TransferOrder (TransferOrder_Index TEXT PRIMARY KEY, TransferOrd
 -- ==== end picking, goods check ====
 
 -- ==== loading, cross-dock ====
+-- The DO/SO a withdrawal was picked for, and the lot and customer SO ref (ERP_Location) of each picked line.
+ALTER TABLE tb_Withdraw ADD COLUMN SalesOrder_Index TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_WithdrawItem ADD COLUMN PLot TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_WithdrawItem ADD COLUMN ERP_Location TEXT NOT NULL DEFAULT '';
+-- Str2: the customer's SO ref printed on cross-dock TAGs; Vehicle_No: the plate that loads the order.
+ALTER TABLE tb_SalesOrder ADD COLUMN Str2 TEXT NOT NULL DEFAULT '';
+ALTER TABLE tb_SalesOrder ADD COLUMN Vehicle_No TEXT NOT NULL DEFAULT '';
+-- The sku section's two columns (written by the shared UpdateSKU): drop these two lines once it is merged.
+-- IsControlAsset: 1 loaded by serial number, 0 by quantity, -1 not yet set up.
+ALTER TABLE ms_SKU ADD COLUMN IsControlAsset BOOLEAN NOT NULL DEFAULT 0;
+ALTER TABLE ms_SKU ADD COLUMN IsControlPack BOOLEAN NOT NULL DEFAULT 0;
+CREATE TABLE ms_Employee (Employee_Index TEXT PRIMARY KEY, Employee_name TEXT NOT NULL);
+CREATE TABLE ms_Vehicle (Vehicle_Id TEXT PRIMARY KEY, Employee_Index TEXT NOT NULL);
+-- Cartons loaded onto a withdrawal by TAG (Barcode = the whole TAG, GUID = its carton id).
+CREATE TABLE tb_Loading (Loading_Index INTEGER PRIMARY KEY AUTOINCREMENT, Withdraw_Index TEXT NOT NULL, GUID TEXT NOT NULL,
+  SO_No TEXT NOT NULL, Sku_Index TEXT NOT NULL, PLot TEXT NOT NULL, Qty REAL NOT NULL, Barcode TEXT NOT NULL);
+-- Quantities (Serial_No '') and serial numbers loaded on sales-order lines.
+CREATE TABLE tb_LoadingItem (LoadingItem_Index INTEGER PRIMARY KEY AUTOINCREMENT, SalesOrder_Index TEXT NOT NULL,
+  SalesOrderItem_Index INTEGER NOT NULL, Sku_Index TEXT NOT NULL, Barcode TEXT NOT NULL DEFAULT '', Serial_No TEXT NOT NULL DEFAULT '', Qty REAL NOT NULL);
+-- Cartons received by cross-dock and issued straight onto a vehicle.
+CREATE TABLE tb_CrossDock (GUID TEXT PRIMARY KEY, SalesOrder_Index TEXT NOT NULL, Sku_Index TEXT NOT NULL, Vehicle_No TEXT NOT NULL,
+  Withdraw_Index TEXT NOT NULL DEFAULT '');
+CREATE VIEW VIEW_Vihicle AS SELECT v.Vehicle_Id, e.Employee_Index, e.Employee_name FROM ms_Vehicle v JOIN ms_Employee e ON e.Employee_Index = v.Employee_Index;
+CREATE VIEW VIEW_LoadingCrossDock AS SELECT s.SalesOrder_Index, s.SalesOrder_No, s.Status, i.SalesOrderItem_Index, i.Sku_Index, k.Sku_Id,
+  k.Str1 AS Sku_Name, '' AS Package_Index, i.Qty, CAST(IFNULL((SELECT SUM(wi.Qty) FROM tb_Withdraw w JOIN tb_WithdrawItem wi ON wi.Withdraw_Index = w.Withdraw_Index
+  WHERE w.SalesOrder_Index = s.SalesOrder_Index AND wi.Sku_Index = i.Sku_Index AND w.Status = 3), 0) AS REAL) AS Qty_Withdraw
+  FROM tb_SalesOrder s JOIN tb_SalesOrderItem i ON i.SalesOrder_Index = s.SalesOrder_Index JOIN ms_SKU k ON k.Sku_Index = i.Sku_Index;
+-- Cartons received: in stock, or received by cross-dock.
+CREATE VIEW VIEW_CheckStock_By_Condition AS SELECT Barcode_Ixlanor_Guid AS GUID, Sku_Index, Qty_Bal FROM tb_LocationBalance WHERE Barcode_Ixlanor_Guid <> ''
+  UNION ALL SELECT GUID, Sku_Index, 0 FROM tb_CrossDock;
 
+INSERT INTO ms_Employee VALUES ('LD00000001', 'สมศักดิ์ ขับดี'), ('LD00000002', 'วิชัย รักงาน');
+INSERT INTO ms_Vehicle VALUES ('70LD01', 'LD00000001'), ('70LD02', 'LD00000002');
+INSERT INTO ms_SKU (Sku_Index, Sku_Id, Str1, Barcode1, Qty_Per_Pallet, Unit_Width, Unit_Length, Unit_Height, Volume, Weight, IsControlAsset) VALUES
+  ('LD00000001', 'LD-4001', 'โทรทัศน์ 40 นิ้ว', '8850000400011', 20, 100, 20, 60, 0.12, 9, 1),
+  ('LD00000002', 'LD-4002', 'เครื่องฟอกอากาศ', '8850000400028', 0, 30, 30, 60, 0.054, 7, -1);
+-- SO-LD0001 is loaded by carton TAG (WD-LD0001); SO-LD0002 and SO-LD0003 line by line; XD-LD0001/2 by cross-dock.
+INSERT INTO tb_SalesOrder (SalesOrder_Index, SalesOrder_No, Customer_Index, Status, Str2) VALUES
+  ('LD00000001', 'SO-LD0001', '0010000000001', 2, ''), ('LD00000002', 'SO-LD0002', '0010000000001', 2, ''),
+  ('LD00000003', 'SO-LD0003', '0010000000002', 2, ''), ('LD00000004', 'XD-LD0001', '0010000000002', 2, 'XD-LD0001'),
+  ('LD00000005', 'XD-LD0002', '0010000000001', 2, 'XD-LD0002');
+INSERT INTO tb_SalesOrderItem (SalesOrder_Index, Sku_Index, Qty) VALUES
+  ('LD00000001', '0010000000001', 8), ('LD00000001', '0010000000003', 10), ('LD00000002', '0010000000002', 5),
+  ('LD00000002', 'LD00000001', 2), ('LD00000003', 'LD00000002', 1), ('LD00000004', '0010000000002', 12),
+  ('LD00000004', '0010000000004', 20), ('LD00000005', '0010000000005', 6);
+INSERT INTO tb_Withdraw (Withdraw_Index, Withdraw_No, Status, HandOver_Status, SalesOrder_Index) VALUES
+  ('LD00000001', 'WD-LD0001', 2, 1, 'LD00000001'), ('LD00000002', 'WD-LD0002', 2, 1, 'LD00000002'), ('LD00000003', 'WD-LD0003', 2, 1, 'LD00000003');
+INSERT INTO tb_WithdrawItem (Withdraw_Index, Sku_Index, ItemStatus_Index, Location_Index, Qty, PLot, ERP_Location) VALUES
+  ('LD00000001', '0010000000001', '0010000000001', '0010000000001', 8, 'L2601', 'SO-LD0001'),
+  ('LD00000001', '0010000000003', '0010000000001', '0010000000003', 10, 'L2602', 'SO-LD0001'),
+  ('LD00000002', '0010000000002', '0010000000001', '0010000000002', 5, 'L2601', 'SO-LD0002'),
+  ('LD00000002', 'LD00000001', '0010000000001', '0010000000004', 2, '', 'SO-LD0002'),
+  ('LD00000003', 'LD00000002', '0010000000001', '0010000000004', 1, '', 'SO-LD0003');
+-- One TV of SO-LD0002 is already loaded. TAGs to scan (RecivedType|Pack|Reserve|So|plot|Ref1|Ref2|Sku_Index|Package_Index|Qty|Qty_Total|
+-- Weight|Mfg|Exp|Barcode_No): 0|0|0|SO-LD0001|L2601|||0010000000001|0010000000001|4|4|220|01/01/2026|01/01/2031|LD-C0001 (and
+-- LD-C0002), ...|SO-LD0001|L2602|||0010000000003|...|5|5|30|...|LD-C0003 (and LD-C0004); cross-dock:
+-- 0|0|0|XD-LD0001||||0010000000002|0010000000001|6|6|240|01/01/2026|01/01/2031|LD-X0001 (and LD-X0002), ...|0010000000004|...|10|10|...|LD-X0003.
+INSERT INTO tb_LoadingItem (SalesOrder_Index, SalesOrderItem_Index, Sku_Index, Barcode, Serial_No, Qty)
+  SELECT 'LD00000002', SalesOrderItem_Index, Sku_Index, '8850000400011', 'TV40-0001', 1 FROM tb_SalesOrderItem WHERE SalesOrder_Index = 'LD00000002' AND Sku_Index = 'LD00000001';
 -- ==== end loading, cross-dock ====
