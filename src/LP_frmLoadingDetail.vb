@@ -287,7 +287,7 @@ Public Class LP_frmLoadingDetail
                     frmNewSKU.ShowDialog()
                     ' These writes change only the grid's table. The next reload replaces them
                     ' with server data.
-                    If frmNewSKU.IsControlData = True Then
+                    If frmNewSKU.IsControlAsset = True Then
                         rowSKU.Item("IsControlAsset") = 1
                     Else
                         rowSKU.Item("IsControlAsset") = 0

@@ -135,6 +135,8 @@ Friend Class Driver
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If Not f.Visible OrElse Handled.Contains(f) Then Continue For
             Handled.Add(f)
+            ' A message form shown again right after it closed (no tick between) counts as a new screen.
+            AddHandler f.VisibleChanged, Sub() If Not f.Visible Then Handled.Remove(f)
             If Handlers.Count = 0 OrElse (DateTime.Now - Started).TotalSeconds > 60 Then
                 Errors.Add("unexpected screen: " & Describe(f))
                 f.Close()
