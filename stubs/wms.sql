@@ -207,10 +207,7 @@ ALTER TABLE tb_WithdrawItem ADD COLUMN ERP_Location TEXT NOT NULL DEFAULT '';
 -- Str2: the customer's SO ref printed on cross-dock TAGs; Vehicle_No: the plate that loads the order.
 ALTER TABLE tb_SalesOrder ADD COLUMN Str2 TEXT NOT NULL DEFAULT '';
 ALTER TABLE tb_SalesOrder ADD COLUMN Vehicle_No TEXT NOT NULL DEFAULT '';
--- The sku section's two columns (written by the shared UpdateSKU): drop these two lines once it is merged.
--- IsControlAsset: 1 loaded by serial number, 0 by quantity, -1 not yet set up.
-ALTER TABLE ms_SKU ADD COLUMN IsControlAsset BOOLEAN NOT NULL DEFAULT 0;
-ALTER TABLE ms_SKU ADD COLUMN IsControlPack BOOLEAN NOT NULL DEFAULT 0;
+-- ms_SKU.IsControlAsset (sku section): 1 loaded by serial number, 0 by quantity, -1 not yet set up.
 CREATE TABLE ms_Employee (Employee_Index TEXT PRIMARY KEY, Employee_name TEXT NOT NULL);
 CREATE TABLE ms_Vehicle (Vehicle_Id TEXT PRIMARY KEY, Employee_Index TEXT NOT NULL);
 -- Cartons loaded onto a withdrawal by TAG (Barcode = the whole TAG, GUID = its carton id).
