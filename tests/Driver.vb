@@ -37,6 +37,11 @@ Public MustInherit Class WmsTest
             .Status_id = row("status_id"), .Department_Index = row("Department_Index"), .Host_Name = "test"}
     End Function
 
+    ' The menus' pending counts, as the stand-in gives them.
+    Protected Shared Function Counts() As String()
+        Return New WebReference.Business_Layer().GetPendingJob_Sharp(Login())
+    End Function
+
     ' The stock of an SKU at a location, as frmCheckStock's location tab lists it.
     Protected Shared Function Stock(ByVal location As String, ByVal sku As String) As Double
         Return New WebReference.Business_Layer().CheckStock_By_Location_SKU(Login(), location).Tables(0).Rows.Cast(Of DataRow) _

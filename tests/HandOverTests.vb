@@ -2,10 +2,6 @@
 Public Class HandOverTests
     Inherits WmsTest
 
-    Private Shared Function Counts() As String()
-        Return New WebReference.Business_Layer().GetPendingJob_Sharp(Login())
-    End Function
-
     Private Shared Function Waiting(ByVal h As LP_frmHandOverItem) As String()
         Return DirectCast(h.cboWithdraw.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Withdraw_No").ToString()).ToArray()
     End Function

@@ -7,7 +7,7 @@ Public Class LoadingTests
     End Function
 
     Private Shared Function PendingLoads() As Integer
-        Return CInt(New WebReference.Business_Layer().GetPendingJob_Sharp(Login())(2))
+        Return CInt(Counts()(2))
     End Function
 
     Private Shared Function Rows(ByVal grid As DataGrid) As DataRow()

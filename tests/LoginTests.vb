@@ -1,10 +1,6 @@
 Public Class LoginTests
     Inherits WmsTest
 
-    Private Shared Function Counts() As String()
-        Return New WebReference.Business_Layer().GetPendingJob_Sharp(Login())
-    End Function
-
     <Fact>
     Public Sub LoginOpensMenuWithCounts()
         Dim c() As String = Counts()

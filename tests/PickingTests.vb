@@ -3,10 +3,6 @@
 Public Class PickingTests
     Inherits WmsTest
 
-    Private Shared Function Counts() As String()
-        Return New WebReference.Business_Layer().GetPendingJob_Sharp(Login())
-    End Function
-
     ' The stand-in's database, for what no screen sets (the picking config switch).
     Friend Shared Function Sql(ByVal text As String) As Object
         Dim port As Integer = New Uri(IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConfigWebService.txt"))(0).Trim()).Port

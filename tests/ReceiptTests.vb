@@ -2,7 +2,7 @@ Public Class ReceiptTests
     Inherits WmsTest
 
     Private Shared Function Putaway() As Integer
-        Return CInt(New WebReference.Business_Layer().GetPendingJob_Sharp(Login())(0))
+        Return CInt(Counts()(0))
     End Function
 
     Private Shared Function Rows(ByVal grid As DataGrid) As DataTable
