@@ -124,7 +124,6 @@ Public Class frmLoadingDetail
 
                 Dim dtBarcode As New DataTable
                 dtBarcode = _modTAG.ConvertTAG(Me.txtBarcode.Text.Trim)
-                If dtBarcode.Rows.Count = 0 Then Throw New Exception("Barcode ไม่ถูกต้อง")
                 If Not dtBarcode Is Nothing Then
                     If dtBarcode.Rows.Count > 0 Then
                         If Not dtBarcode.Rows(0)(0) Is Nothing Then
