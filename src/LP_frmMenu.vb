@@ -218,10 +218,6 @@ Public Class LP_frmMenu
             btnLoading.Text = btnLoading.Tag.ToString & " [" & Pendingjobarray(2).ToString & "]"
             btnAdjust.Text = btnAdjust.Tag.ToString & "[" & Pendingjobarray(3).ToString & "]"
             bttChecker.Text = bttChecker.Tag.ToString & "[" & Pendingjobarray(4).ToString & "]"
-            ' This runs after the earlier loading line, so the loading button ends up showing
-            ' element 6. The returned array must therefore hold at least seven entries, or
-            ' indexing throws and the error goes to the caller.
-            btnLoading.Text = btnLoading.Tag.ToString & "[" & Pendingjobarray(6).ToString & "]"
         Catch ex As Exception
             Throw ex
         End Try

@@ -41,7 +41,6 @@ Partial Public Class LP_frmPutawayItem_Select
 
     Private Sub LP_frmPutawayItem_Select_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            If _odtPutaway Is Nothing Then _odtPutaway = New DataTable
             txtOrder_No.Text = _Order_No
             _odtSelect = _odtPutaway.Clone
             grdPutaway.TableStyles(0).MappingName = _odtPutaway.TableName
@@ -66,7 +65,6 @@ Partial Public Class LP_frmPutawayItem_Select
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        _odtSelect = _odtPutaway.Clone
         Me.Close()
     End Sub
 

@@ -74,7 +74,7 @@ Partial Public Class LP_frmPutawayMain
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Try
             Dim dt As DataTable = grdOrder.DataSource
-            If dt Is Nothing OrElse dt.Rows.Count = 0 OrElse grdOrder.CurrentRowIndex < 0 Then
+            If dt.Rows.Count = 0 OrElse grdOrder.CurrentRowIndex < 0 Then
                 _MsgAlert.ShowMessage("ไม่พบรายการที่ต้องจัดเก็บ")
                 Exit Sub
             End If

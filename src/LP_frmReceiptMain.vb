@@ -213,8 +213,7 @@ Public Class LP_frmReceiptMain
                 Dim ReturnValue(2) As String
                 Dim objBusiness_Order As New WebReference.Business_Layer
 
-                ' This reads a newly created item form, so the branch follows that form's initial
-                ' value, not anything set here.
+                ' The branch follows whether the receipt has a PO, as set on the item form above.
                 If _ReceiptItem.IsUseRef_PO = True Then
                     ReturnValue = objBusiness_Order.InsertOrderHeader_Sharp(_objBusiness_User, CStr(cboDoc_Type.SelectedValue), _Current_Supplier_Index, txtOrder_No.Text, _Current_Customer_Index, _
                                                                             dtpOrder_Date.Value, txtPO_No_LP.Text, txtPO_NO.Text, txtRemark.Text)

@@ -260,10 +260,8 @@ Public Class LP_frmSKU_Edit
             ' saved volume therefore matches the sizes being sent.
             Call CalVolume()
             Dim wbc As New WebReference.Business_Layer
-            ' The weight goes through CInt, so any fraction typed in is rounded to a whole number
-            ' before it is sent.
             wbc.UpdateSKU(objBusiness_User, SKU_Index, "", 0, CDbl(txtQtyPerPallet.Text.Trim), _
-            CDbl(txtUnit_Width.Text), CDbl(txtUnit_Length.Text), CDbl(txtUnit_Height.Text), CDbl(txtUnit_Volume.Text), CInt(txtUnitWeight_Index.Text), chkIsControlAsset.Checked, chkPack.Checked)
+            CDbl(txtUnit_Width.Text), CDbl(txtUnit_Length.Text), CDbl(txtUnit_Height.Text), CDbl(txtUnit_Volume.Text), CDbl(txtUnitWeight_Index.Text), chkIsControlAsset.Checked, chkPack.Checked)
             ' Only these two properties are written back. A caller reading the other properties
             ' after the form closes still sees the values it passed in.
             IsControlAsset = chkIsControlAsset.Checked

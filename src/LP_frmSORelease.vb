@@ -73,7 +73,7 @@ Partial Public Class LP_frmSORelease
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Try
             Dim dt As DataTable = grdSalesOrder.DataSource
-            If dt Is Nothing OrElse dt.Rows.Count = 0 OrElse grdSalesOrder.CurrentRowIndex < 0 Then
+            If dt.Rows.Count = 0 OrElse grdSalesOrder.CurrentRowIndex < 0 Then
                 _MsgAlert.ShowMessage("ไม่พบรายการ DO/SO ที่รอ Load")
                 Exit Sub
             End If

@@ -50,6 +50,9 @@ Partial Class frmCheckStock
         Me.DataGridTextBoxColumn5 = New System.Windows.Forms.DataGridTextBoxColumn
         Me.DataGridTextBoxColumn6 = New System.Windows.Forms.DataGridTextBoxColumn
         Me.DataGridTextBoxColumn10 = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.DataGridTextBoxColumn11 = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.DataGridTextBoxColumn12 = New System.Windows.Forms.DataGridTextBoxColumn
+        Me.DataGridTextBoxColumn13 = New System.Windows.Forms.DataGridTextBoxColumn
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
@@ -280,10 +283,10 @@ Partial Class frmCheckStock
         'DataGridTableStyle2
         '
         Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn5)
-        Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn3)
+        Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn11)
         Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn6)
-        Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn2)
-        Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn1)
+        Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn12)
+        Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn13)
         Me.DataGridTableStyle2.GridColumnStyles.Add(Me.DataGridTextBoxColumn10)
         '
         'DataGridTextBoxColumn5
@@ -307,6 +310,30 @@ Partial Class frmCheckStock
         Me.DataGridTextBoxColumn10.FormatInfo = Nothing
         Me.DataGridTextBoxColumn10.HeaderText = "จำนวนที่ใช้งานได้"
         Me.DataGridTextBoxColumn10.MappingName = "Qty_For_Use"
+        '
+        'DataGridTextBoxColumn11
+        '
+        Me.DataGridTextBoxColumn11.Format = ""
+        Me.DataGridTextBoxColumn11.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn11.HeaderText = "จำนวน"
+        Me.DataGridTextBoxColumn11.MappingName = "Qty_Bal"
+        Me.DataGridTextBoxColumn11.Width = 80
+        '
+        'DataGridTextBoxColumn12
+        '
+        Me.DataGridTextBoxColumn12.Format = ""
+        Me.DataGridTextBoxColumn12.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn12.HeaderText = "สถานะ"
+        Me.DataGridTextBoxColumn12.MappingName = "ItemStatus_ID"
+        Me.DataGridTextBoxColumn12.Width = 90
+        '
+        'DataGridTextBoxColumn13
+        '
+        Me.DataGridTextBoxColumn13.Format = ""
+        Me.DataGridTextBoxColumn13.FormatInfo = Nothing
+        Me.DataGridTextBoxColumn13.HeaderText = "ตำแหน่ง"
+        Me.DataGridTextBoxColumn13.MappingName = "Location_Alias"
+        Me.DataGridTextBoxColumn13.Width = 80
         '
         'frmCheckStock
         '
@@ -352,4 +379,7 @@ Partial Class frmCheckStock
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents DataGridTextBoxColumn9 As System.Windows.Forms.DataGridTextBoxColumn
     Friend WithEvents DataGridTextBoxColumn10 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn11 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn12 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn13 As System.Windows.Forms.DataGridTextBoxColumn
 End Class

@@ -60,7 +60,7 @@ Partial Public Class frmPickingMain
     ''' </summary>
     Private Function Current_Withdraw() As DataRow
         Dim dt As DataTable = grdWithdraw.DataSource
-        If dt Is Nothing OrElse dt.Rows.Count = 0 OrElse grdWithdraw.CurrentRowIndex < 0 Then
+        If dt.Rows.Count = 0 OrElse grdWithdraw.CurrentRowIndex < 0 Then
             _MsgAlert.ShowMessage("ไม่พบใบเบิกที่รอเบิกสินค้า")
             Return Nothing
         End If

@@ -87,7 +87,7 @@ Partial Public Class frmTransferOrderMain
             If AccessKey(e) = False Then Exit Sub
 
             Dim dt As DataTable = grdTransferItem.DataSource
-            If dt Is Nothing OrElse dt.Rows.Count = 0 OrElse grdTransferItem.CurrentRowIndex < 0 Then
+            If dt.Rows.Count = 0 OrElse grdTransferItem.CurrentRowIndex < 0 Then
                 _MsgAlert.ShowMessage("กรุณาเลือกรายการที่ต้องการย้าย")
                 txtLocation.Text = ""
                 Exit Sub

@@ -98,6 +98,7 @@ CREATE TABLE tb_PurchaseOrderItem (PurchaseOrderItem_Index TEXT PRIMARY KEY, Pur
 CREATE TABLE ms_DocumentType_ItemStatus (DocumentType_Index TEXT NOT NULL, ItemStatus_Index TEXT NOT NULL, IsDefault BOOLEAN NOT NULL DEFAULT 0);
 CREATE TABLE ms_QCReason (QCReason_Index TEXT PRIMARY KEY, Description TEXT NOT NULL);
 
+-- POs to receive: PO2601-0001 (LP-77001) and PO2601-0002 (LP-77002); a deposit scans the SKUs' Barcode1 (8850000000011 is AB-1001).
 INSERT INTO ms_DocumentType VALUES ('RC00000001', 10, 'ใบสั่งซื้อ'), ('0010000000056', 10, 'ใบสั่งซื้อ (เลขที่ LP)'),
   ('RC00000002', 1, 'รับสินค้าตาม PO'), ('0010000000067', 1, 'รับฝากสินค้า');
 INSERT INTO ms_DocumentType_ItemStatus VALUES ('RC00000002', '0010000000001', 1), ('RC00000002', '0010000000002', 0),
@@ -179,6 +180,8 @@ ALTER TABLE tb_WithdrawItem ADD COLUMN Checked_Qty REAL NOT NULL DEFAULT 0;
 ALTER TABLE tb_Withdraw ADD COLUMN Picking_Start TEXT;
 ALTER TABLE tb_SalesOrder ADD COLUMN SubRoute_No TEXT NOT NULL DEFAULT '';
 
+-- To pick: WD-PK-001 scans 8850000000011 at A-01-01 and 8850000000035 at A-02-01, WD-PK-002 8850000000028 at A-01-02 and
+-- 8850000000042 at B-01-01; PK-4001 of WD-PK-003 has no barcode yet (LP_frmMapBarByPicking sets one). WD-PK-004 waits for the goods check.
 INSERT INTO ms_SKU (Sku_Index, Sku_Id, Str1, Qty_Per_Pallet, Unit_Width, Unit_Length, Unit_Height, Volume, Weight) VALUES
   ('PK00000001', 'PK-4001', 'กาต้มน้ำไฟฟ้า', 48, 20, 20, 25, 0.01, 2);
 INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, Qty_Bal, Weight_Bal) VALUES

@@ -18,13 +18,17 @@ Public Class AdjustTests
               End Sub, Message("บันทึกข้อมูลเรียบร้อย"))
     End Sub
 
-    ' The counting screen of the first document, opened from frmAdjustMain.
+    ' The counting screen of the first document, opened from frmMenu's "ตรวจนับสินค้า" and frmAdjustMain.
     Private Shared Sub OnDetail(ByVal act As Action(Of frmAdjustDetail))
-        Dim m As frmAdjustMain = Open(New frmAdjustMain With {.objBusiness_User = Login()})
-        Drive(Sub() Click(m, "btnSerail"), [On](Of frmAdjustDetail)(Sub(d)
-                                                                        act(d)
-                                                                        d.Close()
-                                                                    End Sub))
+        Dim menu As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
+        Drive(Sub() Click(menu, "btnAdjust"), [On](Of frmAdjustMain)(
+            Sub(m)
+                Drive(Sub() Click(m, "btnSerail"), [On](Of frmAdjustDetail)(Sub(d)
+                                                                                act(d)
+                                                                                d.Close()
+                                                                            End Sub))
+                m.Close()
+            End Sub))
     End Sub
 
     <Fact>

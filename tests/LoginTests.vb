@@ -4,6 +4,7 @@ Public Class LoginTests
     <Fact>
     Public Sub LoginOpensMenuWithCounts()
         Dim c() As String = Counts()
+        Dim waiting As Integer = New WebReference.Business_Layer().GetSO_Loading(WmsTest.Login(), "").Tables(0).Rows.Count
         Dim login As LP_frmLogin = Open(New LP_frmLogin)
         login.txtUserName.Text = "admin"
         login.txtPassword.Text = "1234"
@@ -11,6 +12,7 @@ Public Class LoginTests
               [On](Of LP_frmMenu)(Sub(m)
                                       Assert.Equal("รอจัดเก็บสินค้า [" & c(0) & "]", m.btnPutaway.Text)
                                       Assert.Equal("ตรวจนับสินค้า[" & c(3) & "]", m.btnAdjust.Text)
+                                      Assert.Equal("รอตรวจปล่อยรถ [" & waiting & "]", m.btnLoading.Text)
                                       Assert.True(m.btnSKU.Enabled)
                                       m.Close()
                                   End Sub))

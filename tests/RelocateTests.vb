@@ -32,26 +32,26 @@ Public Class RelocateTests
                                            Assert.Equal("5", f.txtOldQty.Text)
                                            f.Close()
                                        End Sub))
-        menu.Close()
-        Dim lpMenu As LP_frmMenu = Open(New LP_frmMenu With {.objBusiness_User = Login()})
-        Drive(Sub() Click(lpMenu, "btnRelocate"), [On](Of frmRelocateItem)(Sub(f) f.Close()))
-        lpMenu.Close()
     End Sub
 
     <Fact>
     Public Sub RefusesWrongTagQuantityAndLocations()
-        Dim f As frmRelocateItem = Open(New frmRelocateItem With {.objBusiness_User = Login()})
-        Drive(Sub() Enter(f.txtOldLocation, "Z-99"), Message("ไม่พบตำแหน่ง : Z-99"))
-        Scan(f, "A-01-01", Tag, Message("ไม่พบสินค้าในตำแหน่งนี้"))
-        Scan(f, "A-01-02", Tag.Replace("SO-RL01", "SO-XX"), Message("SO ไม่ตรงกับ Barcode"))
-        Scan(f, "A-01-02", Tag)
-        MoveTo(f, "25", "A-02-02", Message("จำนวนสินค้าที่จะย้ายต้องน้อยกว่าจำนวนสินค้าที่มีอยู่"))
-        MoveTo(f, "5", "Z-99", Message("ไม่พบตำแหน่ง : Z-99"))
-        MoveTo(f, "20", "B-02-01", Message("B-02-01: น้ำหนักเกิน"))
-        MoveTo(f, "5", "B-01-01", Message("ตำแหน่งนี้ไม่สามารถจัดเก็บได้"))
-        Scan(f, "A-01-02", Tag)
-        Assert.Equal("20", f.txtOldQty.Text)
-        f.Close()
+        Dim menu As LP_frmMenu = Open(New LP_frmMenu With {.objBusiness_User = Login()})
+        Drive(Sub() Click(menu, "btnRelocate"),
+              [On](Of frmRelocateItem)(
+                Sub(f)
+                    Drive(Sub() Enter(f.txtOldLocation, "Z-99"), Message("ไม่พบตำแหน่ง : Z-99"))
+                    Scan(f, "A-01-01", Tag, Message("ไม่พบสินค้าในตำแหน่งนี้"))
+                    Scan(f, "A-01-02", Tag.Replace("SO-RL01", "SO-XX"), Message("SO ไม่ตรงกับ Barcode"))
+                    Scan(f, "A-01-02", Tag)
+                    MoveTo(f, "25", "A-02-02", Message("จำนวนสินค้าที่จะย้ายต้องน้อยกว่าจำนวนสินค้าที่มีอยู่"))
+                    MoveTo(f, "5", "Z-99", Message("ไม่พบตำแหน่ง : Z-99"))
+                    MoveTo(f, "20", "B-02-01", Message("B-02-01: น้ำหนักเกิน"))
+                    MoveTo(f, "5", "B-01-01", Message("ตำแหน่งนี้ไม่สามารถจัดเก็บได้"))
+                    Scan(f, "A-01-02", Tag)
+                    Assert.Equal("20", f.txtOldQty.Text)
+                    f.Close()
+                End Sub))
     End Sub
 
     <Fact>

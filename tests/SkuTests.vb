@@ -32,13 +32,13 @@ Public Class SkuTests
                                     e.txtUnit_Width.Text = "50"
                                     e.txtUnit_Length.Text = "40"
                                     e.txtUnit_Height.Text = "20"
-                                    e.txtUnitWeight_Index.Text = "11"
+                                    e.txtUnitWeight_Index.Text = "52.6"
                                     Drive(Sub() Click(e, "btnSave"), Message("แก้ไขข้อมูลรายละเอียดสินค้าเรียบร้อย"))
                                     Assert.False(e.Visible)
                                 End Sub))
                       Enter(f.txtSKU_ID, "EF-3001")
                       Dim r As DataRow = Rows(f.grdSKU).Rows(0)
-                      Assert.Equal("24 11 50 40 20 0.04", String.Join(" ", r.ItemArray.Skip(4).Take(6)))
+                      Assert.Equal("24 52.6 50 40 20 0.04", String.Join(" ", r.ItemArray.Skip(4).Take(6)))
                       f.Close()
                   End Sub))
     End Sub
