@@ -7,8 +7,7 @@ Partial Public Class Service
     Private Const LineState As String = "CASE a.Status WHEN 1 THEN 'ยังไม่นับ' WHEN 3 THEN 'ไม่พบสินค้า' ELSE 'นับแล้ว' END"
     Private Const AtLocation As String = " AND a.Location_Index IN (SELECT Location_Index FROM ms_Location WHERE Location_Alias = ?)"
     ' The screens send an SKU as its Sku_Index, its Sku_Id (a model) or a barcode (Barcode1 or mapped): pass the text 4 times.
-    Private Const SkuOf As String = "(SELECT Sku_Index FROM ms_SKU WHERE Sku_Index = ? OR Sku_Id = ? OR Barcode1 = ? " &
-        "UNION SELECT Sku_Index FROM ms_BarcodeMapping WHERE Barcode = ?)"
+    Private Const SkuOf As String = "(SELECT s.Sku_Index FROM ms_SKU s WHERE s.Sku_Index = ? OR s.Sku_Id = ? OR " & SkuOfBarcode & ")"
 
     Public Function GetAdjust_Document(ByVal objsession As Session, ByVal pAdjust_Index As String) As DataSet
         Return Query("SELECT Adjust_Index, Adjust_No, DocumentType FROM tb_Adjust WHERE Status = 1 AND (? = '' OR Adjust_Index = ?) ORDER BY Adjust_No",
@@ -94,13 +93,12 @@ Partial Public Class Service
         If loc Is Nothing OrElse sku Is Nothing Then Return False
         Dim status As Object = If(Scalar("SELECT ItemStatus_Index FROM tb_LocationBalance WHERE Location_Index = ? AND Sku_Index = ?", loc, sku),
                                   Scalar("SELECT ItemStatus_Index FROM ms_ItemStatus ORDER BY ItemStatus_Index"))
-        Dim bal As Object = Scalar("SELECT TOTAL(Qty_Bal) FROM tb_LocationBalance WHERE Location_Index = ? AND Sku_Index = ? AND ItemStatus_Index = ?", loc, sku, status)
         If piNewItem = 1 Then
-            Return Exec("INSERT INTO tb_AdjustItemLocation (Adjust_Index, Location_Index, Sku_Index, ItemStatus_Index, Qty_Bal, Count_1st_Total_Qty, Status) " &
-                        "VALUES (?, ?, ?, ?, ?, ?, 2)", adjust_index, loc, sku, status, bal, Count_1st_Total_Qty) > 0
+            Return Exec("INSERT INTO tb_AdjustItemLocation (Adjust_Index, Location_Index, Sku_Index, ItemStatus_Index, Count_1st_Total_Qty, Status) " &
+                        "VALUES (?, ?, ?, ?, ?, 2)", adjust_index, loc, sku, status, Count_1st_Total_Qty) > 0
         End If
-        Return Exec("UPDATE tb_AdjustItemLocation SET Sku_Index = ?, ItemStatus_Index = ?, Qty_Bal = ?, Count_1st_Total_Qty = ?, Status = 2 " &
-                    "WHERE Adjust_Index = ? AND AdjustItemLocation_Index = ? AND Location_Index = ?", sku, status, bal, Count_1st_Total_Qty, adjust_index, AdjustItemLocation_index, loc) > 0
+        Return Exec("UPDATE tb_AdjustItemLocation SET Sku_Index = ?, ItemStatus_Index = ?, Count_1st_Total_Qty = ?, Status = 2 " &
+                    "WHERE Adjust_Index = ? AND AdjustItemLocation_Index = ? AND Location_Index = ?", sku, status, Count_1st_Total_Qty, adjust_index, AdjustItemLocation_index, loc) > 0
     End Function
 
     ' False while a line is not counted; otherwise the counts become the stock and the document closes.

@@ -40,12 +40,14 @@ Partial Public Class Service
     End Function
 
     ' ---- line by line, by sales order ----
+    ' What is loaded of the sales-order line i.
+    Private Const LoadedQty As String = "IFNULL((SELECT SUM(l.Qty) FROM tb_LoadingItem l WHERE l.SalesOrderItem_Index = i.SalesOrderItem_Index), 0)"
+
     Public Function GetSOItemData_Loading(ByVal objsession As Session, ByVal pstrSO_Index As String) As DataSet
         Return Query("SELECT *, printf('%g/%g', Loading_Qty, Total_Qty) AS Pending_Qty FROM (SELECT s.SalesOrder_Index, s.SalesOrder_No, " &
                      "i.SalesOrderItem_Index, k.Sku_Index AS SKU_Index, k.Sku_Id AS SKU_ID, k.Str1 AS SKU_Name, k.Barcode1, CAST(k.IsControlAsset AS INTEGER) AS IsControlAsset, " &
                      "k.Qty_Per_Pallet, k.Weight AS UnitWeight_Index, k.Unit_Width, k.Unit_Length, k.Unit_Height, k.Volume AS Unit_Volume, " &
-                     "CAST(i.Qty AS REAL) AS Total_Qty, CAST(IFNULL((SELECT SUM(l.Qty) FROM tb_LoadingItem l WHERE l.SalesOrderItem_Index = " &
-                     "i.SalesOrderItem_Index), 0) AS REAL) AS Loading_Qty, s.Vehicle_No, IFNULL(v.Employee_name, '') AS Emp_Name " &
+                     "CAST(i.Qty AS REAL) AS Total_Qty, CAST(" & LoadedQty & " AS REAL) AS Loading_Qty, s.Vehicle_No, IFNULL(v.Employee_name, '') AS Emp_Name " &
                      "FROM tb_SalesOrder s JOIN tb_SalesOrderItem i ON i.SalesOrder_Index = s.SalesOrder_Index JOIN ms_SKU k ON k.Sku_Index = i.Sku_Index " &
                      "LEFT JOIN VIEW_Vihicle v ON v.Vehicle_Id = s.Vehicle_No WHERE s.SalesOrder_Index = ? ORDER BY i.SalesOrderItem_Index)", pstrSO_Index)
     End Function
@@ -57,14 +59,12 @@ Partial Public Class Service
     End Function
 
     Private Function Remaining(ByVal item As String) As Double
-        Return CDbl(If(Scalar("SELECT i.Qty - IFNULL((SELECT SUM(l.Qty) FROM tb_LoadingItem l WHERE l.SalesOrderItem_Index = i.SalesOrderItem_Index), 0) " &
-                              "FROM tb_SalesOrderItem i WHERE i.SalesOrderItem_Index = ?", item), 0))
+        Return CDbl(If(Scalar("SELECT i.Qty - " & LoadedQty & " FROM tb_SalesOrderItem i WHERE i.SalesOrderItem_Index = ?", item), 0))
     End Function
 
     ' Once every line of the order is loaded, its withdrawals leave the list of those waiting.
     Private Sub LoadedSO(ByVal so As String)
-        If Scalar("SELECT 1 FROM tb_SalesOrderItem i WHERE i.SalesOrder_Index = ? AND i.Qty > IFNULL((SELECT SUM(l.Qty) FROM tb_LoadingItem l " &
-                  "WHERE l.SalesOrderItem_Index = i.SalesOrderItem_Index), 0)", so) Is Nothing Then
+        If Scalar("SELECT 1 FROM tb_SalesOrderItem i WHERE i.SalesOrder_Index = ? AND i.Qty > " & LoadedQty, so) Is Nothing Then
             Exec("UPDATE tb_Withdraw SET Status = 3 WHERE SalesOrder_Index = ? AND Status = 2", so)
         End If
     End Sub

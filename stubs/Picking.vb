@@ -8,8 +8,8 @@ Partial Public Class Service
     ' A SKU's barcode: its Barcode1, or else the first barcode mapped to it.
     Private Const SkuBarcode As String = "COALESCE(NULLIF(s.Barcode1, ''), (SELECT m.Barcode FROM ms_BarcodeMapping m " &
         "WHERE m.Sku_Index = s.Sku_Index ORDER BY m.Map_ID LIMIT 1), '')"
-    Private Const ItemFrom As String = " FROM tb_WithdrawItem i JOIN ms_SKU s ON s.Sku_Index = i.Sku_Index " &
-        "LEFT JOIN ms_Location l ON l.Location_Index = i.Location_Index LEFT JOIN tb_SalesOrder so ON so.SalesOrder_Index = i.SalesOrder_Index " &
+    Private Const ItemFrom As String = " FROM tb_WithdrawItem i JOIN tb_Withdraw w ON w.Withdraw_Index = i.Withdraw_Index JOIN ms_SKU s ON s.Sku_Index = i.Sku_Index " &
+        "LEFT JOIN ms_Location l ON l.Location_Index = i.Location_Index LEFT JOIN tb_SalesOrder so ON so.SalesOrder_Index = w.SalesOrder_Index " &
         "LEFT JOIN ms_Customer c ON c.Customer_Index = so.Customer_Index "
 
     ' The documents still to be picked (menu count (1)).
@@ -33,7 +33,7 @@ Partial Public Class Service
         Return Query("SELECT i.WithdrawItem_Index, i.Qty AS Qty_WithLocation, CASE WHEN i.Picked_Qty >= i.Qty THEN -1 ELSE -9 END AS WithdrawItem_Location_Status, " &
                      "s.Sku_Index, s.Sku_Id, s.Str1 AS sku_des, COALESCE((SELECT b.PLot FROM tb_LocationBalance b WHERE b.Location_Index = i.Location_Index " &
                      "AND b.Sku_Index = i.Sku_Index ORDER BY b.Qty_Bal DESC LIMIT 1), '') AS PLot, i.Location_Index, COALESCE(l.Location_Alias, '') AS Location_Alias, " &
-                     "'ชิ้น' AS OrderPack, '' AS Package_Index, COALESCE(so.SubRoute_No, '') AS SubRoute_No, COALESCE(c.Customer_Name, '') AS CS_Name" &
+                     "s.Package_Id AS OrderPack, s.Sku_Index AS Package_Index, COALESCE(so.SubRoute_No, '') AS SubRoute_No, COALESCE(c.Customer_Name, '') AS CS_Name" &
                      ItemFrom & "WHERE i.Withdraw_Index = ? AND " & SkuBarcode & " = ? ORDER BY WithdrawItem_Location_Status, i.WithdrawItem_Index",
                      pstrWithdraw_Index, pstrBarcode1)
     End Function
@@ -106,8 +106,7 @@ Partial Public Class Service
     ' The document's lines not yet checked whose SKU carries this barcode (Barcode1 or mapped).
     Public Function CheckWithdrawHandOverBySKU_Barcode_LP(ByVal objsession As Session, ByVal pstrWithdraw_Index As String, ByVal pstrBarcode As String) As DataSet
         Return Query("SELECT i.WithdrawItem_Index, s.Sku_Index, s.Sku_Id, i.Qty - i.Checked_Qty AS Pending_Qty" & ItemFrom &
-                     "WHERE i.Withdraw_Index = ? AND i.Checked_Qty < i.Qty AND (s.Barcode1 = ? OR s.Sku_Index IN " &
-                     "(SELECT Sku_Index FROM ms_BarcodeMapping WHERE Barcode = ?)) ORDER BY i.WithdrawItem_Index",
+                     "WHERE i.Withdraw_Index = ? AND i.Checked_Qty < i.Qty AND " & SkuOfBarcode & " ORDER BY i.WithdrawItem_Index",
                      pstrWithdraw_Index, pstrBarcode, pstrBarcode)
     End Function
 

@@ -51,13 +51,13 @@ Partial Public Class Service
     End Function
 
     ' Puts the quantity of the receipt's SKU and status at the location: the receipt lines take it in order
-    ' and the balance of the receipt's owner there grows.
+    ' and the balance of the receipt's owner there grows. More than is left to put away is refused.
     Public Function SavePutaway_LP(ByVal objsession As Session, ByVal pstrOrder_Index As String, ByVal pstrSKU_Index As String, ByVal pstrItemStatus_Index As String,
             ByVal pstrSugguestLocation_Index As String, ByVal pstrSugguestLocation_Alias As String, ByVal pstrLocation_Index As String,
             ByVal pstrLocation_Alias As String, ByVal pdblTotal_Qty As Double) As String
         Dim lines As DataTable = Query("SELECT OrderItem_Index, Total_Qty - Putaway_Qty AS Remain FROM tb_OrderItem WHERE Order_Index = ? AND Sku_Index = ? " &
                                        "AND ItemStatus_Index = ? AND Total_Qty > Putaway_Qty ORDER BY OrderItem_Index", pstrOrder_Index, pstrSKU_Index, pstrItemStatus_Index).Tables(0)
-        If pdblTotal_Qty > CDbl(If(lines.Compute("SUM(Remain)", ""), 0)) Then Return "จำนวนเกินยอดค้างจัดเก็บ"
+        If pdblTotal_Qty > CDbl(If(lines.Compute("SUM(Remain)", ""), 0)) Then Throw New Exception("จำนวนเกินยอดค้างจัดเก็บ")
         Dim left As Double = pdblTotal_Qty
         For Each r As DataRow In lines.Rows
             Dim q As Double = Math.Min(left, CDbl(r("Remain")))

@@ -55,10 +55,10 @@ Partial Public Class Service
                      "JOIN ms_Location t ON t.Location_Index = i.New_Location_Index) WHERE 1 = 1 " & pstrWhere & " ORDER BY TransferStatusLocation_Index")
     End Function
 
-    ' A line of a transfer order done: its stock moves to the new location (once).
+    ' A line of a transfer order done: its stock moves to the new location; a line already moved is refused.
     Public Sub UpdateTransferStatusLocation(ByVal objsession As Session, ByVal pstrTransferStatus_Index As String)
         Dim rows As DataRowCollection = Query("SELECT * FROM tb_TransferOrderItem WHERE TransferStatusLocation_Index = ? AND Status = 1", pstrTransferStatus_Index).Tables(0).Rows
-        If rows.Count = 0 Then Exit Sub
+        If rows.Count = 0 Then Throw New Exception("รายการนี้ย้ายแล้ว")
         Dim r As DataRow = rows(0)
         If Not MoveStock(r("Sku_Index"), r("ItemStatus_Index"), r("ItemStatus_Index"), r("Location_Index"), r("New_Location_Index"), r("Qty"), r("Customer_Index"), r("PLot"), "") Then
             Throw New Exception("สินค้าในตำแหน่งเดิมไม่พอย้าย")

@@ -7,6 +7,8 @@ Partial Public Class Service
     Private Const SkuRow As String = "SELECT s.Sku_Index, s.Sku_Id, s.Str1, s.Barcode1, s.Qty_Per_Pallet, s.Weight, s.Unit_Width, " &
         "s.Unit_Length, s.Unit_Height, s.Volume, CASE WHEN s.Barcode1 <> '' OR EXISTS (SELECT 1 FROM ms_BarcodeMapping m " &
         "WHERE m.Sku_Index = s.Sku_Index) THEN 'Y' ELSE '' END AS IsBarcode FROM ms_SKU s "
+    ' The SKU (alias s) that a barcode names, as its Barcode1 or a barcode mapped to it: pass the barcode twice.
+    Private Const SkuOfBarcode As String = "(s.Barcode1 = ? OR s.Sku_Index IN (SELECT Sku_Index FROM ms_BarcodeMapping WHERE Barcode = ?))"
 
     Public Function GetSKU_By_SKU_ID_Like_Search(ByVal objsession As Session, ByVal pstrSKU_ID As String) As DataSet
         Return Query(SkuRow & "WHERE s.Sku_Id LIKE '%' || ? || '%' ORDER BY s.Sku_Id", pstrSKU_ID)
@@ -14,8 +16,7 @@ Partial Public Class Service
 
     ' The SKUs on a receipt's lines; an empty barcode lists them all.
     Public Function GetSKU_By_Barcode_Order(ByVal objsession As Session, ByVal psrtOrder_Index As String, ByVal psrtBarcode As String) As DataSet
-        Return Query(SkuRow & "WHERE s.Sku_Index IN (SELECT Sku_Index FROM tb_OrderItem WHERE Order_Index = ?) AND (? = '' OR s.Barcode1 = ? " &
-                     "OR s.Sku_Index IN (SELECT Sku_Index FROM ms_BarcodeMapping WHERE Barcode = ?)) ORDER BY s.Sku_Id",
+        Return Query(SkuRow & "WHERE s.Sku_Index IN (SELECT Sku_Index FROM tb_OrderItem WHERE Order_Index = ?) AND (? = '' OR " & SkuOfBarcode & ") ORDER BY s.Sku_Id",
                      psrtOrder_Index, psrtBarcode, psrtBarcode, psrtBarcode)
     End Function
 

@@ -52,7 +52,7 @@ INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Cus
   ('0010000000005', '0010000000004', '0010000000001', '0010000000002', 'L2602', 50, 150);
 
 -- ==== documents that the menus count ====
-CREATE TABLE tb_Order (Order_Index TEXT PRIMARY KEY, Order_No TEXT NOT NULL, Status INTEGER NOT NULL DEFAULT 1);
+CREATE TABLE tb_Order (Order_Index TEXT PRIMARY KEY, Order_No TEXT NOT NULL);
 CREATE TABLE tb_OrderItem (OrderItem_Index INTEGER PRIMARY KEY AUTOINCREMENT, Order_Index TEXT NOT NULL, Sku_Index TEXT NOT NULL,
   ItemStatus_Index TEXT NOT NULL, Total_Qty REAL NOT NULL DEFAULT 0, Putaway_Qty REAL NOT NULL DEFAULT 0);
 -- Status: 1 waits for picking, 2 picked, 3 loaded; HandOver_Status: 0 waits for the goods check once picked, 1 checked
@@ -116,11 +116,13 @@ INSERT INTO tb_PurchaseOrderItem VALUES ('RC00000001', 'RC00000001', '0010000000
 
 -- ==== putaway, stock check ====
 -- Receipts waiting for putaway (their header columns come with the receipt section; the owner is that of the stock put away).
+-- Scan 8850000000011 (AB-1001) on RC-PA-0001; on RC-PA-0002 8850000000028, 8859999000001 and 8850000000035 (CD-2001, DAMAGE and GOOD).
 INSERT INTO tb_Order (Order_Index, Order_No, Ref_No1, Customer_Index) VALUES
   ('PA00000001', 'RC-PA-0001', 'PO-PA-01', '0010000000001'), ('PA00000002', 'RC-PA-0002', 'PO-PA-02', '0010000000002');
 INSERT INTO tb_OrderItem (Order_Index, Sku_Index, ItemStatus_Index, Total_Qty, Putaway_Qty) VALUES
   ('PA00000001', '0010000000001', '0010000000001', 20, 10),
-  ('PA00000002', '0010000000002', '0010000000001', 12, 0), ('PA00000002', '0010000000005', '0010000000001', 30, 0);
+  ('PA00000002', '0010000000002', '0010000000001', 12, 0), ('PA00000002', '0010000000005', '0010000000001', 30, 0),
+  ('PA00000002', '0010000000003', '0010000000002', 10, 0), ('PA00000002', '0010000000003', '0010000000001', 3, 0);
 -- one carton barcode printed on two SKUs
 INSERT INTO ms_BarcodeMapping (Sku_Index, Barcode) VALUES ('0010000000002', '8859999000001'), ('0010000000005', '8859999000001');
 -- a pallet with its tag GUID, and loose stock of the same SKU
@@ -150,13 +152,13 @@ INSERT INTO tb_TransferOrderItem (TransferStatusLocation_Index, TransferOrder_In
 -- ==== stock count ====
 ALTER TABLE tb_Adjust ADD COLUMN DocumentType TEXT NOT NULL DEFAULT '';
 ALTER TABLE ms_SKU ADD COLUMN Package_Id TEXT NOT NULL DEFAULT 'ชิ้น';
-CREATE TABLE IF NOT EXISTS ms_Barcode_Sharp (Barcode_Index INTEGER PRIMARY KEY AUTOINCREMENT, Description TEXT NOT NULL,
+CREATE TABLE ms_Barcode_Sharp (Barcode_Index INTEGER PRIMARY KEY AUTOINCREMENT, Description TEXT NOT NULL,
   Start_Model INTEGER NOT NULL, End_Model INTEGER NOT NULL, Start_Serial_No INTEGER NOT NULL, End_Serial_No INTEGER NOT NULL);
 -- A count line: document x location x SKU x item status; Sku_Index NULL is a location with nothing in the system.
 -- Status: 1 not counted, 2 counted, 3 not found.
 CREATE TABLE tb_AdjustItemLocation (AdjustItemLocation_Index INTEGER PRIMARY KEY AUTOINCREMENT, Adjust_Index TEXT NOT NULL,
-  Location_Index TEXT NOT NULL, Sku_Index TEXT, ItemStatus_Index TEXT, Qty_Bal REAL NOT NULL DEFAULT 0,
-  Count_1st_Total_Qty REAL NOT NULL DEFAULT 0, Status INTEGER NOT NULL DEFAULT 1);
+  Location_Index TEXT NOT NULL, Sku_Index TEXT, ItemStatus_Index TEXT, Count_1st_Total_Qty REAL NOT NULL DEFAULT 0,
+  Status INTEGER NOT NULL DEFAULT 1);
 
 -- AB1001S0000123 splits into model AB-1001 and serial S0000123; 8850000009998 is on the cartons of CD-2001 and CD-2002.
 INSERT INTO ms_Barcode_Sharp (Description, Start_Model, End_Model, Start_Serial_No, End_Serial_No) VALUES ('AB-1001', 1, 6, 7, 14);
@@ -165,16 +167,16 @@ INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Cus
   ('0010000000005', '0010000000003', '0010000000001', '0010000000002', 'L2602', 5, 30);
 INSERT INTO tb_Adjust (Adjust_Index, Adjust_No, DocumentType) VALUES ('AD00000001', 'ADJ-2601-001', 'ตรวจนับประจำเดือน'),
   ('AD00000002', 'ADJ-2601-002', 'ตรวจนับประจำปี');
-INSERT INTO tb_AdjustItemLocation (Adjust_Index, Location_Index, Sku_Index, ItemStatus_Index, Qty_Bal) VALUES
-  ('AD00000001', '0010000000001', '0010000000001', '0010000000001', 8), ('AD00000001', '0010000000002', '0010000000002', '0010000000001', 10),
-  ('AD00000001', '0010000000005', '0010000000003', '0010000000001', 5), ('AD00000001', '0010000000005', '0010000000004', '0010000000001', 50),
-  ('AD00000001', '0010000000004', NULL, NULL, 0), ('AD00000002', '0010000000003', '0010000000003', '0010000000001', 30);
+INSERT INTO tb_AdjustItemLocation (Adjust_Index, Location_Index, Sku_Index, ItemStatus_Index) VALUES
+  ('AD00000001', '0010000000001', '0010000000001', '0010000000001'), ('AD00000001', '0010000000002', '0010000000002', '0010000000001'),
+  ('AD00000001', '0010000000005', '0010000000003', '0010000000001'), ('AD00000001', '0010000000005', '0010000000004', '0010000000001'),
+  ('AD00000001', '0010000000008', NULL, NULL), ('AD00000002', '0010000000003', '0010000000003', '0010000000001');
 -- ==== end stock count ====
 
 -- ==== picking, goods check ====
 -- A withdraw line is picked when Picked_Qty reaches Qty, checked (goods check) when Checked_Qty does;
--- SalesOrder_Index names the DO/SO the line serves.
-ALTER TABLE tb_WithdrawItem ADD COLUMN SalesOrder_Index TEXT NOT NULL DEFAULT '';
+-- tb_Withdraw.SalesOrder_Index names the DO/SO the withdrawal serves (and is loaded for).
+ALTER TABLE tb_Withdraw ADD COLUMN SalesOrder_Index TEXT NOT NULL DEFAULT '';
 ALTER TABLE tb_WithdrawItem ADD COLUMN Picked_Qty REAL NOT NULL DEFAULT 0;
 ALTER TABLE tb_WithdrawItem ADD COLUMN Checked_Qty REAL NOT NULL DEFAULT 0;
 ALTER TABLE tb_Withdraw ADD COLUMN Picking_Start TEXT;
@@ -182,29 +184,32 @@ ALTER TABLE tb_SalesOrder ADD COLUMN SubRoute_No TEXT NOT NULL DEFAULT '';
 
 -- To pick: WD-PK-001 scans 8850000000011 at A-01-01 and 8850000000035 at A-02-01, WD-PK-002 8850000000028 at A-01-02 and
 -- 8850000000042 at B-01-01; PK-4001 of WD-PK-003 has no barcode yet (LP_frmMapBarByPicking sets one). WD-PK-004 waits for the goods check.
+-- Once picked they load under their SOs: SO-PK-001 (WD-PK-001), SO-PK-002 (WD-PK-002 and WD-PK-004), SO-PK-003 (WD-PK-003).
 INSERT INTO ms_SKU (Sku_Index, Sku_Id, Str1, Qty_Per_Pallet, Unit_Width, Unit_Length, Unit_Height, Volume, Weight) VALUES
   ('PK00000001', 'PK-4001', 'กาต้มน้ำไฟฟ้า', 48, 20, 20, 25, 0.01, 2);
 INSERT INTO tb_LocationBalance (Location_Index, Sku_Index, ItemStatus_Index, Customer_Index, PLot, Qty_Bal, Weight_Bal) VALUES
   ('0010000000004', 'PK00000001', '0010000000001', '0010000000001', 'L2603', 20, 40);
 INSERT INTO tb_SalesOrder (SalesOrder_Index, SalesOrder_No, Customer_Index, SubRoute_No) VALUES
-  ('PK00000001', 'SO-PK-001', '0010000000001', 'R01-1'), ('PK00000002', 'SO-PK-002', '0010000000002', 'R02-1');
-INSERT INTO tb_Withdraw (Withdraw_Index, Withdraw_No, Status, HandOver_Status) VALUES
-  ('PK00000001', 'WD-PK-001', 1, 0), ('PK00000002', 'WD-PK-002', 1, 0), ('PK00000003', 'WD-PK-003', 1, 0),
-  ('PK00000004', 'WD-PK-004', 2, 0);
-INSERT INTO tb_WithdrawItem (Withdraw_Index, Sku_Index, ItemStatus_Index, Location_Index, Qty, SalesOrder_Index, Picked_Qty) VALUES
-  ('PK00000001', '0010000000001', '0010000000001', '0010000000001', 2, 'PK00000001', 0),
-  ('PK00000001', '0010000000003', '0010000000001', '0010000000003', 5, 'PK00000001', 0),
-  ('PK00000002', '0010000000002', '0010000000001', '0010000000002', 3, 'PK00000002', 0),
-  ('PK00000002', '0010000000004', '0010000000001', '0010000000005', 4, 'PK00000002', 0),
-  ('PK00000003', 'PK00000001', '0010000000001', '0010000000004', 6, 'PK00000001', 0),
-  ('PK00000004', '0010000000001', '0010000000001', '0010000000001', 1, 'PK00000002', 1),
-  ('PK00000004', '0010000000004', '0010000000001', '0010000000005', 3, 'PK00000002', 3);
+  ('PK00000001', 'SO-PK-001', '0010000000001', 'R01-1'), ('PK00000002', 'SO-PK-002', '0010000000002', 'R02-1'),
+  ('PK00000003', 'SO-PK-003', '0010000000001', 'R01-2');
+INSERT INTO tb_SalesOrderItem (SalesOrder_Index, Sku_Index, Qty) VALUES ('PK00000001', '0010000000001', 2), ('PK00000001', '0010000000003', 5),
+  ('PK00000002', '0010000000001', 1), ('PK00000002', '0010000000002', 3), ('PK00000002', '0010000000004', 7), ('PK00000003', 'PK00000001', 6);
+INSERT INTO tb_Withdraw (Withdraw_Index, Withdraw_No, Status, HandOver_Status, SalesOrder_Index) VALUES
+  ('PK00000001', 'WD-PK-001', 1, 0, 'PK00000001'), ('PK00000002', 'WD-PK-002', 1, 0, 'PK00000002'), ('PK00000003', 'WD-PK-003', 1, 0, 'PK00000003'),
+  ('PK00000004', 'WD-PK-004', 2, 0, 'PK00000002');
+INSERT INTO tb_WithdrawItem (Withdraw_Index, Sku_Index, ItemStatus_Index, Location_Index, Qty, Picked_Qty) VALUES
+  ('PK00000001', '0010000000001', '0010000000001', '0010000000001', 2, 0),
+  ('PK00000001', '0010000000003', '0010000000001', '0010000000003', 5, 0),
+  ('PK00000002', '0010000000002', '0010000000001', '0010000000002', 3, 0),
+  ('PK00000002', '0010000000004', '0010000000001', '0010000000005', 4, 0),
+  ('PK00000003', 'PK00000001', '0010000000001', '0010000000004', 6, 0),
+  ('PK00000004', '0010000000001', '0010000000001', '0010000000001', 1, 1),
+  ('PK00000004', '0010000000004', '0010000000001', '0010000000005', 3, 3);
 
 -- ==== end picking, goods check ====
 
 -- ==== loading, cross-dock ====
--- The DO/SO a withdrawal was picked for, and the lot and customer SO ref (ERP_Location) of each picked line.
-ALTER TABLE tb_Withdraw ADD COLUMN SalesOrder_Index TEXT NOT NULL DEFAULT '';
+-- The lot and customer SO ref (ERP_Location) of each picked line (the withdrawal's DO/SO comes with the picking section).
 ALTER TABLE tb_WithdrawItem ADD COLUMN PLot TEXT NOT NULL DEFAULT '';
 ALTER TABLE tb_WithdrawItem ADD COLUMN ERP_Location TEXT NOT NULL DEFAULT '';
 -- Str2: the customer's SO ref printed on cross-dock TAGs; Vehicle_No: the plate that loads the order.
@@ -224,7 +229,7 @@ CREATE TABLE tb_CrossDock (GUID TEXT PRIMARY KEY, SalesOrder_Index TEXT NOT NULL
   Withdraw_Index TEXT NOT NULL DEFAULT '');
 CREATE VIEW VIEW_Vihicle AS SELECT v.Vehicle_Id, e.Employee_Index, e.Employee_name FROM ms_Vehicle v JOIN ms_Employee e ON e.Employee_Index = v.Employee_Index;
 CREATE VIEW VIEW_LoadingCrossDock AS SELECT s.SalesOrder_Index, s.SalesOrder_No, s.Status, i.SalesOrderItem_Index, i.Sku_Index, k.Sku_Id,
-  k.Str1 AS Sku_Name, '' AS Package_Index, i.Qty, CAST(IFNULL((SELECT SUM(wi.Qty) FROM tb_Withdraw w JOIN tb_WithdrawItem wi ON wi.Withdraw_Index = w.Withdraw_Index
+  k.Str1 AS Sku_Name, k.Sku_Index AS Package_Index, i.Qty, CAST(IFNULL((SELECT SUM(wi.Qty) FROM tb_Withdraw w JOIN tb_WithdrawItem wi ON wi.Withdraw_Index = w.Withdraw_Index
   WHERE w.SalesOrder_Index = s.SalesOrder_Index AND wi.Sku_Index = i.Sku_Index AND w.Status = 3), 0) AS REAL) AS Qty_Withdraw
   FROM tb_SalesOrder s JOIN tb_SalesOrderItem i ON i.SalesOrder_Index = s.SalesOrder_Index JOIN ms_SKU k ON k.Sku_Index = i.Sku_Index;
 -- Cartons received: in stock, or received by cross-dock.

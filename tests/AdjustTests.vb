@@ -1,5 +1,5 @@
 ' Stock count (menu "ตรวจนับสินค้า"): frmAdjustMain and frmAdjustDetail with the seed documents
-' ADJ-2601-001 (A-01-01 AB-1001, A-01-02 AB-1002, A-02-02 empty, B-01-01 CD-2001 and CD-2002) and ADJ-2601-002.
+' ADJ-2601-001 (A-01-01 AB-1001, A-01-02 AB-1002, B-01-01 CD-2001 and CD-2002, RCV-01 empty) and ADJ-2601-002.
 Public Class AdjustTests
     Inherits WmsTest
 
@@ -39,7 +39,7 @@ Public Class AdjustTests
             Sub(m)
                 Assert.Equal("ADJ-2601-001", m.cboAdjust_No.Text)
                 Assert.Equal("ตรวจนับประจำเดือน", m.txtDocumentType.Text)
-                Assert.Equal("A-01-01 ยังไม่นับ; A-01-02 ยังไม่นับ; A-02-02 ยังไม่นับ; B-01-01 ยังไม่นับ", Rows(m.dgAdjust_Detail))
+                Assert.Equal("A-01-01 ยังไม่นับ; A-01-02 ยังไม่นับ; B-01-01 ยังไม่นับ; RCV-01 ยังไม่นับ", Rows(m.dgAdjust_Detail))
                 Drive(Sub() Click(m, "btnEdit"), Message("มีรายการที่ยังไม่ได้ตรวจนับไม่สามารถยืนยันรายการได้"))
                 Drive(Sub() Click(m, "btnSerail"), [On](Of frmAdjustDetail)(
                     Sub(d)
@@ -49,11 +49,11 @@ Public Class AdjustTests
                         Drive(Sub() Enter(d.txtAdjust_Qty, "7"), Message("บันทึกข้อมูลเรียบร้อย"))
                         Count(d, "A-01-02", "8850000000028", "12")
                         Count(d, "B-01-01", "", "0")
-                        Count(d, "A-02-02", "", "0")
-                        Assert.Equal("A-01-01 AB-1001 นับแล้ว; A-01-02 AB-1002 นับแล้ว; A-02-02 นับแล้ว; B-01-01 CD-2001 นับแล้ว; B-01-01 CD-2002 นับแล้ว", Rows(d.dgAdjust_Detail))
+                        Count(d, "RCV-01", "", "0")
+                        Assert.Equal("A-01-01 AB-1001 นับแล้ว; A-01-02 AB-1002 นับแล้ว; B-01-01 CD-2001 นับแล้ว; B-01-01 CD-2002 นับแล้ว; RCV-01 นับแล้ว", Rows(d.dgAdjust_Detail))
                         d.Close()
                     End Sub))
-                Assert.Equal("A-01-01 นับแล้ว; A-01-02 นับแล้ว; A-02-02 นับแล้ว; B-01-01 นับแล้ว", Rows(m.dgAdjust_Detail))
+                Assert.Equal("A-01-01 นับแล้ว; A-01-02 นับแล้ว; B-01-01 นับแล้ว; RCV-01 นับแล้ว", Rows(m.dgAdjust_Detail))
                 Drive(Sub() Click(m, "btnEdit"), Message("ยืนยันเรียบร้อยแล้ว"))
                 Assert.Equal("ADJ-2601-002", m.cboAdjust_No.Text)
                 Assert.Equal(1, CType(m.cboAdjust_No.DataSource, DataTable).Rows.Count)
@@ -75,14 +75,14 @@ Public Class AdjustTests
                          End Sub))
                      Assert.Equal("CD-2002", d.txtModel.Text)
                      Drive(Sub() Enter(d.txtAdjust_Qty, "45"), Message("บันทึกข้อมูลเรียบร้อย"))
-                     Assert.EndsWith("B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 นับแล้ว", Rows(d.dgAdjust_Detail))
+                     Assert.Contains("B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 นับแล้ว;", Rows(d.dgAdjust_Detail))
                  End Sub)
     End Sub
 
     <Fact>
     Public Sub AddsSkuNotOnDocumentAndMarksLineNotFound()
         OnDetail(Sub(d)
-                     For Each loc As String In {"A-01-01", "A-02-02"}
+                     For Each loc As String In {"A-01-01", "RCV-01"}
                          Enter(d.txtLocation, loc)
                          Drive(Sub() Enter(d.txtBarcode, "8850000000059"), Question("ต้องการเพิ่ม Model : 8850000000059", True))
                          Assert.Equal({"EF-3001", "ไมโครเวฟ", "ชิ้น"}, {d.txtModel.Text, d.txtSku_Name.Text, d.txtAdjust_Unit.Text})
@@ -92,8 +92,8 @@ Public Class AdjustTests
                      Application.DoEvents()
                      d.dgAdjust_Detail.CurrentRowIndex = 2
                      Drive(Sub() Click(d, "btnNoList"), Message("ยืนยันไม่พบรายการ"))
-                     Assert.Equal("A-01-01 AB-1001 ยังไม่นับ; A-01-01 EF-3001 นับแล้ว; A-01-02 AB-1002 ไม่พบสินค้า; A-02-02 EF-3001 นับแล้ว; " &
-                                  "B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 ยังไม่นับ", Rows(d.dgAdjust_Detail))
+                     Assert.Equal("A-01-01 AB-1001 ยังไม่นับ; A-01-01 EF-3001 นับแล้ว; A-01-02 AB-1002 ไม่พบสินค้า; " &
+                                  "B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 ยังไม่นับ; RCV-01 EF-3001 นับแล้ว", Rows(d.dgAdjust_Detail))
                  End Sub)
     End Sub
 

@@ -58,33 +58,65 @@ Public Class LoadingTests
         Assert.Equal(4.0, Rows(d.grdLoadingItem)(0)("Loading_QTY"))
     End Sub
 
-    <Fact>
-    Public Sub SalesOrderLoadsByQuantityAndSerialOffTheReleaseList()
+    ' LP_frmMenu's "รอตรวจปล่อยรถ": the order found in LP_frmSORelease and loaded in LP_frmLoadingDetail; it then leaves the list.
+    Private Shared Sub Release(ByVal so As String, ByVal handler As Action(Of LP_frmLoadingDetail))
         Dim menu As LP_frmMenu = Open(New LP_frmMenu With {.objBusiness_User = Login()})
         Drive(Sub() Click(menu, "btnLoading"),
               [On](Of LP_frmSORelease)(
                   Sub(r)
-                      Enter(r.txtSalesOrder_No, "SO-LD0002")
-                      Drive(Sub() Click(r, "btnSelect"),
-                            [On](Of LP_frmLoadingDetail)(
-                                Sub(d)
-                                    Assert.Equal({"0/5", "1/2"}, Rows(d.grdLoadingItem).Select(Function(x) x("Pending_Qty").ToString()))
-                                    Enter(d.txtVehicle_License_No, "70LD01")
-                                    Assert.Equal("สมศักดิ์ ขับดี", d.txtDriver_Name.Text)
-                                    Drive(Sub() Click(d, "btnAuto"), Message("กรุณาป้อนจำนวนตาม DO/SO"))
-                                    Drive(Sub() Enter(d.txtTotal_Qty, "5"), Message("บันทึกข้อมูลเรียบร้อยแล้ว"))
-                                    Assert.Equal("6/7", d.lblRemain.Text)
-                                    Drive(Sub() Enter(d.txtBarcode, "8850000400011"),
-                                          [On](Of LP_frmLoadingItem_SN)(
-                                              Sub(s)
-                                                  s.txtBarcode.Text = "8850000400011"
-                                                  Drive(Sub() Enter(s.txtSN, "TV40-0002"), Message("Loading สินค้ารายการนี้ครบแล้ว"), Message("บันทึกข้อมูลเรียบร้อย"))
-                                              End Sub),
-                                          Message("Load สินค้าเรียบร้อยแล้ว"))
-                                End Sub))
-                      Assert.DoesNotContain(Rows(r.grdSalesOrder), Function(x) x("SalesOrder_No") = "SO-LD0002")
+                      Enter(r.txtSalesOrder_No, so)
+                      Drive(Sub() Click(r, "btnSelect"), [On](handler))
+                      Assert.DoesNotContain(Rows(r.grdSalesOrder), Function(x) x("SalesOrder_No") = so)
                       r.Close()
                   End Sub))
+    End Sub
+
+    ' WD-PK-001 picked in frmMenu's "เบิกสินค้า", then its SO-PK-001 loaded to the end.
+    <Fact>
+    Public Sub PickedWithdrawalLoadsBySalesOrderOffTheReleaseList()
+        Dim plain As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
+        Drive(Sub() Click(plain, "btnPicking"),
+              [On](Of frmPickingMain)(
+                  Sub(m)
+                      Drive(Sub() Click(m, "btnPick"),
+                            [On](Of LP_frmPickingItem_Non_SN)(
+                                Sub(p)
+                                    Enter(p.txtBarcode, "8850000000011")
+                                    Drive(Sub() Enter(p.txtLocation, "A-01-01"), Message("บันทึกข้อมูลการเบิกเรียบร้อย"))
+                                    Enter(p.txtBarcode, "8850000000035")
+                                    Drive(Sub() Enter(p.txtLocation, "A-02-01"), Message("เบิกสินค้าเรียบร้อยแล้ว"))
+                                End Sub))
+                      m.Close()
+                  End Sub))
+        Release("SO-PK-001",
+            Sub(d)
+                Assert.Equal({"0/2", "0/5"}, Rows(d.grdLoadingItem).Select(Function(x) x("Pending_Qty").ToString()))
+                Enter(d.txtVehicle_License_No, "70LD02")
+                Enter(d.txtBarcode, "8850000000011")
+                Drive(Sub() Enter(d.txtTotal_Qty, "2"), Message("บันทึกข้อมูลเรียบร้อยแล้ว"))
+                Enter(d.txtBarcode, "8850000000035")
+                Drive(Sub() Enter(d.txtTotal_Qty, "5"), Message("Load สินค้าเรียบร้อยแล้ว"), Message("บันทึกข้อมูล และ Load สินค้าเรียบร้อยแล้ว"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalesOrderLoadsByQuantityAndSerialOffTheReleaseList()
+        Release("SO-LD0002",
+            Sub(d)
+                Assert.Equal({"0/5", "1/2"}, Rows(d.grdLoadingItem).Select(Function(x) x("Pending_Qty").ToString()))
+                Enter(d.txtVehicle_License_No, "70LD01")
+                Assert.Equal("สมศักดิ์ ขับดี", d.txtDriver_Name.Text)
+                Drive(Sub() Click(d, "btnAuto"), Message("กรุณาป้อนจำนวนตาม DO/SO"))
+                Drive(Sub() Enter(d.txtTotal_Qty, "5"), Message("บันทึกข้อมูลเรียบร้อยแล้ว"))
+                Assert.Equal("6/7", d.lblRemain.Text)
+                Drive(Sub() Enter(d.txtBarcode, "8850000400011"),
+                      [On](Of LP_frmLoadingItem_SN)(
+                          Sub(s)
+                              s.txtBarcode.Text = "8850000400011"
+                              Drive(Sub() Enter(s.txtSN, "TV40-0002"), Message("Loading สินค้ารายการนี้ครบแล้ว"), Message("บันทึกข้อมูลเรียบร้อย"))
+                          End Sub),
+                      Message("Load สินค้าเรียบร้อยแล้ว"))
+            End Sub)
     End Sub
 
     ' LP_frmLoadingDetail shown as LP_frmSORelease shows it.

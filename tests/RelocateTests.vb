@@ -29,7 +29,7 @@ Public Class RelocateTests
                                            Scan(f, "A-01-02", Tag)
                                            Assert.Equal("15", f.txtOldQty.Text)
                                            Scan(f, "RCV-01", Tag)
-                                           Assert.Equal("5", f.txtOldQty.Text)
+                                           Assert.Equal({"สินค้าดี", "5"}, {f.cboOldItemStatus.Text, f.txtOldQty.Text})
                                            f.Close()
                                        End Sub))
     End Sub
@@ -68,6 +68,7 @@ Public Class RelocateTests
                                                     f.grdTransferItem.CurrentRowIndex = row
                                                     Drive(Sub() Enter(f.txtLocation, "A-02-02"), Message("บันทึกข้อมูลการย้ายเรียบร้อยแล้ว"))
                                                 Next
+                                                Drive(Sub() Enter(f.txtLocation, "A-02-02"), Message("รายการนี้ย้ายแล้ว"))
                                                 Drive(Sub() Click(f, "btnConfirm"), Question("TO-RL-0001", True), Message("ยืนยันเรียบร้อยแล้ว"))
                                                 Assert.Equal("TO-RL-0002", f.cboTransfer.Text)
                                                 Assert.Equal(1, DirectCast(f.cboTransfer.DataSource, DataTable).Rows.Count)

@@ -4,8 +4,7 @@ Imports WmsStandIn.WebReference
 
 Partial Public Class Service
     Public Function CheckMultiBarcode_Promotion(ByVal objsession As Session, ByVal pstrSku_Index As String, ByVal pstrBarcode As String) As Boolean
-        Return Scalar("SELECT 1 FROM ms_SKU s WHERE (? = '' OR s.Sku_Index = ?) AND (s.Barcode1 = ? OR EXISTS " &
-                      "(SELECT 1 FROM ms_BarcodeMapping m WHERE m.Sku_Index = s.Sku_Index AND m.Barcode = ?))",
+        Return Scalar("SELECT 1 FROM ms_SKU s WHERE (? = '' OR s.Sku_Index = ?) AND " & SkuOfBarcode,
                       pstrSku_Index, pstrSku_Index, pstrBarcode, pstrBarcode) IsNot Nothing
     End Function
 End Class

@@ -4,7 +4,6 @@ Imports WmsStandIn.WebReference
 
 Partial Public Class Service
     Public Function Checking_Barcode_Dupp(ByVal objsession As Session, ByVal pstrBarcode As String) As DataSet
-        Return Query("SELECT Sku_Index FROM ms_SKU WHERE Barcode1 = ? OR Sku_Id = ? " &
-                     "OR Sku_Index IN (SELECT Sku_Index FROM ms_BarcodeMapping WHERE Barcode = ?) ORDER BY Sku_Id", pstrBarcode, pstrBarcode, pstrBarcode)
+        Return Query("SELECT Sku_Index FROM ms_SKU s WHERE s.Sku_Id = ? OR " & SkuOfBarcode & " ORDER BY Sku_Id", pstrBarcode, pstrBarcode, pstrBarcode)
     End Function
 End Class

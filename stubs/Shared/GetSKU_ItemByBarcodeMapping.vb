@@ -4,7 +4,6 @@ Imports WmsStandIn.WebReference
 
 Partial Public Class Service
     Public Function GetSKU_ItemByBarcodeMapping(ByVal objsession As Session, ByVal pstr_barcode As String) As DataSet
-        Return Query("SELECT Sku_Index, Sku_Id, Str1 AS Sku_Name, Barcode1 FROM ms_SKU WHERE Barcode1 = ? " &
-                     "OR Sku_Index IN (SELECT Sku_Index FROM ms_BarcodeMapping WHERE Barcode = ?)", pstr_barcode, pstr_barcode)
+        Return Query("SELECT Sku_Index, Sku_Id, Str1 AS Sku_Name, Barcode1 FROM ms_SKU s WHERE " & SkuOfBarcode, pstr_barcode, pstr_barcode)
     End Function
 End Class

@@ -3,6 +3,6 @@ Imports WmsStandIn.WebReference
 
 Partial Public Class Service
     Public Function getItemStatus(ByVal objsession As Session, ByVal strwhere As String) As DataSet
-        Return Query("SELECT ItemStatus_Index, ItemStatus_Id, Description FROM ms_ItemStatus WHERE 1 = 1 " & strwhere & " ORDER BY ItemStatus_Id")
+        Return Query("SELECT ItemStatus_Index, ItemStatus_Id, Description FROM ms_ItemStatus WHERE 1 = 1 " & strwhere & " ORDER BY ItemStatus_Index")
     End Function
 End Class
