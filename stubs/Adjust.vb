@@ -92,7 +92,7 @@ Partial Public Class Service
         Dim sku As Object = Scalar("SELECT Sku_Index FROM " & SkuOf & " s", sku_Barcode, sku_Barcode, sku_Barcode, sku_Barcode)
         If loc Is Nothing OrElse sku Is Nothing Then Return False
         Dim status As Object = If(Scalar("SELECT ItemStatus_Index FROM tb_LocationBalance WHERE Location_Index = ? AND Sku_Index = ?", loc, sku),
-                                  Scalar("SELECT ItemStatus_Index FROM ms_ItemStatus ORDER BY ItemStatus_Index"))
+                                  Scalar("SELECT " & FirstItemStatus))
         If piNewItem = 1 Then
             Return Exec("INSERT INTO tb_AdjustItemLocation (Adjust_Index, Location_Index, Sku_Index, ItemStatus_Index, Count_1st_Total_Qty, Status) " &
                         "VALUES (?, ?, ?, ?, ?, 2)", adjust_index, loc, sku, status, Count_1st_Total_Qty) > 0

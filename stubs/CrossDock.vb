@@ -29,7 +29,7 @@ Partial Public Class Service
         If line Is Nothing Then Return ""
         Dim n As String = Scalar("SELECT printf('%05d', COUNT(*) + 1) FROM tb_Withdraw WHERE Withdraw_Index LIKE 'LDX%'").ToString()
         Exec("INSERT INTO tb_Withdraw (Withdraw_Index, Withdraw_No, Status, HandOver_Status, SalesOrder_Index) VALUES (?, ?, 2, 1, ?)", "LDX" & n, "WXD-" & n, line("SalesOrder_Index"))
-        Exec("INSERT INTO tb_WithdrawItem (Withdraw_Index, Sku_Index, ItemStatus_Index, Qty, ERP_Location) SELECT ?, ?, (SELECT MIN(ItemStatus_Index) FROM ms_ItemStatus), ?, Str2 " &
+        Exec("INSERT INTO tb_WithdrawItem (Withdraw_Index, Sku_Index, ItemStatus_Index, Qty, ERP_Location) SELECT ?, ?, " & FirstItemStatus & ", ?, Str2 " &
              "FROM tb_SalesOrder WHERE SalesOrder_Index = ?", "LDX" & n, Sku_Index, Total_Qty, line("SalesOrder_Index"))
         Exec("UPDATE tb_CrossDock SET Withdraw_Index = ? WHERE GUID = ?", "LDX" & n, GUID)
         Return "LDX" & n
