@@ -546,10 +546,12 @@ Public Class LP_frmAdjustDetail_Sharp
                                 pfrmPickingItem.StrBarcode1_Sku = pStrBarcode1
 
                                 pfrmPickingItem.ShowDialog()
-                                ' If the picker returns an empty Sku_Index, _StrSku_Index keeps
-                                ' its previous value.
+                                pfrmPickingItem.Dispose()
+                                ' If the picker returns an empty Sku_Index, the scan stops here.
                                 If pfrmPickingItem.Sku_Index <> "" Then
                                     _StrSku_Index = pfrmPickingItem.Sku_Index
+                                Else
+                                    Exit Sub
                                 End If
 
 
@@ -615,6 +617,7 @@ Public Class LP_frmAdjustDetail_Sharp
                                 Me.txtAdjust_Qty.Focus()
                             End If
                         Else
+                            isNewadjustLocation = False
                             objDataSet = objBusinessTmp.GetAdjustItemLocation_SKU(_objBusiness_User, _
                                     _Adjust_Index, Me.txtLocation.Text, _StrSku_Index)
                             objDataTable = objDataSet.Tables(0)
