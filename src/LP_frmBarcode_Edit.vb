@@ -196,7 +196,7 @@ Public Class LP_frmBarcode_Edit
             iDt = New DataTable
             iDs = I_ServiceRef.GetDataBarcode_Sharp(objBusiness_User, " AND Description = '" & txtDescription.Text.Replace("'", "''").Trim & "'")
             iDt = iDs.Tables(0)
-            If iDt.Rows.Count > 0 Then
+            If iDt.Rows.Count > 0 AndAlso Barcode_Index = 0 Then
                 Barcode_Index = CInt(iDt.Rows(0)("Barcode_Index").ToString)
             End If
             Return True
