@@ -69,7 +69,7 @@ Public Class LP_frmCheckStock_Sharp
             End If
             Dim ldt As New DataTable
             Dim Ds As New DataSet
-            Dim intTotal As Integer = 0
+            Dim decTotal As Decimal = 0
             Cursor.Current = Cursors.WaitCursor
 
             Ds = objBL.GetBalanceBySKU_Barcode1(_objBusiness_User, ldtCode.Rows(0)("Barcode1").ToString, strCondition)
@@ -77,10 +77,10 @@ Public Class LP_frmCheckStock_Sharp
             Dim cnt As Integer
             If ldt.Rows.Count > 0 Then
                 For cnt = 0 To ldt.Rows.Count - 1
-                    intTotal += ldt.Rows(cnt)("Qty_Bal")
+                    decTotal += ldt.Rows(cnt)("Qty_Bal")
                 Next
 
-                Me.txtQty.Text = Format(intTotal, "#,##0.00")
+                Me.txtQty.Text = Format(decTotal, "#,##0.00")
             Else
                 Cursor.Current = Cursors.Default
                 _MsgAlert.ShowMessage("ไม่พบ Barcode  : " & Me.txtBarcode.Text & " ในระบบ")
@@ -217,14 +217,18 @@ Public Class LP_frmCheckStock_Sharp
     End Sub
 
     Private Sub txtSku_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSku.KeyPress
-        If AccessKey(e) = True Then
-            If Me.txtBarcode.Text = "" Then
-                _MsgAlert.ShowMessage("กรุณาป้อน Barcode")
-                Me.txtBarcode.Focus()
-                Exit Sub
-            Else
-                GetBalance(Me.txtBarcode.Text.Trim)
+        Try
+            If AccessKey(e) = True Then
+                If Me.txtBarcode.Text = "" Then
+                    _MsgAlert.ShowMessage("กรุณาป้อน Barcode")
+                    Me.txtBarcode.Focus()
+                    Exit Sub
+                Else
+                    GetBalance(Me.txtBarcode.Text.Trim)
+                End If
             End If
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 End Class
