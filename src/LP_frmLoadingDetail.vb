@@ -241,7 +241,7 @@ Public Class LP_frmLoadingDetail
                 End If
 
                 '-----  เช็คว่า  Barcode ที่ป้อน ใน DO ยังไม่ครบทุกรายการ --------------------
-                oRowsBarcode = oDTSO.Select("Barcode1 = '" & txtBarcode.Text.Trim & "' AND Total_Qty <> Loading_Qty")
+                oRowsBarcode = oDTSO.Select("Barcode1 = '" & strBarcode & "' AND Total_Qty <> Loading_Qty")
                 If oRowsBarcode.Length = 0 Then
                     Cursor.Current = Cursors.Default
                     _MsgAlert.ShowMessage("Load สินค้ารายการนี้ครบแล้ว")
@@ -411,6 +411,7 @@ Public Class LP_frmLoadingDetail
                     Cursor.Current = Cursors.Default
                     _MsgAlert.ShowMessage("บันทึกข้อมูลใน Server ผิดพลาด กรุณาบันทึกใหม่อีกครั้ง")
                     txtTotal_Qty.Focus()
+                    Exit Sub
                 End If
 
                 GetSalesOrder_Detail(_SalesOrder_Index, grdLoadingItem.CurrentRowIndex)

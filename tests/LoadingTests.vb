@@ -109,7 +109,8 @@ Public Class LoadingTests
                 Drive(Sub() Click(d, "btnAuto"), Message("กรุณาป้อนจำนวนตาม DO/SO"))
                 Drive(Sub() Enter(d.txtTotal_Qty, "5"), Message("บันทึกข้อมูลเรียบร้อยแล้ว"))
                 Assert.Equal("6/7", d.lblRemain.Text)
-                Drive(Sub() Enter(d.txtBarcode, "8850000400011"),
+                Call New WebReference.Business_Layer().InsertBarcodeMapping(Login(), "LD00000001", "7770040")
+                Drive(Sub() Enter(d.txtBarcode, "7770040"),
                       [On](Of LP_frmLoadingItem_SN)(
                           Sub(s)
                               s.txtBarcode.Text = "8850000400011"
