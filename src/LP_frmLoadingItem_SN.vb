@@ -170,6 +170,9 @@ Public Class LP_frmLoadingItem_SN
                     _MsgConfirm.SetMessage("พบรายกา S/N ที่ยัง ไม่ได้บันทึก ท่านต้องการ บันทึกข้อมูลก่อนปิด ใช่หรือไม่")
                     If _MsgConfirm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                         Save()
+                        If _Current_SN.Rows.Count > 0 Then
+                            Exit Sub
+                        End If
                     End If
                 End If
             End If
@@ -202,7 +205,7 @@ Public Class LP_frmLoadingItem_SN
                     Exit Sub
                 End If
             End If
-            AddItem()
+            txtSN.Focus()
         Catch ex As Exception
             Windows.Forms.Cursor.Current = Cursors.Default
             MsgBox(ex.Message)
@@ -214,7 +217,7 @@ Public Class LP_frmLoadingItem_SN
             If AccessKey(e) = False Then
                 Exit Sub
             End If
-            If txtBarcode.Text.Trim = "" Then
+            If txtBarcode.Text.Trim = "" OrElse txtSN.Text.Trim = "" Then
                 Windows.Forms.Cursor.Current = Cursors.Default
                 _MsgAlert.ShowMessage("กรุณาป้อน S/N ")
                 txtSN.Focus()
@@ -354,6 +357,7 @@ Public Class LP_frmLoadingItem_SN
                     Else
                         Windows.Forms.Cursor.Current = Cursors.Default
                         _MsgAlert.ShowMessage("บันทึกข้อมูลใน Server ผิดพลาด กรุณาบันทึกใหม่อีกครั้ง")
+                        bError = True
                         txtBarcode.Text = ""
                         txtSN.Text = ""
                         txtBarcode.Focus()
@@ -376,6 +380,9 @@ Public Class LP_frmLoadingItem_SN
             Dim oDS As New DataSet
             ' A DataTable can belong to only one DataSet. The Reset after a successful save
             ' removes the table from this one, so the next Save can add it to a new DataSet.
+            If Not _Current_SN.DataSet Is Nothing Then
+                _Current_SN.DataSet.Tables.Remove(_Current_SN)
+            End If
             oDS.Tables.Add(_Current_SN)
             If _oBL.SaveLoadingData_Sharp(objBusiness_User, oDS) Then
                 Windows.Forms.Cursor.Current = Cursors.Default

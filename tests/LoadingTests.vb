@@ -113,7 +113,7 @@ Public Class LoadingTests
                 Drive(Sub() Enter(d.txtBarcode, "7770040"),
                       [On](Of LP_frmLoadingItem_SN)(
                           Sub(s)
-                              s.txtBarcode.Text = "8850000400011"
+                              Drive(Sub() Enter(s.txtBarcode, "8850000400011"))
                               Drive(Sub() Enter(s.txtSN, "TV40-0002"), Message("Loading สินค้ารายการนี้ครบแล้ว"), Message("บันทึกข้อมูลเรียบร้อย"))
                           End Sub),
                       Message("Load สินค้าเรียบร้อยแล้ว"))
