@@ -187,6 +187,7 @@ Partial Public Class LP_frmLogin
                 Me.txtUserName.Text = ""
                 Me.txtPassword.Text = ""
                 frm.ShowDialog()
+                frm.Dispose()
                 txtUserName.Focus()
 
             Else
