@@ -67,10 +67,10 @@ Public Class LP_frmMapBarByPicking
                     frm.IsControlAsset = False
                     dr = Nothing
                     frm.ShowDialog()
-
+                    Call Load_SKU_ID(grdSKU.CurrentRowIndex)
 
                 End If
-
+                frm.Dispose()
             End If
         Catch ex As Exception
             MsgBox(ex.Message.ToString())
