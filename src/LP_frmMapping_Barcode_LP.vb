@@ -115,6 +115,7 @@ Public Class LP_frmMapping_Barcode_LP
                     objForm.SKU_Index = drSku(0)("Sku_Index").ToString
                     objForm.Mapping_Barcode = True
                     objForm.ShowDialog()
+                    objForm.Dispose()
                 End If
             Else
                 Exit Sub
