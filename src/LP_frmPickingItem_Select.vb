@@ -160,6 +160,7 @@ Public Class LP_frmPickingItem_Select
                         fm.objBusiness_User = _objBusiness_User
                         fm.Barcode = ""
                         fm.ShowDialog()
+                        fm.Dispose()
                         txtBarcode.Text = ""
                         txtSKU_ID.Text = ""
                         txtExpect_Qty.Text = ""
@@ -172,6 +173,7 @@ Public Class LP_frmPickingItem_Select
 
                     Dim frm As New LP_frmPutawayItem_Select
                     frm.ShowDialog()
+                    frm.Dispose()
                     Exit Select
 
                 Case Else
@@ -189,6 +191,7 @@ Public Class LP_frmPickingItem_Select
                     fm.objBusiness_User = _objBusiness_User
                     fm.Barcode = ""
                     fm.ShowDialog()
+                    fm.Dispose()
                     txtBarcode.Text = ""
                     txtSKU_ID.Text = ""
                     txtExpect_Qty.Text = ""
@@ -278,6 +281,12 @@ Public Class LP_frmPickingItem_Select
                 txtTotal_Qty.Text = ""
                 txtTotal_Qty.Focus()
                 Exit Sub
+            End If
+            Dim strExpectFilter As String = "SKU_Index = '" & _Current_SKU_Index & "'"
+            strExpectFilter += " AND Location_Alias = '" & txtLocation.Text.Trim & "'"
+            strExpectFilter += " AND WithdrawItem_Location_Status <> -1"
+            If _Picking_Data_By_SKU.Select(strExpectFilter).Length > 0 Then
+                txtExpect_Qty.Text = CStr(_Picking_Data_By_SKU.Compute("SUM(Total_Qty)", strExpectFilter))
             End If
             If CDbl(txtTotal_Qty.Text) <> CDbl(txtExpect_Qty.Text) Then
                 Windows.Forms.Cursor.Current = Cursors.Default
@@ -458,8 +467,10 @@ Public Class LP_frmPickingItem_Select
             Dim frm As New frmPickingMain
             frm.objBusiness_User = objBusiness_User
             frm.ShowDialog()
-            If frm.Withdraw_No <> "" Then
-                txtWithdraw_No.Text = frm.Withdraw_No
+            Dim strWithdraw_No As String = frm.Withdraw_No
+            frm.Dispose()
+            If strWithdraw_No <> "" Then
+                txtWithdraw_No.Text = strWithdraw_No
 
                 Dim dt As New DataTable
                 Dim ds As New DataSet
