@@ -164,6 +164,7 @@ Public Class LP_frmPickingItem_System_Test
         txtWithdraw_No.Text = ""
 
         grdWithdrawGroup.DataSource = Nothing
+        btnConfirm.Enabled = False
 
         ' This empty table has no columns, so scans and quantity checks fail until a document is
         ' loaded again.
@@ -419,6 +420,8 @@ Public Class LP_frmPickingItem_System_Test
                 ' Clone copies the columns without rows, so picking starts empty and new rows fit
                 ' the order schema.
                 Me.Current_Withdraw_Item = _Picking_Data_By_SKU.Clone
+                grdWithdrawGroup.DataSource = Nothing
+                btnConfirm.Enabled = False
 
                 txtBarcode.Focus()
 
@@ -554,6 +557,8 @@ Public Class LP_frmPickingItem_System_Test
                 _Picking_Data_By_SKU = _Item_Type
 
                 Me.Current_Withdraw_Item = _Picking_Data_By_SKU.Clone
+                grdWithdrawGroup.DataSource = Nothing
+                btnConfirm.Enabled = False
 
                 txtBarcode.Focus()
 
