@@ -231,8 +231,12 @@ Public Class LP_frmPutawayItem
                     Exit Sub
                 End If
 
-                Dim tmpTotal_Qty As Double = ods2.Tables(0).Rows(0).Item("Total_Qty")
-                Dim tmpPutaway_Qty As Double = ods2.Tables(0).Rows(0).Item("Putaway_Qty")
+                Dim tmpTotal_Qty As Double = 0
+                Dim tmpPutaway_Qty As Double = 0
+                For Each tmpRow As DataRow In ods2.Tables(0).Select("ItemStatus_Index = '" & Me.cboItemStatus.SelectedValue & "'")
+                    tmpTotal_Qty = tmpRow.Item("Total_Qty")
+                    tmpPutaway_Qty = tmpRow.Item("Putaway_Qty")
+                Next
                 Dim tmpRemain As Double = 0.0
                 tmpRemain = tmpTotal_Qty - tmpPutaway_Qty
                 If tmpRemain = 0 Then
@@ -244,7 +248,7 @@ Public Class LP_frmPutawayItem
                     Me.txtBarcode.Focus()
                     Exit Sub
 
-                ElseIf CType(Me.txtTotal_Qty.Text, Double) > tmpRemain Then
+                ElseIf IsNumeric(Me.txtTotal_Qty.Text) AndAlso CType(Me.txtTotal_Qty.Text, Double) > tmpRemain Then
                     Windows.Forms.Cursor.Current = Cursors.Default
                     _MsgAlert.ShowMessage("มีการรับบางส่วน สามารถรับได้  " & tmpRemain & " ")
                     Me.lblPutaway_Remain.Text = tmpPutaway_Qty & "/" & tmpTotal_Qty

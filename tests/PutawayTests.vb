@@ -37,8 +37,8 @@ Public Class PutawayTests
         Assert.Equal({8.0, 10.0}, rows.Where(Function(r) r("SKU_ID") = "AB-1001").Select(Function(r) CDbl(r("Qty_Bal"))).OrderBy(Function(q) q))
     End Sub
 
-    ' A barcode of two SKUs asks which one; too much, or a location that doesn't exist, is refused (by the server when another
-    ' handheld has put the status chosen away meanwhile: the screen checks the first status again); an unknown barcode offers mapping.
+    ' A barcode of two SKUs asks which one; too much for the status chosen, or a location that doesn't exist, is refused (by the
+    ' server when another handheld puts that status away while the location is confirmed); an unknown barcode offers mapping.
     <Fact>
     Public Sub ChooserAndRefusals()
         Dim p As LP_frmPutawayItem = Open(New LP_frmPutawayItem With {.objBusiness_User = Login(), .Order_Index = "PA00000002", .Order_No = "RC-PA-0002"})
@@ -57,9 +57,14 @@ Public Class PutawayTests
         Drive(Sub() Enter(p.txtLocation_Alias, "Z-99-99"), Message("ไม่พบตำแหน่งจัดเก็บนี้ในฐานข้อมูล"))
         Enter(p.txtBarcode, "8850000000035")
         p.cboItemStatus.SelectedValue = "0010000000001"
-        Call New WebReference.Business_Layer().SavePutaway_LP(Login(), "PA00000002", "0010000000003", "0010000000001", "", "", "0010000000005", "B-01-01", 2)
+        Dim other As New WebReference.Business_Layer()
+        other.SavePutaway_LP(Login(), "PA00000002", "0010000000003", "0010000000002", "", "", "0010000000005", "B-01-01", 9)
         Drive(Sub() Enter(p.txtLocation_Alias, p.txtSugguest_Location.Text),
-              [On](Of LP_frmMsgConfirm_Location)(Sub(c) Enter(c.txtLocation_Alias, p.txtSugguest_Location.Text)), Message("จำนวนเกินยอดค้างจัดเก็บ"))
+              [On](Of LP_frmMsgConfirm_Location)(
+                Sub(c)
+                    other.SavePutaway_LP(Login(), "PA00000002", "0010000000003", "0010000000001", "", "", "0010000000005", "B-01-01", 2)
+                    Enter(c.txtLocation_Alias, p.txtSugguest_Location.Text)
+                End Sub), Message("จำนวนเกินยอดค้างจัดเก็บ"))
         Drive(Sub() Enter(p.txtBarcode, "0000000000000"), Question("ไม่พบ Barcode นี้ในฐานข้อมูล", False))
         Assert.Equal("", p.txtSKU_ID.Text)
     End Sub
