@@ -362,6 +362,7 @@ Public Class LP_frmReceiptItem
     ''' </summary>
     Private Function Checking_Barcode() As Boolean
         Try
+            _Current_SKU = New DataTable
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
             Dim Barcode As String = txtBarcode.Text.Trim
@@ -465,7 +466,7 @@ Public Class LP_frmReceiptItem
             Dim drNew As DataRow
             Dim dRow() As DataRow
             If IsUseRef_PO Then
-                dRow = PO_Item.Select("Total_Received_Qty <= Total_Qty AND SKU_Index = '" & _Current_SKU.Rows(0)("SKU_Index").ToString & "'")
+                dRow = PO_Item.Select("Total_Received_Qty < Total_Qty AND SKU_Index = '" & _Current_SKU.Rows(0)("SKU_Index").ToString & "'")
                 ' Example: Total_Qty 100 and Total_Received_Qty 90. Entering 15 gives 105 and is
                 ' refused, while 10 gives 100 and is accepted.
                 If dRow(0)("Total_Received_Qty") + txtQty.Text > dRow(0)("Total_Qty") Then
@@ -549,6 +550,7 @@ Public Class LP_frmReceiptItem
             txtBarcode.Text = ""
             txtSKU_ID.Text = ""
             txtQty.Text = ""
+            _Current_SKU = New DataTable
             txtBarcode.Focus()
             grdReceipt_Item.CurrentRowIndex = 0
         Catch ex As Exception
@@ -573,7 +575,11 @@ Public Class LP_frmReceiptItem
                 ' be in another DataSet at this point.
                 ds.Tables.Add(grdReceipt_Item.DataSource)
 
-                objBL.InsertOrderItem_Sharp(_objBusiness_User, ds, True, False)
+                Try
+                    objBL.InsertOrderItem_Sharp(_objBusiness_User, ds, True, False)
+                Finally
+                    ds.Tables.Remove(dt)
+                End Try
 
                 System.Windows.Forms.Cursor.Current = Cursors.Default
                 _MsgAlert.ShowMessage("คุณได้รับสินค้าเรียบร้อยแล้ว" & vbCrLf & " ตามเลขที่เอกสาร " & Order_No)
@@ -622,10 +628,11 @@ Public Class LP_frmReceiptItem
 
                     End If
 
-                    ' Removes every row with this SKU_ID, whatever its item status.
-                    dRow = Total_Receipt_Item.Select("SKU_ID = '" & SKU_ID & "'")
+                    ' Removes one row with this SKU_ID and item status.
+                    dRow = Total_Receipt_Item.Select("SKU_ID = '" & SKU_ID & "' AND ItemStatus_Index = '" & dt.Rows(grdReceipt_Item.CurrentRowIndex)("ItemStatus_Index").ToString & "'")
                     For Each dr As DataRow In dRow
                         Total_Receipt_Item.Rows.Remove(dr)
+                        Exit For
                     Next
 
                     dt.Rows.RemoveAt(grdReceipt_Item.CurrentRowIndex)
@@ -666,9 +673,16 @@ Public Class LP_frmReceiptItem
     Private Sub txtQty_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQty.KeyPress
         Try
             If AccessKey(e) Then
+                If _Current_SKU.Rows.Count = 0 Then
+                    System.Windows.Forms.Cursor.Current = Cursors.Default
+                    _MsgAlert.ShowMessage("กรุณาป้อน Barcode")
+                    txtQty.Text = ""
+                    txtBarcode.Focus()
+                    Exit Sub
+                End If
                 ' The rule below counts characters, not value. "9999" is accepted, while "10000"
                 ' and "12.50" are both refused.
-                If Not IsNumeric(txtQty.Text) Then
+                If Not IsNumeric(txtQty.Text) OrElse CDbl(txtQty.Text) < 0 Then
                     System.Windows.Forms.Cursor.Current = Cursors.Default
                     _MsgAlert.ShowMessage("กรุณาป้อนจำนวนที่จะรับเป็นตัวเลขเท่านั้น")
                     txtQty.Text = ""
@@ -748,6 +762,7 @@ Public Class LP_frmReceiptItem
     Private Sub cboItemStatus_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboItemStatus.SelectedIndexChanged
         Try
             txtBarcode.Text = ""
+            _Current_SKU = New DataTable
             txtBarcode.Focus()
 
         Catch ex As Exception

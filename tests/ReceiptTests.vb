@@ -104,7 +104,9 @@ Public Class ReceiptTests
                   Enter(i.txtBarcode, "7770001")
                   Assert.Equal("CD-2001", i.txtSKU_ID.Text)
                   Enter(i.txtQty, "2")
+                  Drive(Sub() Enter(i.txtQty, "2"), Message("กรุณาป้อน Barcode"))
                   Drive(Sub() Enter(i.txtBarcode, "8850000000035"), Message("ไม่สามารถรับสินค้า ซ้ำกัน"))
+                  Assert.Equal("จน.รวม : 2", i.lblTotal_Qty.Text)
                   i.Close()
               End Sub))
     End Sub
