@@ -223,9 +223,11 @@ Public Class LP_frmReceiptItem_LP
 
             ' The header must be inserted first. Element 0 is the new order index and element 1 is
             ' its number, and every item row built next carries both.
-            myOrderNo = mywcf.InsertOrderHeader_Sharp(_objBusiness_User, _PO_Ref_DocumentType_Index, _Current_Supplier_Index, _Order_No, _Current_Customer_Index, dtpOrder_Date.Value, txtPO_No_LP.Text, txtPO_NO.Text, "")
-            _Current_Order_Index = myOrderNo(0)
-            _Order_No = myOrderNo(1)
+            If _Current_Order_Index = "" Then
+                myOrderNo = mywcf.InsertOrderHeader_Sharp(_objBusiness_User, _PO_Ref_DocumentType_Index, _Current_Supplier_Index, _Order_No, _Current_Customer_Index, dtpOrder_Date.Value, txtPO_No_LP.Text, txtPO_NO.Text, "")
+                _Current_Order_Index = myOrderNo(0)
+                _Order_No = myOrderNo(1)
+            End If
 
             myOrderItem.Tables.Add(CreateOrderItem())
             ' This is a separate call from the header insert. If it throws, the message box shows
@@ -288,12 +290,18 @@ Public Class LP_frmReceiptItem_LP
             PO_Item_Qty = _PO_Item.Compute("SUM(Total_Qty)", "1=1")
             PO_Item_Qty_Received = _PO_Item.Compute("SUM(Total_Received_Qty)", "1=1")
 
-            ' Compares totals over all lines, not each line. With two lines open 10 and 10,
-            ' entering 15 and 5 passes because 20 <= 20.
+            ' Compares totals over all lines, then each line against its own open quantity.
             If QtyCurrent > PO_Item_Qty - PO_Item_Qty_Received Then
                 _MsgAlert.ShowMessage("ไม่สามารถรับสินค้าเกิน PO ได้")
                 Return False
             End If
+
+            For Each drLine As DataRow In _PO_Item.Rows
+                If drLine("OrderItem_Qty") > drLine("Total_Qty") - drLine("Total_Received_Qty") Then
+                    _MsgAlert.ShowMessage("ไม่สามารถรับสินค้าเกิน PO ได้")
+                    Return False
+                End If
+            Next
 
             Return True
 

@@ -46,14 +46,19 @@ Public Class ReceiptTests
     Public Sub PoTotalAboveOpenQtyIsRefused()
         Dim before As Integer = Putaway()
         Dim s As LP_frmSearchPO_NO = Open(New LP_frmSearchPO_NO With {.objBusiness_User = Login()})
-        s.cboSearchTypePO.SelectedValue = "0010000000056"
-        Enter(s.txtSearchPO_NO, "LP-77002")
-        Drive(Sub() Click(s, "btnSelectPO_NO"),
-              [On](Of LP_frmReceiptItem_LP)(Sub(f)
-                                                Rows(f.grdPO_Item).Rows(0)("OrderItem_Qty") = 21
-                                                Drive(Sub() Click(f, "btnSave"), Message("ไม่สามารถรับสินค้าเกิน PO ได้"))
-                                                f.Close()
-                                            End Sub))
+        ' 2601-0001's second line has 3 open: 4 is refused although the total, 13, fits the PO.
+        For Each po In {New With {.Type = "RC00000001", .No = "2601-0001", .Qty = {9.0, 4.0}}, New With {.Type = "0010000000056", .No = "LP-77002", .Qty = {21.0}}}
+            s.cboSearchTypePO.SelectedValue = po.Type
+            Enter(s.txtSearchPO_NO, po.No)
+            Drive(Sub() Click(s, "btnSelectPO_NO"),
+                  [On](Of LP_frmReceiptItem_LP)(Sub(f)
+                                                    For i As Integer = 0 To po.Qty.Length - 1
+                                                        Rows(f.grdPO_Item).Rows(i)("OrderItem_Qty") = po.Qty(i)
+                                                    Next
+                                                    Drive(Sub() Click(f, "btnSave"), Message("ไม่สามารถรับสินค้าเกิน PO ได้"))
+                                                    f.Close()
+                                                End Sub))
+        Next
         Assert.Equal(20.0, Rows(s.grdSearchPO_NO).Rows(0)("Sum_Qty"))
         Assert.Equal(before, Putaway())
     End Sub
