@@ -232,7 +232,7 @@ Public Class LP_frmReceiptMain
             _ReceiptItem.Order_Index = _Current_Order_Index
             _ReceiptItem.Order_No = txtOrder_No.Text
             _ReceiptItem.Order_Date = dtpOrder_Date.Value.Date
-            _ReceiptItem.Order_Time = Now.ToString("hh:mm")
+            _ReceiptItem.Order_Time = Now.ToString("HH:mm")
             _ReceiptItem.Current_SKU = _Current_SKU
             _ReceiptItem.DO_No = txtSO_No.Text.Trim
 
