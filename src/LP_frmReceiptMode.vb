@@ -46,6 +46,7 @@ Public Class LP_frmReceiptMode
             ' ShowDialog blocks until the receiving screen closes, so this menu stays open beneath
             ' it.
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             ' A failure is shown in full and leaves this menu open to choose again.
             MsgBox(ex.ToString, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "WMS Mobile")
@@ -61,6 +62,7 @@ Public Class LP_frmReceiptMode
             ' the purchase order search screen instead.
             frm.PO_Ref_DocumentType_Index = "0010000000067"
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "WMS Mobile")
             Exit Sub
