@@ -422,6 +422,7 @@ Public Class LP_frmSKU_Edit
             lbl_count.Text = dt.Rows.Count.ToString
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            Cursor.Current = Cursors.Default
             MsgBox(ex.Message.ToString)
         End Try
     End Sub
@@ -431,7 +432,7 @@ Public Class LP_frmSKU_Edit
             Dim dt As New DataTable
             Dim wbc As New WebReference.Business_Layer
             dt = CType(grdBarcodeMapping.DataSource, DataTable)
-            If dt.Rows.Count > 0 Then
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
                 _MsgConfirm.SetMessage("ท่านต้องการลบรายการนี้ ใช่หรือไม่")
                 If _MsgConfirm.ShowDialog() = DialogResult.Yes Then
                     ' The grid row number is used directly as an index into the table. This only
