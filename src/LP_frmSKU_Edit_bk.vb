@@ -258,7 +258,7 @@ Public Class LP_frmSKU_Edit_bk
                 Return
             End If
 
-            If txtQtyPerPallet.Text.Trim() <= "0" Then
+            If CDbl(txtQtyPerPallet.Text.Trim()) <= 0 Then
                 _MsgAlert.ShowMessage("กรุณาป้อน จำนวนสินค้า/Pallet ต้องมากกว่า 0")
                 txtQtyPerPallet.Text = ""
                 txtQtyPerPallet.Focus()
@@ -282,7 +282,7 @@ Public Class LP_frmSKU_Edit_bk
             Dim objBusiness_Layer As New WebReference.Business_Layer
             ' Any exception from the service lands in the Catch below. The form stays open and the
             ' properties keep their old values.
-            objBusiness_Layer.UpdateSKU(Me.objBusiness_User, Me.SKU_Index, txtBarcode1.Text, CInt(txtFlo5.Text), CDbl(txtQtyPerPallet.Text.Trim), CDbl(txtUnit_Width.Text), CDbl(txtUnit_Length.Text), CDbl(txtUnit_Height.Text), CDbl(txtUnit_Volume.Text), CDbl(txtUnitWeight_Index.Text), chkIsControlAsset.Checked, chkPack.Checked)
+            objBusiness_Layer.UpdateSKU(Me.objBusiness_User, Me.SKU_Index, txtBarcode1.Text.Trim(), CInt(txtFlo5.Text), CDbl(txtQtyPerPallet.Text.Trim), CDbl(txtUnit_Width.Text), CDbl(txtUnit_Length.Text), CDbl(txtUnit_Height.Text), CDbl(txtUnit_Volume.Text), CDbl(txtUnitWeight_Index.Text), chkIsControlAsset.Checked, chkPack.Checked)
 
             ' Written back only after UpdateSKU returns without error. Only barcode, S/N flag and
             ' quantity per pallet are copied back; the dimensions, volume and weight properties
