@@ -116,7 +116,7 @@ Public Class LP_frmSKU_Main
     End Sub
     Private Sub grdSKU_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdSKU.DoubleClick
         Try
-            If grdSKU.CurrentRowIndex <= 0 Then Exit Sub
+            If grdSKU.CurrentRowIndex < 0 Then Exit Sub
             btnChoose_Click(sender, e)
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
