@@ -77,6 +77,7 @@ Public Class LP_frmSearchPO_NO
                         Dim obj As New WebReference.Business_Layer
                         obj.Delete_Order_Sharp(_objBusiness_User, frmReciept.Current_Order_Index)
                     End If
+                    frmReciept.Dispose()
                     ds = New DataSet
                     dt = New DataTable
                     ' This branch must match the one in txtSearchPO_NO_KeyPress so the refreshed
