@@ -107,7 +107,7 @@ Partial Public Class LP_frmSkuMappingLocation
             dt = New DataTable
             dt = grdSku.DataSource
             Dim dr As DataRow
-            If dt.Rows.Count = 0 Then
+            If dt Is Nothing OrElse dt.Rows.Count = 0 Then
                 Exit Sub
             End If
             ' The grid's current row index is used directly on the table's rows, so the grid and
@@ -137,8 +137,8 @@ Partial Public Class LP_frmSkuMappingLocation
             Dim ds As New DataSet
             ds = _oBL.GetLoadingSku(_objBusiness_User, _Location_Alias, _Barcode)
             dt = ds.Tables(0)
-            ' With no rows the grid stays unbound, so SelectSku later throws and the user sees
-            ' only a message box.
+            ' With no rows the grid stays unbound, so SelectSku later exits without choosing
+            ' a row.
             If dt.Rows.Count > 0 Then
                 ' The mapping name must equal the table name, or the designer's column style is
                 ' not applied.
