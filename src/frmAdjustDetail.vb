@@ -504,9 +504,11 @@ Public Class frmAdjustDetail
                             fes.objBusiness_User = _objBusiness_User
                             fes.StrBarcode1_Sku = strSkuindex
                             fes.ShowDialog()
-                            ' If the picker returns "", _StrSku_Index keeps whatever value it held
-                            ' before.
-                            If fes.Sku_Index <> "" Then _StrSku_Index = fes.Sku_Index
+                            fes.Dispose()
+                            ' If the picker returns "", no product was chosen and the scan stops
+                            ' here.
+                            If fes.Sku_Index = "" Then Exit Sub
+                            _StrSku_Index = fes.Sku_Index
 
                         ElseIf chk = 0 Then
                             _MsgAlert.ShowMessage("ไม่พบ Barcode ใน ระบบกรุณาตรวจสอบ")
@@ -561,7 +563,7 @@ Public Class frmAdjustDetail
                             End If
 
                         Else
-
+                            isNewadjustLocation = False
                             dsAdjust_Data = obj.GetAdjustItemLocation_SKU(_objBusiness_User, Me._Adjust_Index, txtLocation.Text, _StrSku_Index)
                             dtAdjust_Data = dsAdjust_Data.Tables(0)
                             If dtAdjust_Data.Rows.Count > 0 Then

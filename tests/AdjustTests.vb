@@ -82,6 +82,11 @@ Public Class AdjustTests
     <Fact>
     Public Sub AddsSkuNotOnDocumentAndMarksLineNotFound()
         OnDetail(Sub(d)
+                     ' A model added and then left for a barcode already on the count counts that line.
+                     Enter(d.txtLocation, "A-01-01")
+                     Drive(Sub() Enter(d.txtBarcode, "8850000000059"), Question("ต้องการเพิ่ม Model : 8850000000059", True))
+                     Enter(d.txtBarcode, "8850000000011")
+                     Drive(Sub() Enter(d.txtAdjust_Qty, "7"), Message("บันทึกข้อมูลเรียบร้อย"))
                      For Each loc As String In {"A-01-01", "RCV-01"}
                          Enter(d.txtLocation, loc)
                          Drive(Sub() Enter(d.txtBarcode, "8850000000059"), Question("ต้องการเพิ่ม Model : 8850000000059", True))
@@ -92,7 +97,7 @@ Public Class AdjustTests
                      Application.DoEvents()
                      d.dgAdjust_Detail.CurrentRowIndex = 2
                      Drive(Sub() Click(d, "btnNoList"), Message("ยืนยันไม่พบรายการ"))
-                     Assert.Equal("A-01-01 AB-1001 ยังไม่นับ; A-01-01 EF-3001 นับแล้ว; A-01-02 AB-1002 ไม่พบสินค้า; " &
+                     Assert.Equal("A-01-01 AB-1001 นับแล้ว; A-01-01 EF-3001 นับแล้ว; A-01-02 AB-1002 ไม่พบสินค้า; " &
                                   "B-01-01 CD-2001 ยังไม่นับ; B-01-01 CD-2002 ยังไม่นับ; RCV-01 EF-3001 นับแล้ว", Rows(d.dgAdjust_Detail))
                  End Sub)
     End Sub
