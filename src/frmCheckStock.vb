@@ -88,6 +88,10 @@ Public Class frmCheckStock
                 If pintRow_Select <= _dsData.Tables(0).Rows.Count - 1 Then
                     grdSku_Data.CurrentRowIndex = pintRow_Select
                 End If
+            Else
+                grdSku_Data.DataSource = New DataTable
+                txtQty.Text = "0.00"
+                _MsgAlert.ShowMessage("ไม่พบข้อมูล")
             End If
 
         Catch ex As Exception
@@ -227,6 +231,7 @@ Public Class frmCheckStock
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

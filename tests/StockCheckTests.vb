@@ -32,7 +32,7 @@ Public Class StockCheckTests
                 End Sub))
     End Sub
 
-    ' A location without stock says so; a tag that is no pallet tag is refused; a pallet without stock lists nothing.
+    ' A location without stock says so; a tag that is no pallet tag is refused; a pallet without stock says so and lists nothing, also after a pallet with stock.
     <Fact>
     Public Sub NotFound()
         Dim menu As frmMenu = Open(New frmMenu With {.objBusiness_User = Login()})
@@ -41,8 +41,9 @@ Public Class StockCheckTests
                 Sub(f)
                     Drive(Sub() Enter(f.txtLocation, "RCV-01"), Message("ไม่พบข้อมูล"))
                     Drive(Sub() Enter(f.txtBarcode, "8850000000059"), Message("บาร์โค้ดสินค้าไม่ถูกต้อง"))
-                    Drive(Sub() Enter(f.txtBarcode, Tag.Replace("PA-TAG-0001", "PA-TAG-9999")))
-                    Assert.Null(f.grdSku_Data.DataSource)
+                    Enter(f.txtBarcode, Tag)
+                    Drive(Sub() Enter(f.txtBarcode, Tag.Replace("PA-TAG-0001", "PA-TAG-9999")), Message("ไม่พบข้อมูล"))
+                    Assert.Empty(Rows(f.grdSku_Data))
                     Assert.Equal("0.00", f.txtQty.Text)
                     f.Close()
                 End Sub))
