@@ -137,7 +137,7 @@ Public Class frmLoadingCrossDock
                 Call CheckConfirmSO()
             End If
         Catch ex As Exception
-            Throw ex
+            _MsgAlert.ShowMessage(ex.Message)
         End Try
     End Sub
 
@@ -152,11 +152,14 @@ Public Class frmLoadingCrossDock
         Try
             _MsgConfirm.SetMessage("ต้องการจ่ายสินค้านี้หรือไม่?")
             If _MsgConfirm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+                Dim _Saved As Boolean = False
 
                 If _ChkBarCode = True Then
                     _modTAG.pWithdraw_Index = objBusiness_Layer.InsertData_tb_Withdraw(_objBusiness_User, DsSO, _GUID, CDbl(txtTotal_Qty.Text.Replace("'", "").Trim), _Sku_Index_where)
                     If _modTAG.pWithdraw_Index = String.Empty Then
                         _MsgAlert.ShowMessage("เกิดข้อผิดพลาด ไม่สามารถบันทึกข้อมูลได้ !")
+                    Else
+                        _Saved = True
                     End If
                 Else
                     If objBusiness_Layer.Insert_OrderIxlanor(_objBusiness_User, DsSO, _GUID, _Sku_Index_where, txtVehicle_License_No.Text.Replace("'", "").Trim) = True Then
@@ -167,15 +170,24 @@ Public Class frmLoadingCrossDock
                         Else
                             If objBusiness_Layer.ConfirmWithdraw_Ixlanor(_objBusiness_User, _modTAG.pWithdraw_Index) = False Then
                                 _MsgAlert.ShowMessage("เกิดข้อผิดพลาด ไม่สามารถยืนยันข้อมูลได้ !")
+                            Else
+                                _Saved = True
                             End If
                         End If
 
+                    Else
+                        _MsgAlert.ShowMessage("เกิดข้อผิดพลาด ไม่สามารถบันทึกข้อมูลได้ !")
                     End If
                 End If
 
                 Call Check_SO("")
 
-                _Chk = "OK"
+                If _Saved = True Then
+                    _Chk = "OK"
+                    _GUID = String.Empty
+                    txtBarcode.Text = ""
+                    txtTotal_Qty.Text = ""
+                End If
 
             End If
 
@@ -303,6 +315,8 @@ Public Class frmLoadingCrossDock
                     _Sku_Index_where = Dt_Barcode.Rows(0).Item("Sku_Index").ToString
                     _Dt = New DataTable
                     _Dt = objBusiness_Layer.GetDataTableFromDB(_objBusiness_User, "tb_SalesOrder", "*", "SalesOrder_No Like '%" & _So.Replace("'", "''") & "%' ").Tables(0)
+                    _Dt.DefaultView.RowFilter = "Str2 = '" & _So.Replace("'", "''") & "'"
+                    _Dt = _Dt.DefaultView.ToTable()
                     If _Dt.Rows.Count > 0 Then
                         _NameSO = _Dt.Rows(0).Item("Str2").ToString
 
