@@ -146,6 +146,13 @@ Public Class frmLoadingDetail
                 End If
 
 
+                If dtBarcode.Rows.Count = 0 Then
+                    _MsgAlert.ShowMessage("Barcode ไม่ถูกต้อง")
+                    Me.txtBarcode.Text = ""
+                    Me.txtBarcode.Focus()
+                    Exit Sub
+                End If
+
                 ' Reload before matching so Loading_QTY includes scans already recorded on the
                 ' server, not just those made on this screen.
                 LoadWithDraw()

@@ -49,8 +49,9 @@ Public Class LoadingTests
     Public Sub TagsMalformedOffTheDocumentAlreadyLoadedOrTooManyAreRefused()
         Dim d As frmLoadingDetail = Open(New frmLoadingDetail With {.objBusiness_User = Login(), .Withdraw_Index = "LD00000001", .SalesOrder_No_DO = "SO-LD0001"})
         Dim carton As String = Tag("SO-LD0001", "L2601", "0010000000001", 4, "LD-C0001")
-        ' ConvertTAG's first field 1 is the TAG that the screen refuses as malformed.
+        ' ConvertTAG's first field 1, or a text that is no TAG, is refused as malformed.
         Drive(Sub() Enter(d.txtBarcode, "1" & carton.Substring(1)), Message("Barcode ไม่ถูกต้อง"))
+        Drive(Sub() Enter(d.txtBarcode, "LD-C0001"), Message("Barcode ไม่ถูกต้อง"))
         Drive(Sub() Enter(d.txtBarcode, Tag("SO-LD0009", "L2601", "0010000000001", 4, "LD-C0009")), Message("ไม่พบสินค้าในใบเบิก"))
         Enter(d.txtBarcode, carton)
         Drive(Sub() Enter(d.txtBarcode, carton), Message("Barcode ซ้ำ"))
