@@ -69,6 +69,7 @@ Public Class frmLoadingMain
                 objForm.SalesOrder_No_DO = drwSalesOrder("SalesOrder_No").ToString
                 objForm.lblRemain.Text = "รวม " & drwSalesOrder("Qty").ToString
                 objForm.ShowDialog()
+                objForm.Dispose()
                 txtSalesOrder_No.Text = ""
                 Call GetSO_Loading(grdSO_Status_Loading.CurrentRowIndex, "")
                 drwSalesOrder = Nothing
