@@ -122,6 +122,7 @@ Public Class frmLogin
                 Me.txtUserName.Text = ""
                 Me.txtPassword.Text = ""
                 _frmMenu.ShowDialog()
+                _frmMenu.Dispose()
                 Me.txtUserName.Focus()
             Else
                 MsgBox("User Name หรือ รหัสผ่านไม่ถูกต้อง")
