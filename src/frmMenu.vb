@@ -37,6 +37,7 @@ Partial Public Class frmMenu
             ' ShowDialog blocks until the child screen closes, so the counts reloaded next reflect
             ' work done there. The child is handed this form's session.
             objReceipt.ShowDialog()
+            objReceipt.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -49,6 +50,7 @@ Partial Public Class frmMenu
             Dim objPicking As New frmPickingMain
             objPicking.objBusiness_User = _objBusiness_User
             objPicking.ShowDialog()
+            objPicking.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -60,6 +62,7 @@ Partial Public Class frmMenu
             Dim objloading As New frmLoadingMain
             objloading.objBusiness_User = _objBusiness_User
             objloading.ShowDialog()
+            objloading.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -71,6 +74,7 @@ Partial Public Class frmMenu
             Dim objCrossDock As New frmLoadingCrossDock
             objCrossDock.objBusiness_User = _objBusiness_User
             objCrossDock.ShowDialog()
+            objCrossDock.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -89,6 +93,7 @@ Partial Public Class frmMenu
             Dim objRelocate As New frmRelocateItem
             objRelocate.objBusiness_User = _objBusiness_User
             objRelocate.ShowDialog()
+            objRelocate.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -100,6 +105,7 @@ Partial Public Class frmMenu
             Dim objRelocate As New frmTransferOrderMain
             objRelocate.objBusiness_User = _objBusiness_User
             objRelocate.ShowDialog()
+            objRelocate.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -112,6 +118,7 @@ Partial Public Class frmMenu
             Dim objstock As New frmCheckStock
             objstock.objBusiness_User = _objBusiness_User
             objstock.ShowDialog()
+            objstock.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
@@ -151,6 +158,7 @@ Partial Public Class frmMenu
             Dim objAdjust As New frmAdjustMain
             objAdjust.objBusiness_User = _objBusiness_User
             objAdjust.ShowDialog()
+            objAdjust.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
