@@ -360,7 +360,7 @@ Public Class frmReceive_Putaway
             End If
 
         Catch ex As Exception
-            Throw ex
+            _MsgAlert.ShowMessage(ex.ToString)
         Finally
             Cursor.Current = Cursors.Default
         End Try
@@ -472,6 +472,8 @@ Public Class frmReceive_Putaway
             txtWeight.Text = 0
             _Unit_Weight = 1
             _Ratio = 1
+            _SKU_Index = ""
+            TmpBarCode = ""
             strorder_date = ""
             strorder_Time = ""
             strmfg_date = ""
@@ -559,7 +561,7 @@ Public Class frmReceive_Putaway
 
             End If
             Default_Itemstatus_Index = objBusiness_Layer.getItemStatus_Index_By_DocType(objBusiness_User, cboDocumentType.SelectedValue.ToString)
-            If cboItemStatus.SelectedValue = "" Then
+            If Default_Itemstatus_Index = "" Then
                 Exit Sub
             End If
             cboItemStatus.SelectedValue = Default_Itemstatus_Index
