@@ -122,6 +122,19 @@ Public Class frmRelocateItem
                 Exit Sub
             End If
 
+            If CheckingWeight_NewLocation(Me.txtNewLocation.Text) = False Then
+                Me.txtNewLocation.Text = ""
+                Me.txtNewLocation.Focus()
+                Exit Sub
+            End If
+
+            If CheckingLocation_Total(Me.txtNewLocation.Text) = False Then
+                Me.txtNewLocation.Text = ""
+                Me.txtNewLocation.Focus()
+                _MsgAlert.ShowMessage("ตำแหน่งนี้ไม่สามารถจัดเก็บได้")
+                Exit Sub
+            End If
+
             Dim objBusiness As New WebReference.Business_Layer
             _MsgConfirm.SetMessage("ยืนยันการโอน/ย้ายสินค้า")
             If _MsgConfirm.ShowDialog() = Windows.Forms.DialogResult.No Then

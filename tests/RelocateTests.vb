@@ -48,6 +48,8 @@ Public Class RelocateTests
                     MoveTo(f, "5", "Z-99", Message("ไม่พบตำแหน่ง : Z-99"))
                     MoveTo(f, "20", "B-02-01", Message("B-02-01: น้ำหนักเกิน"))
                     MoveTo(f, "5", "B-01-01", Message("ตำแหน่งนี้ไม่สามารถจัดเก็บได้"))
+                    f.txtNewLocation.Text = "B-01-01"
+                    Drive(Sub() Click(f, "btnSave"), Message("ตำแหน่งนี้ไม่สามารถจัดเก็บได้"))
                     Scan(f, "A-01-02", Tag)
                     Assert.Equal("20", f.txtOldQty.Text)
                     f.Close()
