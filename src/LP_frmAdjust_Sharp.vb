@@ -125,6 +125,7 @@ Public Class LP_frmAdjust_Sharp
             ' Blocks until the counting screen closes, so the reload below shows the updated count
             ' status.
             oLP_frmAdjustDetail_Sharp.ShowDialog()
+            oLP_frmAdjustDetail_Sharp.Dispose()
             '----- Refresh Detail -----
             LoadAdjust_Data(cboAdjust_No.SelectedValue)
         Catch ex As Exception

@@ -107,6 +107,7 @@ Public Class LP_frmCheckStock_Sharp
             Dim objResult As New LP_frmSKU_Main
             objResult.objBusiness_User = objBusiness_User
             objResult.ShowDialog()
+            objResult.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

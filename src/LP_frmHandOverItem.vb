@@ -207,6 +207,7 @@ Partial Public Class LP_frmHandOverItem
             objForm.Withdraw_Index = _Withdraw_Index
             objForm.Withdraw_No = _Withdraw_No
             objForm.ShowDialog()
+            objForm.Dispose()
             txtBarcode.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")

@@ -293,6 +293,7 @@ Public Class LP_frmLoadingDetail
                         rowSKU.Item("IsControlAsset") = 0
                     End If
                     rowSKU.Item("Qty_Per_Pallet") = frmNewSKU.QtyPerPallet
+                    frmNewSKU.Dispose()
 
                 End If
                 '----------------------------------------------------------------------------------
@@ -324,6 +325,7 @@ Public Class LP_frmLoadingDetail
                     frmLoadingDetail_SN.Total_Qty = rowSKU.Item("Total_Qty").ToString
                     frmLoadingDetail_SN.Loading_Qty = rowSKU.Item("Loading_Qty").ToString
                     frmLoadingDetail_SN.ShowDialog()
+                    frmLoadingDetail_SN.Dispose()
 
                     txtBarcode.Text = ""
                     txtBarcode.Enabled = True

@@ -254,6 +254,7 @@ Public Class LP_frmLoadingItem_SN
                 Dim frm As New LP_frmSKU_Main
                 frm.objBusiness_User = _objBusiness_User
                 frm.ShowDialog()
+                frm.Dispose()
                 txtBarcode.Text = ""
                 txtBarcode.Focus()
                 Exit Sub

@@ -47,6 +47,7 @@ Public Class LP_frmMenu
             Dim newfrmLP_PA As New LP_frmPutawayMain
             newfrmLP_PA.objBusiness_User = _objBusiness_User
             newfrmLP_PA.ShowDialog()
+            newfrmLP_PA.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -61,6 +62,7 @@ Public Class LP_frmMenu
             Dim newfrmRelocate As New frmRelocateItem
             newfrmRelocate.objBusiness_User = _objBusiness_User
             newfrmRelocate.ShowDialog()
+            newfrmRelocate.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -76,6 +78,7 @@ Public Class LP_frmMenu
             Dim newfrmCheckStock As New frmCheckStock
             newfrmCheckStock.objBusiness_User = _objBusiness_User
             newfrmCheckStock.ShowDialog()
+            newfrmCheckStock.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -95,10 +98,12 @@ Public Class LP_frmMenu
                 Dim newfrmPicking As New frmPickingMain
                 newfrmPicking.objBusiness_User = _objBusiness_User
                 newfrmPicking.ShowDialog()
+                newfrmPicking.Dispose()
             Else
                 Dim newfrmPicking_System_Test As New LP_frmPickingItem_System_Test
                 newfrmPicking_System_Test.objBusiness_User = _objBusiness_User
                 newfrmPicking_System_Test.ShowDialog()
+                newfrmPicking_System_Test.Dispose()
             End If
 
             Call Load_Pending_Job()
@@ -134,6 +139,7 @@ Public Class LP_frmMenu
             Dim newfrmReceipt As New LP_frmSearchPO_NO
             newfrmReceipt.objBusiness_User = _objBusiness_User
             newfrmReceipt.ShowDialog()
+            newfrmReceipt.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -148,6 +154,7 @@ Public Class LP_frmMenu
             Dim newfrmLoading As New LP_frmSORelease
             newfrmLoading.objBusiness_User = _objBusiness_User
             newfrmLoading.ShowDialog()
+            newfrmLoading.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -175,6 +182,7 @@ Public Class LP_frmMenu
             Dim newfrmSKU As New LP_frmSKU_Main
             newfrmSKU.objBusiness_User = _objBusiness_User
             newfrmSKU.ShowDialog()
+            newfrmSKU.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -189,6 +197,7 @@ Public Class LP_frmMenu
             Dim newfrmAdjust As New frmAdjustMain
             newfrmAdjust.objBusiness_User = _objBusiness_User
             newfrmAdjust.ShowDialog()
+            newfrmAdjust.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -229,6 +238,7 @@ Public Class LP_frmMenu
             Dim newfrmMapBarcode As New LP_frmMapping_Barcode_LP
             newfrmMapBarcode.objBusiness_User = _objBusiness_User
             newfrmMapBarcode.ShowDialog()
+            newfrmMapBarcode.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -242,6 +252,7 @@ Public Class LP_frmMenu
             Dim newfrmMapBarcode As New LP_frmHandOverItem
             newfrmMapBarcode.objBusiness_User = _objBusiness_User
             newfrmMapBarcode.ShowDialog()
+            newfrmMapBarcode.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String
@@ -279,6 +290,7 @@ Public Class LP_frmMenu
             Dim newfrmMapBarcode As New LP_frmMapping_Barcode_LP
             newfrmMapBarcode.objBusiness_User = _objBusiness_User
             newfrmMapBarcode.ShowDialog()
+            newfrmMapBarcode.Dispose()
             Call Load_Pending_Job()
         Catch ex As Exception
             Dim str As String

@@ -617,6 +617,7 @@ Public Class LP_frmPickingItem_Select
                     fm.objBusiness_User = _objBusiness_User
                     fm.SKU_Index = Me._Sku_Index
                     fm.ShowDialog()
+                    fm.Dispose()
                 End If
             Else
                 Me._Sku_Index = DT.Rows(0)("Sku_Index").ToString
@@ -659,6 +660,7 @@ Public Class LP_frmPickingItem_Select
             Dim fm As New LP_frmSKU_Main
             fm.objBusiness_User = _objBusiness_User
             fm.ShowDialog()
+            fm.Dispose()
         Catch ex As Exception
             Throw ex
         End Try

@@ -530,11 +530,13 @@ Public Class LP_frmPickingItem_System_Test
             _Remaining_Withdraw.objBusiness_User = objBusiness_User
 
             _Remaining_Withdraw.ShowDialog()
+            Dim strWithdraw_No As String = _Remaining_Withdraw.Withdraw_No
+            _Remaining_Withdraw.Dispose()
 
             ' An empty number means the operator closed the list without choosing. The load below
             ' repeats the txtWithdraw_No_KeyPress steps.
-            If _Remaining_Withdraw.Withdraw_No <> "" Then
-                txtWithdraw_No.Text = _Remaining_Withdraw.Withdraw_No
+            If strWithdraw_No <> "" Then
+                txtWithdraw_No.Text = strWithdraw_No
 
                 Dim _Item_Type As New DataTable
                 Dim _Data_Set As New DataSet
@@ -576,6 +578,7 @@ Public Class LP_frmPickingItem_System_Test
             Dim _Frm As New LP_frmMapping_Barcode_LP
             _Frm.objBusiness_User = _objBusiness_User
             _Frm.ShowDialog()
+            _Frm.Dispose()
             txtBarcode.Text = ""
             txtBarcode.Focus()
         Catch ex As Exception
@@ -593,6 +596,7 @@ Public Class LP_frmPickingItem_System_Test
             _Frm.objBusiness_User = _objBusiness_User
             _Frm.Withdraw_Index = _Withdraw_Index
             _Frm.ShowDialog()
+            _Frm.Dispose()
             Dim _Withdraw_data_LP As New DataTable
             Dim _Data_Set As New DataSet
             _Data_Set = _oBL.GetWithdrawItem_GROUP_LP(Me.objBusiness_User, txtWithdraw_No.Text.Trim)

@@ -110,6 +110,7 @@ Public Class LP_frmPutawayItem
                         _SKU_Main.Order_Index = Me.Order_Index
                         _SKU_Main.Barcode = ""
                         _SKU_Main.ShowDialog()
+                        _SKU_Main.Dispose()
                     End If
                     btnClear_Click(sender, e)
                     Exit Sub
@@ -132,6 +133,7 @@ Public Class LP_frmPutawayItem
                     objfrmPickup_Select.Order_No = Order_No
                     objfrmPickup_Select.odtPutaway = oDt
                     objfrmPickup_Select.ShowDialog()
+                    objfrmPickup_Select.Dispose()
                     If objfrmPickup_Select.odtSelect.Rows.Count = 0 Then
                         btnClear_Click(sender, e)
                         Exit Sub
@@ -448,6 +450,7 @@ Public Class LP_frmPutawayItem
             frmBarcodeMapping.objBusiness_User = Me._objBusiness_User
             frmBarcodeMapping.SKU_ID = Me._Sku_Id
             frmBarcodeMapping.ShowDialog()
+            frmBarcodeMapping.Dispose()
 
         Catch ex As Exception
 

@@ -86,6 +86,7 @@ Partial Public Class LP_frmPutawayMain
             objForm.Order_No = drwOrder("Order_No").ToString
             objForm.Ref_No1 = drwOrder("Ref_No1").ToString
             objForm.ShowDialog()
+            objForm.Dispose()
             txtOrder_No.Text = ""
             Call GetPutaway_Order(intRow, "")
         Catch ex As Exception

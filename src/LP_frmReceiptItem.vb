@@ -390,6 +390,7 @@ Public Class LP_frmReceiptItem
                 Dim form As New LP_frmSKU_Main
                 form.objBusiness_User = objBusiness_User
                 form.ShowDialog()
+                form.Dispose()
                 txtBarcode.Text = ""
                 txtBarcode.Focus()
 
@@ -655,6 +656,7 @@ Public Class LP_frmReceiptItem
             Dim _frm As New LP_frmSKU_Main
             _frm.objBusiness_User = _objBusiness_User
             _frm.ShowDialog()
+            _frm.Dispose()
 
             Dim objBL As WebReference.Business_Layer
             Dim dsPO_Item As New DataSet
@@ -722,6 +724,7 @@ Public Class LP_frmReceiptItem
             Dim _frm As New LP_frmSKU_Main
             _frm.objBusiness_User = _objBusiness_User
             _frm.ShowDialog()
+            _frm.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")

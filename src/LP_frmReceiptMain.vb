@@ -286,6 +286,7 @@ Public Class LP_frmReceiptMain
             _Current_Receipt_Item = _ReceiptItem.Current_Receipt_Item
             _PO_Item = _ReceiptItem.PO_Item
             _Total_Receipt_Item = _ReceiptItem.Total_Receipt_Item
+            _ReceiptItem.Dispose()
             lblTotal.Text = "จน. สินค้ารวม : " & _Current_Total_Qty
 
             ' In online mode this replaces the label set above with the sum of Qty from the

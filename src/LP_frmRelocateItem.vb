@@ -285,6 +285,7 @@ Public Class LP_frmRelocateItem
                     Me.lblPackage.Text = frm.Package_Name
                     Me.txtSKU_Name.Text = frm.Sku_Name
                     Me._SKU_Index = frm.Sku_Index
+                    frm.Dispose()
                     Me.txtNewQty.Focus()
                 ElseIf dt.Rows.Count = 1 Then
                     Dim dr As DataRow

@@ -96,6 +96,7 @@ Public Class LP_frmSKU_Main
             MainEdit.Unit_Volume = objDr("Volume").ToString
             objDr = Nothing
             MainEdit.ShowDialog()
+            MainEdit.Dispose()
             ' In "ORDER" mode the list reloads after editing so it shows the changes. Other modes
             ' keep the old rows.
             Select Case Me.Special_Type.ToUpper
@@ -283,6 +284,7 @@ Public Class LP_frmSKU_Main
             MainEdit.SKU_Name = objDr("Str1").ToString
             objDr = Nothing
             MainEdit.ShowDialog()
+            MainEdit.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
         End Try

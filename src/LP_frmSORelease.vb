@@ -84,6 +84,7 @@ Partial Public Class LP_frmSORelease
             objForm.SalesOrder_Index = drwSalesOrder("SalesOrder_Index").ToString
             objForm.SalesOrder_No = drwSalesOrder("SalesOrder_No").ToString
             objForm.ShowDialog()
+            objForm.Dispose()
             txtSalesOrder_No.Text = ""
             Call GetSO_Loading(intRow, "")
         Catch ex As Exception

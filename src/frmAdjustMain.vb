@@ -135,6 +135,7 @@ Public Class frmAdjustMain
             dlg.Adjust_Index = CStr(cboAdjust_No.SelectedValue)
             dlg.objBusiness_User = _objBusiness_User
             dlg.ShowDialog()
+            dlg.Dispose()
             ' Reload so the STATE column reflects counts made in the dialog.
             Call LoadAdjust_Data(CStr(cboAdjust_No.SelectedValue))
 

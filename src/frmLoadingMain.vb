@@ -105,6 +105,7 @@ Public Class frmLoadingMain
             Dim objForm As New LP_frmLoading_Change
             objForm.objBusiness_User = objBusiness_User
             objForm.ShowDialog()
+            objForm.Dispose()
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             MsgBox(ex.ToString)
@@ -116,6 +117,7 @@ Public Class frmLoadingMain
             Dim objForm As New LP_frmPickingItem_Old
             objForm.objBusiness_User = objBusiness_User
             objForm.ShowDialog()
+            objForm.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "WMS Mobile")
         End Try

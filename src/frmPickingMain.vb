@@ -103,6 +103,7 @@ Partial Public Class frmPickingMain
             End If
             objForm.Is_Start_Picking = True
             objForm.ShowDialog()
+            objForm.Dispose()
 
             Call GetPicking_List(intRow)
         Catch ex As Exception
@@ -120,6 +121,7 @@ Partial Public Class frmPickingMain
             objForm.Withdraw_Index = drwWithdraw("Withdraw_Index").ToString
             objForm.Withdraw_No = drwWithdraw("Withdraw_No").ToString
             objForm.ShowDialog()
+            objForm.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Information, "WMS Mobile")
         End Try

@@ -285,6 +285,7 @@ Public Class frmRelocateItem
                 Me.lblPackage.Text = frm.Package_Name
                 Me.txtSKU_Name.Text = frm.Sku_Name
                 _SKU_Index = frm.Sku_Index
+                frm.Dispose()
                 Me.txtNewQty.Focus()
             ElseIf dt.Rows.Count = 1 Then
                 With dt.Rows(0)
