@@ -318,7 +318,8 @@ Public Class LP_frmPickingItem_Non_SN
             End If
 
             ' Rows are taken in Select order. Each visited row is marked Picked and saved to the
-            ' service. The loop stops at the first row whose unpicked quantity covers the remaining quantity.
+            ' service. The loop stops at the first row whose unpicked quantity covers the remaining
+            ' quantity.
             For Each row1 As DataRow In Arr_Picking_Data_Row
               
                 If CDbl(row1("Total_Qty_WithLocation")) - CDbl(row1("Picking_Total_Qty")) - Expect_Total_Qty >= 0 Then
@@ -334,7 +335,7 @@ Public Class LP_frmPickingItem_Non_SN
 
                     Exit For
                 Else
-                    Expect_Total_Qty = Expect_Total_Qty - (CDbl(row1("Total_Qty_WithLocation").ToString) - CDbl(row1("Picking_Total_Qty").ToString))
+                    Expect_Total_Qty = Expect_Total_Qty - (CDbl(row1("Total_Qty_WithLocation")) - CDbl(row1("Picking_Total_Qty")))
                     row1("Picking_Total_Qty") = row1("Total_Qty_WithLocation")
                     'ยอดด้งยอดแล้ว เปลี่ยน Status
                     row1("Withdrawitem_Status_Des") = "Picked"
