@@ -122,16 +122,7 @@ Public Class frmRelocateItem
                 Exit Sub
             End If
 
-            If CheckingWeight_NewLocation(Me.txtNewLocation.Text) = False Then
-                Me.txtNewLocation.Text = ""
-                Me.txtNewLocation.Focus()
-                Exit Sub
-            End If
-
-            If CheckingLocation_Total(Me.txtNewLocation.Text) = False Then
-                Me.txtNewLocation.Text = ""
-                Me.txtNewLocation.Focus()
-                _MsgAlert.ShowMessage("ตำแหน่งนี้ไม่สามารถจัดเก็บได้")
+            If Not CheckNewLocation() Then
                 Exit Sub
             End If
 
@@ -319,6 +310,26 @@ Public Class frmRelocateItem
         Return True
     End Function
 
+    ''' <summary>
+    ''' The new location must take the weight moved and have room. A refusal empties it for another
+    ''' scan. Pressing Enter in the new location and pressing Save both check it.
+    ''' </summary>
+    Private Function CheckNewLocation() As Boolean
+        If CheckingWeight_NewLocation(Me.txtNewLocation.Text) = False Then
+            Me.txtNewLocation.Text = ""
+            Me.txtNewLocation.Focus()
+            Return False
+        End If
+
+        If CheckingLocation_Total(Me.txtNewLocation.Text) = False Then
+            Me.txtNewLocation.Text = ""
+            Me.txtNewLocation.Focus()
+            _MsgAlert.ShowMessage("ตำแหน่งนี้ไม่สามารถจัดเก็บได้")
+            Return False
+        End If
+        Return True
+    End Function
+
     Private Function GetLocation_Index(ByVal pstrLocation_Alias As String) As String
         Dim objBusiness As New WebReference.Business_Layer
         Dim ds As New DataSet
@@ -477,16 +488,7 @@ Public Class frmRelocateItem
                     Exit Sub
                 End If
 
-                If CheckingWeight_NewLocation(Me.txtNewLocation.Text) = False Then
-                    Me.txtNewLocation.Text = ""
-                    Me.txtNewLocation.Focus()
-                    Exit Sub
-                End If
-
-                If CheckingLocation_Total(Me.txtNewLocation.Text) = False Then
-                    Me.txtNewLocation.Text = ""
-                    Me.txtNewLocation.Focus()
-                    _MsgAlert.ShowMessage("ตำแหน่งนี้ไม่สามารถจัดเก็บได้")
+                If Not CheckNewLocation() Then
                     Exit Sub
                 End If
 
