@@ -125,11 +125,15 @@ Public Class LP_frmMenu
 
     End Sub
     ''' <summary>
-    ''' Pending counts load before rights. If that call throws, LoadBtnControl is skipped and the
-    ''' buttons keep their designer state.
+    ''' Pending counts load before rights. If that call throws, its message is shown and the rights
+    ''' still load.
     ''' </summary>
     Private Sub Menu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Call Load_Pending_Job()
+        Try
+            Call Load_Pending_Job()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         LoadBtnControl()
         Me.Focus()
     End Sub

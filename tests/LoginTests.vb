@@ -43,4 +43,17 @@ Public Class LoginTests
         plain.txtPassword.Text = "5678"
         Drive(Sub() Click(plain, "btnLogin"), Message("User Name หรือ รหัสผ่านไม่ถูกต้อง"))
     End Sub
+
+    ' A pending-count call that fails as LP_frmMenu opens leaves the group's rights applied all the same.
+    <Fact>
+    Public Sub MenuRightsHoldWhenPendingCountsFail()
+        PickingTests.Sql("UPDATE ms_MenuControl SET Enable = 0 WHERE menuItem_Name = 'btnSKU'")
+        PickingTests.Sql("DROP TABLE tb_TransferOrder")
+        Dim menu As LP_frmMenu = Nothing
+        ' The menu shows while its Load runs, so it comes before the message.
+        Drive(Sub() menu = Open(New LP_frmMenu With {.objBusiness_User = WmsTest.Login()}), [On](Of LP_frmMenu)(Sub(m) Assert.Equal("รับสินค้า", m.btnReceipt.Text)),
+              Message("no such table"))
+        Assert.False(menu.btnSKU.Enabled)
+        Assert.True(menu.btnReceipt.Enabled)
+    End Sub
 End Class
