@@ -384,6 +384,7 @@ Public Class LP_frmSKU_Edit
                     txtUnit_Volume.Text = CStr(dr("Unit_Volume"))
                     txtUnitWeight_Index.Text = CStr(dr("UnitWeight_Index"))
                     chkIsControlAsset.Checked = CBool(dr("IsControlAsset"))
+                    chkPack.Checked = CBool(dr("IsControlPack"))
                 Next
             Else
                 _MsgAlert.ShowMessage("ไม่พบ Sku ในระบบ")

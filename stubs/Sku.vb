@@ -22,7 +22,7 @@ Partial Public Class Service
 
     Public Function GetSkuDetail(ByVal objsession As Session, ByVal pstrSku_Index As String) As DataSet
         Return Query("SELECT Sku_Id, Str1, Qty_Per_Pallet, Unit_Width, Unit_Length, Unit_Height, Volume AS Unit_Volume, " &
-                     "Weight AS UnitWeight_Index, IsControlAsset FROM ms_SKU WHERE Sku_Index = ?", pstrSku_Index)
+                     "Weight AS UnitWeight_Index, IsControlAsset, IsControlPack FROM ms_SKU WHERE Sku_Index = ?", pstrSku_Index)
     End Function
 
     ' Sku_Id comes first: LP_frmMapping_Barcode_LP finds the chosen row by the grid's column 0.

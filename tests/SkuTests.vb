@@ -73,6 +73,7 @@ Public Class SkuTests
 
     <Fact>
     Public Sub BarcodeMappedAtLocationIsFoundByScan()
+        PickingTests.Sql("UPDATE ms_SKU SET IsControlPack = 1 WHERE Sku_Id = 'EF-3001'")
         Dim m As LP_frmMenu = Menu()
         Drive(Sub() Click(m, "Button1"),
               [On](Of LP_frmMapping_Barcode_LP)(
@@ -88,7 +89,7 @@ Public Class SkuTests
                                     ' AB-1001's mapped barcode: the screen asks, and Yes maps it here too.
                                     Drive(Sub() Enter(e.txtBarcode, "SK00000001"), Question("Barcode นี้ซ้ำกับ", True))
                                     Assert.Equal("3", e.lbl_count.Text)
-                                    e.Close()
+                                    Drive(Sub() Click(e, "btnSave"), Message("แก้ไขข้อมูลรายละเอียดสินค้าเรียบร้อย"))
                                 End Sub))
                       f.Close()
                   End Sub))
@@ -99,6 +100,8 @@ Public Class SkuTests
                       Assert.Equal("AB-1001,EF-3001", SkuOfBarcode(f, "SK00000001"))
                       f.Close()
                   End Sub))
+        ' Saved from the mapping screen, the SKU keeps its pack setting.
+        Assert.True(CBool(PickingTests.Sql("SELECT IsControlPack FROM ms_SKU WHERE Sku_Id = 'EF-3001'")))
     End Sub
 
     <Fact>
