@@ -112,7 +112,7 @@ Public Class LP_frmRelocateItem
                 Exit Sub
             End If
 
-            If txtNewQty.Text = "" Or txtNewQty.Text = "0" Then
+            If txtNewQty.Text = "" Or CDbl(txtNewQty.Text) <= 0 Then
                 _MsgAlert.ShowMessage("จำนวนสินค้าต้องมากกว่า 0")
                 txtNewQty.Text = ""
                 txtNewQty.Focus()

@@ -104,7 +104,7 @@ Public Class frmRelocateItem
                 Exit Sub
             End If
 
-            If Me.txtNewQty.Text = "" Or Me.txtNewQty.Text = "0" Then
+            If Me.txtNewQty.Text = "" Or CDbl(Me.txtNewQty.Text) <= 0 Then
                 _MsgAlert.ShowMessage("จำนวนสินค้าต้องมากกว่า 0")
                 Me.txtNewQty.Text = ""
                 Me.txtNewQty.Focus()

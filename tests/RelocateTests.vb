@@ -44,6 +44,7 @@ Public Class RelocateTests
                     Scan(f, "A-01-01", Tag, Message("ไม่พบสินค้าในตำแหน่งนี้"))
                     Scan(f, "A-01-02", Tag.Replace("SO-RL01", "SO-XX"), Message("SO ไม่ตรงกับ Barcode"))
                     Scan(f, "A-01-02", Tag)
+                    MoveTo(f, "-5", "A-02-02", Message("จำนวนสินค้าต้องมากกว่า 0"))
                     MoveTo(f, "25", "A-02-02", Message("จำนวนสินค้าที่จะย้ายต้องน้อยกว่าจำนวนสินค้าที่มีอยู่"))
                     MoveTo(f, "5", "Z-99", Message("ไม่พบตำแหน่ง : Z-99"))
                     MoveTo(f, "20", "B-02-01", Message("B-02-01: น้ำหนักเกิน"))
