@@ -47,14 +47,18 @@ Public Class LP_frmAdjust_Sharp
                     dtTAB_ADJUST = dsTAB_ADJUST.Tables(0)
             End Select
 
-            ' With zero rows the combo keeps its previous binding, or stays unbound, which the
-            ' DataSource checks elsewhere rely on.
+            ' With zero rows the combo is left unbound, which the DataSource checks elsewhere rely
+            ' on, and the document's details are cleared.
             If dtTAB_ADJUST.Rows.Count > 0 Then
                 ' Members are set before DataSource so that the first SelectedIndexChanged raised
                 ' by binding already gets Adjust_Index from SelectedValue.
                 cboAdjust_No.ValueMember = "Adjust_Index"
                 cboAdjust_No.DisplayMember = "Adjust_No"
                 cboAdjust_No.DataSource = dtTAB_ADJUST
+            Else
+                cboAdjust_No.DataSource = Nothing
+                cboAdjust_No.Text = ""
+                LoadAdjust_Data("")
             End If
         Catch ex As Exception
             Throw ex
@@ -80,7 +84,9 @@ Public Class LP_frmAdjust_Sharp
                 dgAdjust_Detail.TableStyles.Item(0).MappingName = dtTAB_ADJUSTDETAIL.TableName
                 dgAdjust_Detail.DataSource = dtTAB_ADJUSTDETAIL
             Else
-                ' No detail rows clears every header field, including the date set on load.
+                ' No detail rows clears the grid and every header field, including the date set on
+                ' load.
+                dgAdjust_Detail.DataSource = Nothing
                 txtRemark.Text = ""
                 txtDocumentType.Text = ""
                 txtAdjust_Date.Text = ""

@@ -58,13 +58,17 @@ Public Class frmAdjustMain
 
             End Select
 
-            ' On an empty result the combo keeps whatever it was bound to before.
+            ' On an empty result the combo is unbound and the document's details are cleared.
             If lcls_DataTable.Rows.Count > 0 Then
                 ' Members are set before DataSource because binding fires a selection change,
                 ' which reads SelectedValue.
                 cboAdjust_No.ValueMember = "Adjust_Index"
                 cboAdjust_No.DisplayMember = "Adjust_No"
                 cboAdjust_No.DataSource = lcls_DataTable
+            Else
+                cboAdjust_No.DataSource = Nothing
+                cboAdjust_No.Text = ""
+                Call LoadAdjust_Data("")
             End If
 
         Catch ex As Exception
@@ -97,6 +101,7 @@ Public Class frmAdjustMain
                 dgAdjust_Detail.DataSource = lcls_DataTable
 
             Else
+                dgAdjust_Detail.DataSource = Nothing
                 txtRemark.Text = ""
                 txtDocumentType.Text = ""
                 txtAdjust_Date.Text = ""

@@ -57,9 +57,17 @@ Public Class AdjustTests
                 Drive(Sub() Click(m, "btnEdit"), Message("ยืนยันเรียบร้อยแล้ว"))
                 Assert.Equal("ADJ-2601-002", m.cboAdjust_No.Text)
                 Assert.Equal(1, CType(m.cboAdjust_No.DataSource, DataTable).Rows.Count)
+                Drive(Sub() Click(m, "btnSerail"), [On](Of frmAdjustDetail)(Sub(d)
+                                                                                Count(d, "A-02-01", "8850000000035", "30")
+                                                                                d.Close()
+                                                                            End Sub))
+                Drive(Sub() Click(m, "btnEdit"), Message("ยืนยันเรียบร้อยแล้ว"))
+                ' No open document is left: the list and the grid are emptied.
+                Assert.Equal({"", "", "0"}, {m.cboAdjust_No.Text, m.txtDocumentType.Text, CStr(m.cboAdjust_No.Items.Count)})
+                Assert.Null(m.dgAdjust_Detail.DataSource)
                 m.Close()
             End Sub))
-        Assert.Equal("ตรวจนับสินค้า[1]", menu.btnAdjust.Text)
+        Assert.Equal("ตรวจนับสินค้า[0]", menu.btnAdjust.Text)
         Assert.Equal({7.0, 12, 0, 0}, {Stock("A-01-01", "AB-1001"), Stock("A-01-02", "AB-1002"), Stock("B-01-01", "CD-2001"), Stock("B-01-01", "CD-2002")})
     End Sub
 
