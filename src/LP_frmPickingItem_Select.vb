@@ -172,8 +172,13 @@ Public Class LP_frmPickingItem_Select
                     ''Case พบ BARCODE มากกว่า 1 รายการ
 
                     Dim frm As New LP_frmPutawayItem_Select
+                    frm.odtPutaway = dt2
                     frm.ShowDialog()
                     frm.Dispose()
+                    If frm.odtSelect.Rows.Count > 0 Then
+                        ds = _oBL.CheckWithdrawItemLocation_Barcode_LP(objBusiness_User, _Withdraw_Index, frm.odtSelect.Rows(0)("Sku_Index").ToString)
+                        DT = ds.Tables(0)
+                    End If
                     Exit Select
 
                 Case Else
