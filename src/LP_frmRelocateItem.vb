@@ -435,7 +435,7 @@ Public Class LP_frmRelocateItem
     Private Sub txtNewLocation_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNewLocation.KeyPress
         If AccessKey(e) Then
             Try
-                If Not Checking_Barcode() Then
+                If txtSku_ID.Text = "" AndAlso Not Checking_Barcode() Then
                     Exit Try
                 End If
 
